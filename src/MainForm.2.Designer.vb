@@ -1,0 +1,53 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents _sameFolderCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents _cancelButton As System.Windows.Forms.Button
+    Friend WithEvents _targetFolderButton As System.Windows.Forms.Button
+    Friend WithEvents _processButton As System.Windows.Forms.Button
+    Friend WithEvents _targetFolderTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents _targetFolderCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents _searchDirPanel As System.Windows.Forms.Panel
+    Friend WithEvents _showSerCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents _optionsGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents _loadOnlyComboBox As System.Windows.Forms.ComboBox
+    Private WithEvents _loadOnlyCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents _changeFolderButton As System.Windows.Forms.Button
+    Friend WithEvents _nativeDirectoryRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents _allDirectoriesRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel82Host As System.Windows.Forms.Panel
+    Friend WithEvents _selectedDirLabel As System.Windows.Forms.Label
+    Friend WithEvents _label64Caption As System.Windows.Forms.Label
+    Private WithEvents _allFilesCheckBox As System.Windows.Forms.CheckBox
+    Private WithEvents _wordFilesCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel10Host As System.Windows.Forms.Panel
+    Friend WithEvents Panel14Host As System.Windows.Forms.Panel
+    Friend WithEvents Panel27Host As System.Windows.Forms.Panel
+    Friend WithEvents Panel79Host As System.Windows.Forms.Panel
+    Friend WithEvents Panel80Host As System.Windows.Forms.Panel
+    Friend WithEvents Panel81Host As System.Windows.Forms.Panel
+    Friend WithEvents _cancelSearchButton As System.Windows.Forms.Button
+    Friend WithEvents _loadFilesButton As System.Windows.Forms.Button
+    Friend WithEvents Panel83Host As System.Windows.Forms.Panel
+    Friend WithEvents _label63Caption As System.Windows.Forms.Label
+    Friend WithEvents _mainTableLayout As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents _mainMenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents _fileMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _addFilesMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _addFolderMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _fileSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _exitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _toolsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _startFindReplaceMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _toolsItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _toolsItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _activateMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _toolsSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _toolsItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _secondaryTableLayout As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents _filesPanel As System.Windows.Forms.Panel
+    Friend WithEvents _label3Caption As System.Windows.Forms.Label
+    Friend WithEvents _thirdTableLayout As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents _addFilesButton As System.Windows.Forms.Button
+    Friend WithEvents _addFolderButton As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,650 @@
+Imports System.ComponentModel
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+Imports App.Text
+Imports Newtonsoft.Json
+
+Partial Public Class MainForm
+    Inherits Form
+
+    Private Sub RunExport()
+
+
+        Dim dialogText As String
+        Dim intDoc As String
+        Dim dlgIndex As String
+
+
+        Dim header_ As Boolean = False
+
+        Dim main_type_ As Integer = 0
+
+        _processedCount2 = 0
+
+        ' The automation object is created once and reused by later calls. Text114 is set False
+        ' here and again at the start of every run.
+        If _lateBoundTarget Is Nothing Then
+
+            _lateBoundTarget = CreateObject(StringTable.Text113(), StringTable.Text35())
+            CallByName(_lateBoundTarget, StringTable.Text114(), CallType.Let, False)
+
+        End If
+
+        Try
+
+            CallByName(_lateBoundTarget, StringTable.Text114(), CallType.Let, False)
+
+            Try
+
+                ' Versions at or below 11 open the file with the Text116 method and later ones use
+                ' Text129. If reading the version or either call fails, the catch retries with
+                ' Text116.
+                If CallByName(_lateBoundTarget, StringTable.Text19(), CallType.Get) <= 11 Then
+
+                    Dim documents As Object = CallByName(_lateBoundTarget, StringTable.Text115(), CallType.Get)
+                    ' The string array names the parameters for the value array, matched by
+                    ' position. Both arrays hold 12 entries and must stay the same length and
+                    ' order.
+                    documents.GetType().InvokeMember(StringTable.Text116(), BindingFlags.InvokeMethod, Nothing, documents, _
+                                      New Object() {_selectedDirectory, False, False, False, StringTable.Text35(), _
+                                                    StringTable.Text35(), False, StringTable.Text35(), StringTable.Text35(), 0, _
+                                                    65001, False}, _
+                                      Nothing, Nothing, _
+                                      New String() {StringTable.Text117(), StringTable.Text118(), StringTable.Text119(), StringTable.Text120(), _
+                                                    StringTable.Text121(), StringTable.Text122(), StringTable.Text123(), StringTable.Text124(), _
+                                                    StringTable.Text125(), StringTable.Text126(), StringTable.Text127(), StringTable.Text128()})
+
+
+                Else
+
+                    Dim documents As Object = CallByName(_lateBoundTarget, StringTable.Text115(), CallType.Get)
+                    documents.GetType().InvokeMember(StringTable.Text129(), BindingFlags.InvokeMethod, Nothing, documents, _
+                                      New Object() {_selectedDirectory, False, False, False, StringTable.Text35(), _
+                                                    StringTable.Text35(), False, StringTable.Text35(), StringTable.Text35(), 0, _
+                                                    65001, False}, _
+                                      Nothing, Nothing, _
+                                      New String() {StringTable.Text117(), StringTable.Text118(), StringTable.Text119(), StringTable.Text120(), _
+                                                    StringTable.Text121(), StringTable.Text122(), StringTable.Text123(), StringTable.Text124(), _
+                                                    StringTable.Text125(), StringTable.Text126(), StringTable.Text127(), StringTable.Text128()})
+
+                End If
+
+
+            Catch ex As Exception
+
+                Dim documents As Object = CallByName(_lateBoundTarget, StringTable.Text115(), CallType.Get)
+                documents.GetType().InvokeMember(StringTable.Text116(), BindingFlags.InvokeMethod, Nothing, documents, _
+                                      New Object() {_selectedDirectory, False, False, False, StringTable.Text35(), _
+                                                    StringTable.Text35(), False, StringTable.Text35(), StringTable.Text35(), 0, _
+                                                    65001, False}, _
+                                      Nothing, Nothing, _
+                                      New String() {StringTable.Text117(), StringTable.Text118(), StringTable.Text119(), StringTable.Text120(), _
+                                                    StringTable.Text121(), StringTable.Text122(), StringTable.Text123(), StringTable.Text124(), _
+                                                    StringTable.Text125(), StringTable.Text126(), StringTable.Text127(), StringTable.Text128()})
+
+
+            End Try
+
+
+            ' Both properties of the active document are switched off before it is saved below.
+            CallByName(CallByName(_lateBoundTarget, StringTable.Text131(), CallType.Get), StringTable.Text132(), CallType.Let, False)
+            CallByName(CallByName(_lateBoundTarget, StringTable.Text131(), CallType.Get), StringTable.Text133(), CallType.Let, False)
+
+            If CheckBox06.Checked = False Then
+
+                ' This builds the output path without an extension. For C:\in\a.rtf the name is
+                ' "a.rtf" and the extension ".rtf", so Left keeps 5 - 4 = 1 character and gives
+                ' "a". A file with no extension keeps its whole name. _selectedDirectory no longer
+                ' names the source file after this.
+                dialogText = Path.GetDirectoryName(_selectedDirectory) & StringTable.Text134()
+                intDoc = Path.GetFileName(_selectedDirectory)
+                dlgIndex = Path.GetExtension(_selectedDirectory)
+                dialogText &= Microsoft.VisualBasic.Left(intDoc, Len(intDoc) - Len(dlgIndex))
+                _selectedDirectory = dialogText
+
+            Else
+
+                ' Same as above, but rooted at _baseFolder, which StartExport set to the chosen
+                ' folder or its dated subfolder.
+                dialogText = _baseFolder & StringTable.Text134()
+                intDoc = Path.GetFileName(_selectedDirectory)
+                dlgIndex = Path.GetExtension(_selectedDirectory)
+                dialogText &= Microsoft.VisualBasic.Left(intDoc, Len(intDoc) - Len(dlgIndex))
+                _selectedDirectory = dialogText
+
+            End If
+
+            SetTextSafe(CaptionLabel, CaptionLabel, StringTable.Text135())
+            dialogText = _selectedDirectory & StringTable.Text136()
+
+            ' _compactMode selects format code 12 with suffix Text136, otherwise 0 with Text137.
+            ' The code is passed as the second save argument.
+            If _compactMode Then
+
+                main_type_ = 12
+                dialogText = _selectedDirectory & StringTable.Text136()
+
+            Else
+
+                main_type_ = 0
+                dialogText = _selectedDirectory & StringTable.Text137()
+
+            End If
+
+            Dim activeDocument As Object = CallByName(_lateBoundTarget, StringTable.Text131(), CallType.Get)
+            ' The save call uses named arguments too, so the 11 values and 11 names must stay
+            ' paired.
+            activeDocument.GetType().InvokeMember(StringTable.Text138(), BindingFlags.InvokeMethod, Nothing, activeDocument, _
+                                      New Object() {dialogText, main_type_, header_, StringTable.Text35(), False, _
+                                                    StringTable.Text35(), False, False, False, False, False}, _
+                                      Nothing, Nothing, _
+                                      New String() {StringTable.Text117(), StringTable.Text139(), StringTable.Text140(), StringTable.Text141(), _
+                                                    StringTable.Text120(), StringTable.Text142(), StringTable.Text143(), StringTable.Text144(), _
+                                                    StringTable.Text145(), StringTable.Text146(), StringTable.Text147()})
+            ' Column 2 of _currentItem is the status cell. It is updated before and after each
+            ' document call, so a failure leaves the last step reached.
+            SetTextSafe(lstFiles, _currentItem.SubItems(2), StringTable.Text135())
+            CallByName(CallByName(_lateBoundTarget, StringTable.Text131(), CallType.Get), StringTable.Text148(), CallType.Method)
+
+            SetTextSafe(lstFiles, _currentItem.SubItems(2), StringTable.Text149())
+            CallByName(CallByName(_lateBoundTarget, StringTable.Text131(), CallType.Get), StringTable.Text150(), CallType.Method, True)
+
+
+        Catch ex As Exception
+
+            ' Any failure above is reported in the status cell and sets _hadError. _currentItem
+            ' must be set before RunExport runs, because this handler reads it.
+            SetTextSafe(lstFiles, _currentItem.SubItems(2), ex.Message)
+            _hadError = True
+
+        End Try
+
+    End Sub
+
+    Private Sub AskConfirmation(ByVal sender As Object, ByVal e As EventArgs)
+
+        Dim result As DialogResult
+
+        result = MessageBox.Show(StringTable.Text151(), StringTable.Text152(), MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+
+        If result = Windows.Forms.DialogResult.Yes Then
+            _confirmed = True
+        End If
+
+    End Sub
+
+    Private Sub BrowseFolder(ByVal sender As Object, ByVal e As EventArgs)
+
+        FolderBrowser.Description = StringTable.Text153()
+        FolderBrowser.ShowDialog()
+        ' The ShowDialog result is ignored, so cancelling writes back SelectedPath, which still
+        ' holds the previous selection.
+        txtOutputFolder.Text = FolderBrowser.SelectedPath
+
+    End Sub
+
+    Private Sub ToggleOptions(ByVal sender As Object, ByVal e As EventArgs)
+
+        ' ShowHiddenCheckBox and CheckBox06 are kept opposite by this handler and ToggleAutoCheck.
+        ' Checked raises its change event only when the value differs, so the mutual updates stop
+        ' after one round.
+        If ShowHiddenCheckBox.Checked Then
+
+            CheckBox06.Checked = False
+            txtOutputFolder.Enabled = False
+            btnBrowseOutput.Enabled = False
+
+            EnableCheckBox.Checked = False
+            EnableCheckBox.Enabled = False
+
+        Else
+
+            CheckBox06.Checked = True
+            txtOutputFolder.Enabled = True
+            btnBrowseOutput.Enabled = True
+
+            EnableCheckBox.Checked = True
+            EnableCheckBox.Enabled = True
+
+        End If
+
+    End Sub
+
+    Private Sub ToggleAutoCheck(ByVal sender As Object, ByVal e As EventArgs)
+
+        If CheckBox06.Checked Then
+
+            ShowHiddenCheckBox.Checked = False
+
+        Else
+
+            ShowHiddenCheckBox.Checked = True
+
+        End If
+
+    End Sub
+
+    Public Sub ResetSubItemText()
+
+        For Each item As ListViewItem In lstFiles.Items
+            ' Every status cell is cleared so results from an earlier run do not carry over.
+            If item.SubItems(2).Text <> StringTable.Text35() Then
+                'Reset the status field
+                item.SubItems(2).Text = StringTable.Text35()
+            End If
+        Next
+
+    End Sub
+
+    ''' <summary>
+    ''' A BackgroundWorker raises DoWork off the UI thread, so control updates from ProcessFiles
+    ''' should go through SetTextSafe, as RunExport's do.
+    ''' </summary>
+    Private Sub WorkerDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        ProcessFiles()
+    End Sub
+
+    Private Sub StartExport(ByVal sender As Object, ByVal e As EventArgs)
+
+        If lstFiles.Items.Count = 0 Then
+            MsgBox(StringTable.Text154())
+            Exit Sub
+        End If
+
+        ' The output folder is required even when CheckBox06 is off and files go beside their
+        ' originals.
+        If txtOutputFolder.Text = StringTable.Text35() Then
+            MsgBox(StringTable.Text155())
+            Exit Sub
+        End If
+
+        ResetSubItemText()
+
+        If EnableCheckBox.Checked Then
+
+            ' DateAndTime.Now is converted to text using the current culture. Text156 is replaced
+            ' by Text157 and Text158 is removed so the text can serve as a folder name.
+            _findText = DateAndTime.Now
+            _findText = Replace(_findText, StringTable.Text156(), StringTable.Text157())
+            _findText = Replace(_findText, StringTable.Text158(), StringTable.Text35())
+
+            ' CreateDirectory does nothing if the folder already exists.
+            Directory.CreateDirectory(txtOutputFolder.Text & StringTable.Text134() & _findText)
+            _baseFolder = txtOutputFolder.Text & StringTable.Text134() & _findText
+
+        Else
+
+            _baseFolder = txtOutputFolder.Text
+
+        End If
+
+        TreePanel.Visible = False
+        PreviewPanel.Visible = True
+        PreviewPanel.BringToFront()
+
+        CaptionLabel.Text = StringTable.Text103()
+        btnConvert.Enabled = False
+
+        ' DoEvents lets the panel and caption repaint before StartConversion. The lines after it
+        ' run only once StartConversion returns.
+        Application.DoEvents()
+
+        StartConversion()
+
+        _isBusy = False
+        btnDelete.Enabled = True
+        btnConvert.Enabled = True
+        PreviewPanel.Visible = False
+        StatusLabel.Text = StringTable.Text35()
+
+
+    End Sub
+
+    Private Sub ShowPanelFixed(ByVal sender As Object, ByVal e As EventArgs)
+
+        TreePanel.Left = 208
+        TreePanel.Top = 232
+        TreePanel.BringToFront()
+        TreePanel.Visible = True
+        Button04.Focus()
+
+    End Sub
+
+    Private Sub OnListKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+
+        If _isBusy Then Exit Sub
+
+        Dim Key = e.KeyCode.ToString
+
+        If Key = StringTable.Text101() Then
+            For Each lvi As ListViewItem In lstFiles.SelectedItems
+                lstFiles.Items.Remove(lvi)
+            Next
+        End If
+
+        lblFiles.Text = StringTable.Text71() & lstFiles.Items.Count
+
+    End Sub
+
+    Private Sub OnCancelClick(ByVal sender As Object, ByVal e As EventArgs)
+
+        _cancelRequested = True
+
+    End Sub
+
+    Private Sub ExitApplication(sender As Object, e As EventArgs)
+
+        Try
+
+            ' Kill ends the process at once, so FormClosing, and with it ConfirmClose, does not
+            ' run.
+            System.Diagnostics.Process.GetCurrentProcess.Kill()
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub HidePanel(ByVal sender As Object, ByVal e As EventArgs)
+
+        pnlInfo.Visible = False
+
+    End Sub
+
+
+
+
+    ''' <summary>
+    ''' CheckBox11, CheckBox19 and chkThirdOption act as one exclusive choice, and only CheckBox11
+    ''' enables pnlOptionDetails. Unchecking a box changes nothing.
+    ''' </summary>
+    Private Sub ToggleOptionOne(ByVal sender As Object, ByVal e As EventArgs)
+
+        If Me.CheckBox11.Checked Then
+
+            Me.chkThirdOption.Checked = False
+            Me.CheckBox19.Checked = False
+            Me.pnlOptionDetails.Enabled = True
+
+        End If
+
+    End Sub
+
+    Private Sub ToggleOptionTwo(ByVal sender As Object, ByVal e As EventArgs)
+
+        If Me.CheckBox19.Checked Then
+
+            Me.chkThirdOption.Checked = False
+            Me.pnlOptionDetails.Enabled = False
+            Me.CheckBox11.Checked = False
+
+        End If
+
+    End Sub
+
+    Private Sub ToggleOptionThree(ByVal sender As Object, ByVal e As EventArgs)
+
+        If Me.chkThirdOption.Checked Then
+
+            Me.CheckBox19.Checked = False
+            Me.pnlOptionDetails.Enabled = False
+            Me.CheckBox11.Checked = False
+
+        End If
+
+    End Sub
+
+    Private Sub ResetAfterClose(ByVal sender As Object, ByVal e As EventArgs)
+
+        Panel07.Visible = False
+
+        ClearFiles()
+
+    End Sub
+
+    Private Sub HandleNoOp(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub OpenHelpLink(ByVal sender As Object, ByVal e As EventArgs)
+
+        Process.Start(AppSettings.HelpUrl)
+
+    End Sub
+
+    Private Sub ShowAboutDialog(ByVal sender As Object, ByVal e As EventArgs)
+
+        AppForms.Dialogs.AboutForm().ShowDialog()
+
+    End Sub
+
+    Private Sub ShowCenteredPanel(ByVal sender As Object, ByVal e As EventArgs)
+
+
+        ' "/" yields a Double, which is rounded into the Integer position. A width of 805 gives
+        ' 805 * 20 / 100 = 161.
+        TreePanel.Left = Me.Width * 20 / 100
+        TreePanel.Top = Me.Height * 20 / 100
+
+        TreePanel.BringToFront()
+        TreePanel.Visible = True
+        Button04.Focus()
+
+    End Sub
+
+    Private Sub PositionPanel(ByVal sender As Object, ByVal e As EventArgs)
+
+        TreePanel.Left = Me.Width * 20 / 100
+        TreePanel.Top = Me.Height * 20 / 100
+
+    End Sub
+
+    Private Sub PositionPanelOnLoad(ByVal sender As Object, ByVal e As EventArgs)
+
+        TreePanel.Left = Me.Width * 20 / 100
+        TreePanel.Top = Me.Height * 20 / 100
+
+    End Sub
+
+    Private Sub HidePanelOnClick(ByVal sender As Object, ByVal e As EventArgs)
+
+        TreePanel.Visible = False
+
+    End Sub
+
+    Private Sub ShowCenteredPanelAlt(ByVal sender As Object, ByVal e As EventArgs)
+
+        TreePanel.Left = Me.Width * 20 / 100
+        TreePanel.Top = Me.Height * 20 / 100
+
+        TreePanel.BringToFront()
+        TreePanel.Visible = True
+        Button04.Focus()
+
+    End Sub
+
+    Private Sub ResetForm(ByVal sender As Object, ByVal e As EventArgs)
+
+        ResetItems()
+        StatusLabel.Text = StringTable.Text35()
+        lblStatus.Text = StringTable.Text72()
+    End Sub
+
+    Private Sub ResetFormAndClear(ByVal sender As Object, ByVal e As EventArgs)
+
+        ClearFiles()
+        StatusLabel.Text = StringTable.Text35()
+        lblStatus.Text = StringTable.Text72()
+
+    End Sub
+
+    Private Sub CloseForm(ByVal sender As Object, ByVal e As EventArgs)
+
+        Close()
+
+    End Sub
+
+    Private Sub ConfirmClose(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+        Dim result As DialogResult
+        result = MessageBox.Show(StringTable.Text159(), StringTable.Text160(), MessageBoxButtons.OKCancel, MessageBoxIcon.Question)
+
+        If result = Windows.Forms.DialogResult.Cancel Then
+            ' Cancel keeps the form open. OK lets the close continue.
+            e.Cancel = True
+        End If
+    End Sub
+
+    Private Sub OpenTargetFolder(ByVal sender As Object, ByVal e As EventArgs)
+
+        Try
+            ' The folder is opened through the shell, and failures such as a missing path are
+            ' ignored.
+            Process.Start(txtOutputFolder.Text)
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub ShowContextMenu(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If e.Button = MouseButtons.Right Then
+            ' The menu opens only when the right-click lands on the focused item.
+            If Me.lstFiles.FocusedItem IsNot Nothing AndAlso Me.lstFiles.FocusedItem.Bounds.Contains(e.Location) Then
+                rightClick.Show(Cursor.Position)
+            End If
+        End If
+    End Sub
+
+    Private Sub RemoveSelectedItems(ByVal sender As Object, ByVal e As EventArgs)
+        For Each ItemX As ListViewItem In Me.lstFiles.SelectedItems
+            ItemX.Remove()
+        Next
+        lblFiles.Text = StringTable.Text71() & lstFiles.Items.Count
+    End Sub
+
+    Private Sub WaitForResponse()
+        ' This pumps messages until the fetch thread replaces _lastSavedPath, and only then opens
+        ' the registration form.
+        If _lastSavedPath.Equals(StringTable.Text35()) Then
+            Label1.Text = StringTable.Text161()
+            pnlWait.BringToFront()
+            pnlWait.Show()
+            Do While _lastSavedPath = StringTable.Text35()
+                System.Windows.Forms.Application.DoEvents()
+            Loop
+        End If
+
+        pnlWait.Hide()
+        Navigator.Open(AppForms.Dialogs.RegisterForm())
+
+    End Sub
+
+    Private Sub WaitForResponseClick(ByVal sender As Object, ByVal e As EventArgs)
+
+        WaitForResponse()
+    End Sub
+
+    ''' <summary>
+    ''' The machine id, product code, version and licence key are sent with every request.
+    ''' </summary>
+    Private Function RequestResponse(ByVal Url As String) As String
+        Dim interop As New ApiClient.RequestData()
+
+        interop.Url = Url
+
+
+        interop.MachineId = AppSettings.MachineId
+        interop.ProductCode = AppSettings.ProductCode
+        interop.AppVersion = AppSettings.AppVersion
+        interop.LicenseKey = AppSettings.LicenseKey
+
+
+        Return ApiClient.Send(StringTable.Text162(), interop)
+    End Function
+    ''' <summary>
+    ''' ShowDialog is modal, so the request thread starts only after the progress form closes.
+    ''' </summary>
+    Private Sub StartFetchThread(ByVal sender As Object, ByVal e As EventArgs)
+
+        Me._progressForm = New ProgressForm
+        Me._progressForm.ShowDialog()
+        Dim go As New ThreadStart(Sub()
+
+                                      ' _lastSavedPath receives the raw service response on this
+                                      ' worker thread, and WaitForResponse polls it.
+                                      _lastSavedPath = RequestResponse(AppSettings.ServiceUrl)
+
+                                      If _lastSavedPath.Contains(StringTable.Text339()) Then
+
+                                          Try
+
+                                              Dim Obj = New ApiClient.ResponseData()
+                                              Obj = JsonConvert.DeserializeObject(Of ApiClient.ResponseData)(_lastSavedPath)
+
+                                              ' The message is split on "|": part 0 is the status,
+                                              ' part 1 the expiry and part 2 a build number. For
+                                              ' "A|B|7" with CurrentBuild 5, the update notice is
+                                              ' shown. Fewer than two parts throws into the outer
+                                              ' catch, which shows the error.
+                                              If Obj.Message.Contains(StringTable.Text340()) Then
+                                                  AppSettings.IsRegistered = True
+                                                  Dim Array() As String = Obj.Message.Split("|")
+                                                  AppSettings.StatusText = Array(0)
+                                                  AppSettings.ExpiryText = Array(1)
+
+                                                  Try
+                                                      ' A missing part 2, a non-numeric value or one
+                                                      ' outside the Int16 range is ignored, and no notice
+                                                      ' is shown.
+                                                      Dim nr As Int16 = Convert.ToInt16(Array(2))
+                                                      If nr > AppSettings.CurrentBuild Then
+                                                          MessageBox.Show(StringTable.Text341())
+                                                      End If
+                                                  Catch
+
+                                                  End Try
+
+
+                                              Else
+                                                  AppSettings.StatusText = Obj.Message
+                                                  AppSettings.IsRegistered = False
+                                              End If
+                                          Catch ex As Exception
+                                              MessageBox.Show(ex.ToString)
+                                          End Try
+
+                                      Else
+                                          ' Other responses are parsed only for their message. A
+                                          ' parse failure leaves the previous status and
+                                          ' registration flag unchanged.
+                                          Try
+
+                                              Dim Obj = New ApiClient.ResponseData()
+                                              Obj = JsonConvert.DeserializeObject(Of ApiClient.ResponseData)(_lastSavedPath)
+
+                                              AppSettings.StatusText = Obj.Message
+                                              AppSettings.IsRegistered = False
+                                          Catch
+
+                                          End Try
+
+
+                                      End If
+
+                                  End Sub)
+
+        Dim td As Thread = New Thread(go)
+        ' As a background thread it does not keep the process alive after the form exits.
+        td.IsBackground = True
+        td.Start()
+
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso _components IsNot Nothing Then _components.Dispose()
+        MyBase.Dispose(disposing)
+    End Sub
+
+End Class
