@@ -174,17 +174,17 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub BrowseFolder(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BrowseFolder(ByVal sender As Object, ByVal e As EventArgs) Handles Button03.Click
 
         FolderBrowser.Description = StringTable.Text153()
         FolderBrowser.ShowDialog()
         ' The ShowDialog result is ignored, so cancelling writes back SelectedPath, which still
         ' holds the previous selection.
-        txtOutputFolder.Text = FolderBrowser.SelectedPath
+        TextBox05.Text = FolderBrowser.SelectedPath
 
     End Sub
 
-    Private Sub ToggleOptions(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleOptions(ByVal sender As Object, ByVal e As EventArgs) Handles ShowHiddenCheckBox.CheckedChanged
 
         ' ShowHiddenCheckBox and CheckBox06 are kept opposite by this handler and ToggleAutoCheck.
         ' Checked raises its change event only when the value differs, so the mutual updates stop
@@ -192,8 +192,8 @@ Partial Public Class MainForm
         If ShowHiddenCheckBox.Checked Then
 
             CheckBox06.Checked = False
-            txtOutputFolder.Enabled = False
-            btnBrowseOutput.Enabled = False
+            TextBox05.Enabled = False
+            Button03.Enabled = False
 
             EnableCheckBox.Checked = False
             EnableCheckBox.Enabled = False
@@ -201,8 +201,8 @@ Partial Public Class MainForm
         Else
 
             CheckBox06.Checked = True
-            txtOutputFolder.Enabled = True
-            btnBrowseOutput.Enabled = True
+            TextBox05.Enabled = True
+            Button03.Enabled = True
 
             EnableCheckBox.Checked = True
             EnableCheckBox.Enabled = True
@@ -211,7 +211,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ToggleAutoCheck(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleAutoCheck(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox06.CheckedChanged
 
         If CheckBox06.Checked Then
 
@@ -241,11 +241,11 @@ Partial Public Class MainForm
     ''' A BackgroundWorker raises DoWork off the UI thread, so control updates from ProcessFiles
     ''' should go through SetTextSafe, as RunExport's do.
     ''' </summary>
-    Private Sub WorkerDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub WorkerDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles SaveWorker.DoWork
         ProcessFiles()
     End Sub
 
-    Private Sub StartExport(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub StartExport(ByVal sender As Object, ByVal e As EventArgs) Handles Button04.Click
 
         If lstFiles.Items.Count = 0 Then
             MsgBox(StringTable.Text154())
@@ -254,7 +254,7 @@ Partial Public Class MainForm
 
         ' The output folder is required even when CheckBox06 is off and files go beside their
         ' originals.
-        If txtOutputFolder.Text = StringTable.Text35() Then
+        If TextBox05.Text = StringTable.Text35() Then
             MsgBox(StringTable.Text155())
             Exit Sub
         End If
@@ -270,12 +270,12 @@ Partial Public Class MainForm
             _findText = Replace(_findText, StringTable.Text158(), StringTable.Text35())
 
             ' CreateDirectory does nothing if the folder already exists.
-            Directory.CreateDirectory(txtOutputFolder.Text & StringTable.Text134() & _findText)
-            _baseFolder = txtOutputFolder.Text & StringTable.Text134() & _findText
+            Directory.CreateDirectory(TextBox05.Text & StringTable.Text134() & _findText)
+            _baseFolder = TextBox05.Text & StringTable.Text134() & _findText
 
         Else
 
-            _baseFolder = txtOutputFolder.Text
+            _baseFolder = TextBox05.Text
 
         End If
 
@@ -284,7 +284,7 @@ Partial Public Class MainForm
         PreviewPanel.BringToFront()
 
         CaptionLabel.Text = StringTable.Text103()
-        btnConvert.Enabled = False
+        Button04.Enabled = False
 
         ' DoEvents lets the panel and caption repaint before StartConversion. The lines after it
         ' run only once StartConversion returns.
@@ -294,7 +294,7 @@ Partial Public Class MainForm
 
         _isBusy = False
         btnDelete.Enabled = True
-        btnConvert.Enabled = True
+        Button04.Enabled = True
         PreviewPanel.Visible = False
         StatusLabel.Text = StringTable.Text35()
 
@@ -311,7 +311,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnListKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnListKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lstFiles.KeyDown
 
         If _isBusy Then Exit Sub
 
@@ -327,13 +327,13 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnCancelClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnCancelClick(ByVal sender As Object, ByVal e As EventArgs) Handles ActionButton.Click
 
         _cancelRequested = True
 
     End Sub
 
-    Private Sub ExitApplication(sender As Object, e As EventArgs)
+    Private Sub ExitApplication(sender As Object, e As EventArgs) Handles ConfirmButton.Click
 
         Try
 
@@ -347,9 +347,9 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HidePanel(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HidePanel(ByVal sender As Object, ByVal e As EventArgs) Handles CancelButton.Click, TitleLabel.Click
 
-        pnlInfo.Visible = False
+        ThumbnailPanel.Visible = False
 
     End Sub
 
@@ -357,46 +357,46 @@ Partial Public Class MainForm
 
 
     ''' <summary>
-    ''' CheckBox11, CheckBox19 and chkThirdOption act as one exclusive choice, and only CheckBox11
-    ''' enables pnlOptionDetails. Unchecking a box changes nothing.
+    ''' CheckBox11, CheckBox19 and CheckBox18 act as one exclusive choice, and only CheckBox11
+    ''' enables ComboBox10. Unchecking a box changes nothing.
     ''' </summary>
-    Private Sub ToggleOptionOne(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleOptionOne(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox11.CheckedChanged
 
         If Me.CheckBox11.Checked Then
 
-            Me.chkThirdOption.Checked = False
+            Me.CheckBox18.Checked = False
             Me.CheckBox19.Checked = False
-            Me.pnlOptionDetails.Enabled = True
+            Me.ComboBox10.Enabled = True
 
         End If
 
     End Sub
 
-    Private Sub ToggleOptionTwo(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleOptionTwo(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox19.CheckedChanged
 
         If Me.CheckBox19.Checked Then
 
-            Me.chkThirdOption.Checked = False
-            Me.pnlOptionDetails.Enabled = False
+            Me.CheckBox18.Checked = False
+            Me.ComboBox10.Enabled = False
             Me.CheckBox11.Checked = False
 
         End If
 
     End Sub
 
-    Private Sub ToggleOptionThree(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleOptionThree(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox18.CheckedChanged
 
-        If Me.chkThirdOption.Checked Then
+        If Me.CheckBox18.Checked Then
 
             Me.CheckBox19.Checked = False
-            Me.pnlOptionDetails.Enabled = False
+            Me.ComboBox10.Enabled = False
             Me.CheckBox11.Checked = False
 
         End If
 
     End Sub
 
-    Private Sub ResetAfterClose(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ResetAfterClose(ByVal sender As Object, ByVal e As EventArgs) Handles Button26.Click
 
         Panel07.Visible = False
 
@@ -407,19 +407,19 @@ Partial Public Class MainForm
     Private Sub HandleNoOp(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
-    Private Sub OpenHelpLink(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OpenHelpLink(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem40.Click
 
         Process.Start(AppSettings.HelpUrl)
 
     End Sub
 
-    Private Sub ShowAboutDialog(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ShowAboutDialog(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem43.Click
 
         AppForms.Dialogs.AboutForm().ShowDialog()
 
     End Sub
 
-    Private Sub ShowCenteredPanel(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ShowCenteredPanel(ByVal sender As Object, ByVal e As EventArgs) Handles btnFolderOption.Click
 
 
         ' "/" yields a Double, which is rounded into the Integer position. A width of 805 gives
@@ -433,27 +433,27 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub PositionPanel(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PositionPanel(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
 
         TreePanel.Left = Me.Width * 20 / 100
         TreePanel.Top = Me.Height * 20 / 100
 
     End Sub
 
-    Private Sub PositionPanelOnLoad(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PositionPanelOnLoad(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
 
         TreePanel.Left = Me.Width * 20 / 100
         TreePanel.Top = Me.Height * 20 / 100
 
     End Sub
 
-    Private Sub HidePanelOnClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HidePanelOnClick(ByVal sender As Object, ByVal e As EventArgs) Handles Button02.Click
 
         TreePanel.Visible = False
 
     End Sub
 
-    Private Sub ShowCenteredPanelAlt(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ShowCenteredPanelAlt(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem38.Click
 
         TreePanel.Left = Me.Width * 20 / 100
         TreePanel.Top = Me.Height * 20 / 100
@@ -466,12 +466,12 @@ Partial Public Class MainForm
 
     Private Sub ResetForm(ByVal sender As Object, ByVal e As EventArgs)
 
-        ResetItems()
+        ResetSubItemText()
         StatusLabel.Text = StringTable.Text35()
         lblStatus.Text = StringTable.Text72()
     End Sub
 
-    Private Sub ResetFormAndClear(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ResetFormAndClear(ByVal sender As Object, ByVal e As EventArgs) Handles cmdClearFileList.Click
 
         ClearFiles()
         StatusLabel.Text = StringTable.Text35()
@@ -485,7 +485,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ConfirmClose(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    Private Sub ConfirmClose(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         Dim result As DialogResult
         result = MessageBox.Show(StringTable.Text159(), StringTable.Text160(), MessageBoxButtons.OKCancel, MessageBoxIcon.Question)
 
@@ -495,19 +495,19 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OpenTargetFolder(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OpenTargetFolder(ByVal sender As Object, ByVal e As EventArgs) Handles btnOpenFolder.Click
 
         Try
             ' The folder is opened through the shell, and failures such as a missing path are
             ' ignored.
-            Process.Start(txtOutputFolder.Text)
+            Process.Start(TextBox05.Text)
         Catch ex As Exception
 
         End Try
 
     End Sub
 
-    Private Sub ShowContextMenu(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub ShowContextMenu(ByVal sender As Object, ByVal e As MouseEventArgs) Handles lstFiles.MouseUp
         If e.Button = MouseButtons.Right Then
             ' The menu opens only when the right-click lands on the focused item.
             If Me.lstFiles.FocusedItem IsNot Nothing AndAlso Me.lstFiles.FocusedItem.Bounds.Contains(e.Location) Then
@@ -516,7 +516,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub RemoveSelectedItems(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RemoveSelectedItems(ByVal sender As Object, ByVal e As EventArgs) Handles cmdRemoveSelected.Click, btnDelete.Click
         For Each ItemX As ListViewItem In Me.lstFiles.SelectedItems
             ItemX.Remove()
         Next
@@ -528,19 +528,19 @@ Partial Public Class MainForm
         ' the registration form.
         If _lastSavedPath.Equals(StringTable.Text35()) Then
             Label1.Text = StringTable.Text161()
-            pnlWait.BringToFront()
-            pnlWait.Show()
+            panelOtp.BringToFront()
+            panelOtp.Show()
             Do While _lastSavedPath = StringTable.Text35()
                 System.Windows.Forms.Application.DoEvents()
             Loop
         End If
 
-        pnlWait.Hide()
+        panelOtp.Hide()
         Navigator.Open(AppForms.Dialogs.RegisterForm())
 
     End Sub
 
-    Private Sub WaitForResponseClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub WaitForResponseClick(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem41.Click
 
         WaitForResponse()
     End Sub
@@ -565,7 +565,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' ShowDialog is modal, so the request thread starts only after the progress form closes.
     ''' </summary>
-    Private Sub StartFetchThread(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub StartFetchThread(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
 
         Me._progressForm = New ProgressForm
         Me._progressForm.ShowDialog()
@@ -639,6 +639,83 @@ Partial Public Class MainForm
         td.IsBackground = True
         td.Start()
 
+    End Sub
+
+    ''' <summary>
+    ''' Sets a control's text, or a list row's cell, on the UI thread that owns the control.
+    ''' </summary>
+    Private Sub SetTextSafe(ByVal control As Control, ByVal target As Object, ByVal text As String)
+        If control.InvokeRequired Then
+            control.Invoke(New MethodInvoker(Sub() target.Text = text))
+        Else
+            target.Text = text
+        End If
+    End Sub
+
+    Private Sub ClearFiles()
+        lstFiles.Items.Clear()
+        lblFiles.Text = StringTable.Text71()
+    End Sub
+
+    Private Sub StartConversion()
+        _isBusy = True
+        btnDelete.Enabled = False
+        _cancelRequested = False
+        _compactMode = optDocx.Checked
+        SaveWorker.RunWorkerAsync()
+        Do While SaveWorker.IsBusy
+            Application.DoEvents()
+        Loop
+    End Sub
+
+    Private Sub ProcessFiles()
+        For Each item As ListViewItem In lstFiles.Items
+            If _cancelRequested Then Exit For
+            _currentItem = item
+            _selectedDirectory = item.SubItems(1).Text
+            RunExport()
+        Next
+    End Sub
+
+    Private Sub AddFiles(ByVal sender As Object, ByVal e As EventArgs) Handles Button48.Click, ToolStripMenuItem33.Click
+        If OpenFileDialog.ShowDialog() = DialogResult.OK Then AddRows(OpenFileDialog.FileNames)
+    End Sub
+
+    Private Sub ChooseFolder(ByVal sender As Object, ByVal e As EventArgs) Handles cmdAddFolder.Click, ToolStripMenuItem34.Click, Button12.Click
+        FolderBrowser.Description = StringTable.Text333()
+        If FolderBrowser.ShowDialog() = DialogResult.OK Then
+            Label16.Text = FolderBrowser.SelectedPath
+            Panel07.BringToFront()
+            Panel07.Visible = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Adds the chosen folder's files, or its whole tree's with RadioButton14, that the checked filter
+    ''' lets through: all files, every type that ComboBox10 lists, or only the type chosen there.
+    ''' </summary>
+    Private Sub AddFolderFiles(ByVal sender As Object, ByVal e As EventArgs) Handles Button27.Click
+        Dim scope = If(RadioButton14.Checked, SearchOption.AllDirectories, SearchOption.TopDirectoryOnly)
+        AddRows(Directory.GetFiles(Label16.Text, StringTable.Text343(), scope).Where(
+                Function(file) CheckBox18.Checked OrElse
+                    (CheckBox19.Checked AndAlso ComboBox10.Items.Contains(Path.GetExtension(file).ToLower())) OrElse
+                    (CheckBox11.Checked AndAlso Path.GetExtension(file).ToLower() = ComboBox10.Text)))
+        Panel07.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Each file becomes a row: its name, its full path in the hidden column and an empty status.
+    ''' </summary>
+    Private Sub AddRows(ByVal files As IEnumerable(Of String))
+        For Each file In files
+            lstFiles.Items.Add(New ListViewItem(New String() {Path.GetFileName(file), file, StringTable.Text35()}))
+        Next
+        lblFiles.Text = StringTable.Text71() & lstFiles.Items.Count
+    End Sub
+
+    Private Sub ShowExitPanel(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem36.Click
+        ThumbnailPanel.BringToFront()
+        ThumbnailPanel.Visible = True
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

@@ -81,18 +81,7 @@ Partial Public Class MainForm
     ''' instance moves the handlers to it, and assigning Nothing detaches them.
     ''' </summary>
     Friend WithEvents _fileOpenDialog As System.Windows.Forms.OpenFileDialog
-    ''' <summary>
-    ''' Like the other common dialogs, FolderBrowserDialog must be shown from an STA thread such as
-    ''' the UI thread. Showing it from a worker thread throws ThreadStateException.
-    ''' </summary>
-    Friend WithEvents _folderBrowser As System.Windows.Forms.FolderBrowserDialog
-    Friend WithEvents _colorPicker As System.Windows.Forms.ColorDialog
     Friend WithEvents _helpLabel As System.Windows.Forms.Label
-    ''' <summary>
-    ''' A Windows Forms Timer raises Tick on the UI thread, so its handler may touch controls, but
-    ''' the form stays unresponsive while the handler runs.
-    ''' </summary>
-    Friend WithEvents _refreshTimer As System.Windows.Forms.Timer
     Friend WithEvents _replaceContextMenu As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents _replacePmMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _replaceTcMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -163,7 +152,6 @@ Partial Public Class MainForm
     Friend WithEvents _statusStrip As System.Windows.Forms.StatusStrip
     Friend WithEvents _statusLabel1 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents _statusLabel2 As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents _statusLabel As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents _folderOptionButton As System.Windows.Forms.Button
     Friend WithEvents _filesCountLabel As System.Windows.Forms.Label
     Friend WithEvents _openFolderButton As System.Windows.Forms.Button
@@ -179,6 +167,5 @@ Partial Public Class MainForm
     Friend WithEvents _docRadio As System.Windows.Forms.RadioButton
     Friend WithEvents _otpPanel As System.Windows.Forms.Panel
     Friend WithEvents _label1Caption As System.Windows.Forms.Label
-    Friend WithEvents _hintLabel As System.Windows.Forms.Label
 
 End Class
