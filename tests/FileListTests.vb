@@ -18,6 +18,11 @@ Public Class FileListTests
         Directory.Delete(_folder, True)
     End Sub
 
+    ''' <summary>The filter check boxes are Private to the form.</summary>
+    Private Function Box(ByVal name As String) As CheckBox
+        Return Member(_form, "_" & name)
+    End Function
+
     Private Function Rows() As String()
         Return _form.lstFiles.Items.Cast(Of ListViewItem)().Select(Function(row) row.SubItems(1).Text.Substring(_folder.Length + 1)).OrderBy(Function(name) name).ToArray()
     End Function
@@ -34,6 +39,79 @@ Public Class FileListTests
         Assert.Equal("a.doc", _form.lstFiles.Items(0).Text)
         Assert.Equal("", _form.lstFiles.Items(0).SubItems(2).Text)
         Assert.Equal(StringTable.Text71() & "3", _form.lblFiles.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AddFolderOpensItsPanelAndAddsTheFolderTree()
+        _form.FolderBrowser.SelectedPath = _folder
+        WithDialog(AddressOf _form.cmdAddFolder.PerformClick, Sub(dialog) Invoke(_form.FolderBrowser, "OnClickOKButton", Nothing, EventArgs.Empty))
+        Assert.True(_form.Panel07.Visible)
+        Assert.Equal(_folder, _form.Label16.Text)
+        _form.Button27.PerformClick()
+        Assert.False(_form.Panel07.Visible)
+        Assert.Equal({"a.doc", "b.rtf", "c.txt", "d.pdf", Path.Combine("sub", "e.doc"), Path.Combine("sub", "f.pdf")}, Rows())
+        Assert.Equal(StringTable.Text71() & "6", _form.lblFiles.Text)
+    End Sub
+
+    <Theory>
+    <InlineData("CheckBox19", False, "a.doc b.rtf c.txt")>
+    <InlineData("CheckBox11", True, "a.doc sub/e.doc")>
+    Public Sub FolderFiltersKeepTheListedTypesOrTheChosenOne(ByVal filter As String, ByVal subfolders As Boolean, ByVal expected As String)
+        _form.Panel07.Visible = True
+        _form.Label16.Text = _folder
+        Box(filter).Checked = True
+        _form.ComboBox10.SelectedItem = ".doc"
+        _form.RadioButton13.Checked = Not subfolders
+        _form.Button27.PerformClick()
+        Assert.Equal(expected.Replace("/", Path.DirectorySeparatorChar).Split(" "c), Rows())
+    End Sub
+
+    <Fact>
+    Public Sub FilterCheckBoxesAreOneChoiceAndOnlyTheSingleTypeEnablesItsList()
+        Box("CheckBox11").Checked = True
+        Assert.False(Box("CheckBox18").Checked OrElse Box("CheckBox19").Checked)
+        Assert.True(_form.ComboBox10.Enabled)
+        Box("CheckBox19").Checked = True
+        Assert.False(Box("CheckBox11").Checked OrElse Box("CheckBox18").Checked OrElse _form.ComboBox10.Enabled)
+        Box("CheckBox19").Checked = False
+        Assert.False(Box("CheckBox11").Checked OrElse Box("CheckBox18").Checked)
+    End Sub
+
+    Private Sub AddTheFolder()
+        _form.Panel07.Visible = True
+        _form.Label16.Text = _folder
+        _form.RadioButton13.Checked = True
+        _form.Button27.PerformClick()
+        _form.lstFiles.Items(1).Selected = True
+    End Sub
+
+    <Fact>
+    Public Sub RemoveTakesOnlyTheSelectedRowByButtonMenuOrDeleteKey()
+        AddTheFolder()
+        _form.cmdRemoveSelected.PerformClick()
+        Assert.Equal({"a.doc", "c.txt", "d.pdf"}, Rows())
+        Assert.Equal(StringTable.Text71() & "3", _form.lblFiles.Text)
+
+        _form.lstFiles.Items(1).Selected = True
+        _form.lstFiles.FocusedItem = _form.lstFiles.Items(1)
+        Dim spot = _form.lstFiles.Items(1).Bounds.Location + New Drawing.Size(2, 2)
+        Invoke(_form.lstFiles, "OnMouseUp", New MouseEventArgs(MouseButtons.Right, 1, spot.X, spot.Y, 0))
+        Assert.True(_form.rightClick.Visible)
+        _form.btnDelete.PerformClick()
+        Assert.Equal({"a.doc", "d.pdf"}, Rows())
+
+        _form.lstFiles.Items(0).Selected = True
+        Invoke(_form.lstFiles, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+        Assert.Equal({"d.pdf"}, Rows())
+        Assert.Equal(StringTable.Text71() & "1", _form.lblFiles.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesTheListAndTheCount()
+        AddTheFolder()
+        _form.cmdClearFileList.PerformClick()
+        Assert.Empty(_form.lstFiles.Items)
+        Assert.Equal(StringTable.Text71(), _form.lblFiles.Text)
     End Sub
 
 End Class
