@@ -569,6 +569,7 @@ Partial Public Class MainForm
 
         Me._progressForm = New ProgressForm
         Me._progressForm.ShowDialog()
+        _lastSavedPath = StringTable.Text35()
         Dim go As New ThreadStart(Sub()
 
                                       ' _lastSavedPath receives the raw service response on this
