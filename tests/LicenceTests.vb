@@ -4,6 +4,15 @@ Public Class LicenceTests
     ''' Starts the program, waits until the licence state has come in, as a user would before asking
     ''' for it, and returns what Help > Activate then shows.
     ''' </summary>
+    ''' <summary>Points the ServiceUrl setting at a port of this machine that nothing listens on.</summary>
+    Private Shared Function UnusedServiceUrl() As String
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        AppSettings.ServiceUrl = "http://127.0.0.1:" & CType(probe.LocalEndpoint, Net.IPEndPoint).Port & "/"
+        probe.Stop()
+        Return AppSettings.ServiceUrl
+    End Function
+
     Private Shared Function RegistrationText() As String
         AppSettings.StatusText = Nothing
         Using form = OpenMainForm()
@@ -22,7 +31,7 @@ Public Class LicenceTests
 
     <Fact>
     Public Sub TheServicesRefusalShowsInTheRegistrationForm()
-        Dim service As New LicenceService.LicenceService(New Uri(AppSettings.ServiceUrl).GetLeftPart(UriPartial.Authority) & "/")
+        Dim service As New LicenceService.LicenceService(UnusedServiceUrl())
         service.Start()
         Try
             Assert.StartsWith("Refused", RegistrationText())
@@ -34,6 +43,7 @@ Public Class LicenceTests
 
     <Fact>
     Public Sub AnUnreachableServiceShowsTheConnectionErrorAndTheProgramGoesOn()
+        UnusedServiceUrl()
         Dim text = RegistrationText()
         Assert.NotEqual(vbCrLf, text)
         Assert.DoesNotContain("Refused", text)
