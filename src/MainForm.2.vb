@@ -158,6 +158,13 @@ Partial Public Class MainForm
             SetTextSafe(lstFiles, _currentItem.SubItems(2), ex.Message)
             _hadError = True
 
+            ' A document that opened but failed later is closed without saving, so that it does
+            ' not stay open in the hidden instance. When opening failed, none is open to close.
+            Try
+                CallByName(CallByName(_lateBoundTarget, StringTable.Text131(), CallType.Get), StringTable.Text150(), CallType.Method, False)
+            Catch
+            End Try
+
         End Try
 
     End Sub
