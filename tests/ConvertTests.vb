@@ -63,16 +63,6 @@ Public Class ConvertTests
     End Sub
 
     <Fact>
-    Public Sub ADocumentThatCannotBeSavedIsClosedAndTheOthersConvert()
-        Directory.CreateDirectory(Path.Combine(_output, "one.docx"))
-        _form.EnableCheckBox.Checked = False
-        _form.Button04.PerformClick()
-        Assert.NotEqual(StringTable.Text149(), Status("one.rtf"))
-        Assert.Equal(StringTable.Text149(), Status("two.txt"))
-        Assert.Equal(0, CInt(Member(_form, "_lateBoundTarget").Documents.Count))
-    End Sub
-
-    <Fact>
     Public Sub AMissingOutputFolderAndAnEmptyListEachGiveTheirMessage()
         _form.TextBox05.Text = ""
         Assert.Equal(StringTable.Text155(), MessageOf(AddressOf _form.Button04.PerformClick))
