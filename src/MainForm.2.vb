@@ -91,7 +91,7 @@ Partial Public Class MainForm
             CallByName(CallByName(_lateBoundTarget, StringTable.Text131(), CallType.Get), StringTable.Text132(), CallType.Let, False)
             CallByName(CallByName(_lateBoundTarget, StringTable.Text131(), CallType.Get), StringTable.Text133(), CallType.Let, False)
 
-            If CheckBox06.Checked = False Then
+            If _targetFolderCheckBox.Checked = False Then
 
                 ' This builds the output path without an extension. For C:\in\a.rtf the name is
                 ' "a.rtf" and the extension ".rtf", so Left keeps 5 - 4 = 1 character and gives
@@ -115,7 +115,7 @@ Partial Public Class MainForm
 
             End If
 
-            SetTextSafe(CaptionLabel, CaptionLabel, StringTable.Text135())
+            SetTextSafe(_processStatusLabel, _processStatusLabel, StringTable.Text135())
             dialogText = _selectedDirectory & StringTable.Text136()
 
             ' _compactMode selects format code 12 with suffix Text136, otherwise 0 with Text137.
@@ -181,52 +181,52 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub BrowseFolder(ByVal sender As Object, ByVal e As EventArgs) Handles Button03.Click
+    Private Sub BrowseFolder(ByVal sender As Object, ByVal e As EventArgs) Handles _targetFolderButton.Click
 
         FolderBrowser.Description = StringTable.Text153()
         FolderBrowser.ShowDialog()
         ' The ShowDialog result is ignored, so cancelling writes back SelectedPath, which still
         ' holds the previous selection.
-        TextBox05.Text = FolderBrowser.SelectedPath
+        _targetFolderTextBox.Text = FolderBrowser.SelectedPath
 
     End Sub
 
-    Private Sub ToggleOptions(ByVal sender As Object, ByVal e As EventArgs) Handles ShowHiddenCheckBox.CheckedChanged
+    Private Sub ToggleOptions(ByVal sender As Object, ByVal e As EventArgs) Handles _sameFolderCheckBox.CheckedChanged
 
-        ' ShowHiddenCheckBox and CheckBox06 are kept opposite by this handler and ToggleAutoCheck.
-        ' Checked raises its change event only when the value differs, so the mutual updates stop
-        ' after one round.
-        If ShowHiddenCheckBox.Checked Then
+        ' _sameFolderCheckBox and _targetFolderCheckBox are kept opposite by this handler and
+        ' ToggleAutoCheck. Checked raises its change event only when the value differs, so the mutual
+        ' updates stop after one round.
+        If _sameFolderCheckBox.Checked Then
 
-            CheckBox06.Checked = False
-            TextBox05.Enabled = False
-            Button03.Enabled = False
+            _targetFolderCheckBox.Checked = False
+            _targetFolderTextBox.Enabled = False
+            _targetFolderButton.Enabled = False
 
-            EnableCheckBox.Checked = False
-            EnableCheckBox.Enabled = False
+            _datedFolderCheckBox.Checked = False
+            _datedFolderCheckBox.Enabled = False
 
         Else
 
-            CheckBox06.Checked = True
-            TextBox05.Enabled = True
-            Button03.Enabled = True
+            _targetFolderCheckBox.Checked = True
+            _targetFolderTextBox.Enabled = True
+            _targetFolderButton.Enabled = True
 
-            EnableCheckBox.Checked = True
-            EnableCheckBox.Enabled = True
+            _datedFolderCheckBox.Checked = True
+            _datedFolderCheckBox.Enabled = True
 
         End If
 
     End Sub
 
-    Private Sub ToggleAutoCheck(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox06.CheckedChanged
+    Private Sub ToggleAutoCheck(ByVal sender As Object, ByVal e As EventArgs) Handles _targetFolderCheckBox.CheckedChanged
 
-        If CheckBox06.Checked Then
+        If _targetFolderCheckBox.Checked Then
 
-            ShowHiddenCheckBox.Checked = False
+            _sameFolderCheckBox.Checked = False
 
         Else
 
-            ShowHiddenCheckBox.Checked = True
+            _sameFolderCheckBox.Checked = True
 
         End If
 
@@ -252,23 +252,23 @@ Partial Public Class MainForm
         ProcessFiles()
     End Sub
 
-    Private Sub StartExport(ByVal sender As Object, ByVal e As EventArgs) Handles Button04.Click
+    Private Sub StartExport(ByVal sender As Object, ByVal e As EventArgs) Handles _processButton.Click
 
         If lstFiles.Items.Count = 0 Then
             MsgBox(StringTable.Text154())
             Exit Sub
         End If
 
-        ' The output folder is required even when CheckBox06 is off and files go beside their
-        ' originals.
-        If TextBox05.Text = StringTable.Text35() Then
+        ' The output folder is required even when _targetFolderCheckBox is off and files go beside
+        ' their originals.
+        If _targetFolderTextBox.Text = StringTable.Text35() Then
             MsgBox(StringTable.Text155())
             Exit Sub
         End If
 
         ResetSubItemText()
 
-        If EnableCheckBox.Checked Then
+        If _datedFolderCheckBox.Checked Then
 
             ' DateAndTime.Now is converted to text using the current culture. Text156 is replaced
             ' by Text157 and Text158 is removed so the text can serve as a folder name.
@@ -277,21 +277,21 @@ Partial Public Class MainForm
             _findText = Replace(_findText, StringTable.Text158(), StringTable.Text35())
 
             ' CreateDirectory does nothing if the folder already exists.
-            Directory.CreateDirectory(TextBox05.Text & StringTable.Text134() & _findText)
-            _baseFolder = TextBox05.Text & StringTable.Text134() & _findText
+            Directory.CreateDirectory(_targetFolderTextBox.Text & StringTable.Text134() & _findText)
+            _baseFolder = _targetFolderTextBox.Text & StringTable.Text134() & _findText
 
         Else
 
-            _baseFolder = TextBox05.Text
+            _baseFolder = _targetFolderTextBox.Text
 
         End If
 
-        TreePanel.Visible = False
-        PreviewPanel.Visible = True
-        PreviewPanel.BringToFront()
+        _processPanel.Visible = False
+        _processingPanel.Visible = True
+        _processingPanel.BringToFront()
 
-        CaptionLabel.Text = StringTable.Text103()
-        Button04.Enabled = False
+        _processStatusLabel.Text = StringTable.Text103()
+        _processButton.Enabled = False
 
         ' DoEvents lets the panel and caption repaint before StartConversion. The lines after it
         ' run only once StartConversion returns.
@@ -300,21 +300,21 @@ Partial Public Class MainForm
         StartConversion()
 
         _isBusy = False
-        btnDelete.Enabled = True
-        Button04.Enabled = True
-        PreviewPanel.Visible = False
-        StatusLabel.Text = StringTable.Text35()
+        _deleteMenuItem.Enabled = True
+        _processButton.Enabled = True
+        _processingPanel.Visible = False
+        _progressStatusLabel.Text = StringTable.Text35()
 
 
     End Sub
 
     Private Sub ShowPanelFixed(ByVal sender As Object, ByVal e As EventArgs)
 
-        TreePanel.Left = 208
-        TreePanel.Top = 232
-        TreePanel.BringToFront()
-        TreePanel.Visible = True
-        Button04.Focus()
+        _processPanel.Left = 208
+        _processPanel.Top = 232
+        _processPanel.BringToFront()
+        _processPanel.Visible = True
+        _processButton.Focus()
 
     End Sub
 
@@ -334,7 +334,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnCancelClick(ByVal sender As Object, ByVal e As EventArgs) Handles ActionButton.Click
+    Private Sub OnCancelClick(ByVal sender As Object, ByVal e As EventArgs) Handles _stopButton.Click
 
         _cancelRequested = True
 
@@ -354,9 +354,9 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HidePanel(ByVal sender As Object, ByVal e As EventArgs) Handles CancelButton.Click, TitleLabel.Click
+    Private Sub HidePanel(ByVal sender As Object, ByVal e As EventArgs) Handles _exitCancelButton.Click, _exitCloseLabel.Click
 
-        ThumbnailPanel.Visible = False
+        _exitPanel.Visible = False
 
     End Sub
 
@@ -364,48 +364,48 @@ Partial Public Class MainForm
 
 
     ''' <summary>
-    ''' CheckBox11, CheckBox19 and CheckBox18 act as one exclusive choice, and only CheckBox11
-    ''' enables ComboBox10. Unchecking a box changes nothing.
+    ''' _loadOnlyCheckBox, _wordFilesCheckBox and _allFilesCheckBox act as one exclusive choice, and
+    ''' only _loadOnlyCheckBox enables _loadOnlyComboBox. Unchecking a box changes nothing.
     ''' </summary>
-    Private Sub ToggleOptionOne(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox11.CheckedChanged
+    Private Sub ToggleOptionOne(ByVal sender As Object, ByVal e As EventArgs) Handles _loadOnlyCheckBox.CheckedChanged
 
-        If Me.CheckBox11.Checked Then
+        If Me._loadOnlyCheckBox.Checked Then
 
-            Me.CheckBox18.Checked = False
-            Me.CheckBox19.Checked = False
-            Me.ComboBox10.Enabled = True
-
-        End If
-
-    End Sub
-
-    Private Sub ToggleOptionTwo(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox19.CheckedChanged
-
-        If Me.CheckBox19.Checked Then
-
-            Me.CheckBox18.Checked = False
-            Me.ComboBox10.Enabled = False
-            Me.CheckBox11.Checked = False
+            Me._allFilesCheckBox.Checked = False
+            Me._wordFilesCheckBox.Checked = False
+            Me._loadOnlyComboBox.Enabled = True
 
         End If
 
     End Sub
 
-    Private Sub ToggleOptionThree(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox18.CheckedChanged
+    Private Sub ToggleOptionTwo(ByVal sender As Object, ByVal e As EventArgs) Handles _wordFilesCheckBox.CheckedChanged
 
-        If Me.CheckBox18.Checked Then
+        If Me._wordFilesCheckBox.Checked Then
 
-            Me.CheckBox19.Checked = False
-            Me.ComboBox10.Enabled = False
-            Me.CheckBox11.Checked = False
+            Me._allFilesCheckBox.Checked = False
+            Me._loadOnlyComboBox.Enabled = False
+            Me._loadOnlyCheckBox.Checked = False
 
         End If
 
     End Sub
 
-    Private Sub ResetAfterClose(ByVal sender As Object, ByVal e As EventArgs) Handles Button26.Click
+    Private Sub ToggleOptionThree(ByVal sender As Object, ByVal e As EventArgs) Handles _allFilesCheckBox.CheckedChanged
 
-        Panel07.Visible = False
+        If Me._allFilesCheckBox.Checked Then
+
+            Me._wordFilesCheckBox.Checked = False
+            Me._loadOnlyComboBox.Enabled = False
+            Me._loadOnlyCheckBox.Checked = False
+
+        End If
+
+    End Sub
+
+    Private Sub ResetAfterClose(ByVal sender As Object, ByVal e As EventArgs) Handles _cancelSearchButton.Click
+
+        _searchDirPanel.Visible = False
 
         ClearFiles()
 
@@ -414,13 +414,13 @@ Partial Public Class MainForm
     Private Sub HandleNoOp(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
-    Private Sub OpenHelpLink(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem40.Click
+    Private Sub OpenHelpLink(ByVal sender As Object, ByVal e As EventArgs) Handles _helpLinkMenuItem.Click
 
         Process.Start(AppSettings.HelpUrl)
 
     End Sub
 
-    Private Sub ShowAboutDialog(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem43.Click
+    Private Sub ShowAboutDialog(ByVal sender As Object, ByVal e As EventArgs) Handles _aboutMenuItem.Click
 
         AppForms.Dialogs.AboutForm().ShowDialog()
 
@@ -431,57 +431,57 @@ Partial Public Class MainForm
 
         ' "/" yields a Double, which is rounded into the Integer position. A width of 805 gives
         ' 805 * 20 / 100 = 161.
-        TreePanel.Left = Me.Width * 20 / 100
-        TreePanel.Top = Me.Height * 20 / 100
+        _processPanel.Left = Me.Width * 20 / 100
+        _processPanel.Top = Me.Height * 20 / 100
 
-        TreePanel.BringToFront()
-        TreePanel.Visible = True
-        Button04.Focus()
+        _processPanel.BringToFront()
+        _processPanel.Visible = True
+        _processButton.Focus()
 
     End Sub
 
     Private Sub PositionPanel(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
 
-        TreePanel.Left = Me.Width * 20 / 100
-        TreePanel.Top = Me.Height * 20 / 100
+        _processPanel.Left = Me.Width * 20 / 100
+        _processPanel.Top = Me.Height * 20 / 100
 
     End Sub
 
     Private Sub PositionPanelOnLoad(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
 
-        TreePanel.Left = Me.Width * 20 / 100
-        TreePanel.Top = Me.Height * 20 / 100
+        _processPanel.Left = Me.Width * 20 / 100
+        _processPanel.Top = Me.Height * 20 / 100
 
     End Sub
 
-    Private Sub HidePanelOnClick(ByVal sender As Object, ByVal e As EventArgs) Handles Button02.Click
+    Private Sub HidePanelOnClick(ByVal sender As Object, ByVal e As EventArgs) Handles _cancelButton.Click
 
-        TreePanel.Visible = False
+        _processPanel.Visible = False
 
     End Sub
 
-    Private Sub ShowCenteredPanelAlt(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem38.Click
+    Private Sub ShowCenteredPanelAlt(ByVal sender As Object, ByVal e As EventArgs) Handles _convertMenuItem.Click
 
-        TreePanel.Left = Me.Width * 20 / 100
-        TreePanel.Top = Me.Height * 20 / 100
+        _processPanel.Left = Me.Width * 20 / 100
+        _processPanel.Top = Me.Height * 20 / 100
 
-        TreePanel.BringToFront()
-        TreePanel.Visible = True
-        Button04.Focus()
+        _processPanel.BringToFront()
+        _processPanel.Visible = True
+        _processButton.Focus()
 
     End Sub
 
     Private Sub ResetForm(ByVal sender As Object, ByVal e As EventArgs)
 
         ResetSubItemText()
-        StatusLabel.Text = StringTable.Text35()
+        _progressStatusLabel.Text = StringTable.Text35()
         lblStatus.Text = StringTable.Text72()
     End Sub
 
     Private Sub ResetFormAndClear(ByVal sender As Object, ByVal e As EventArgs) Handles cmdClearFileList.Click
 
         ClearFiles()
-        StatusLabel.Text = StringTable.Text35()
+        _progressStatusLabel.Text = StringTable.Text35()
         lblStatus.Text = StringTable.Text72()
 
     End Sub
@@ -507,7 +507,7 @@ Partial Public Class MainForm
         Try
             ' The folder is opened through the shell, and failures such as a missing path are
             ' ignored.
-            Process.Start(TextBox05.Text)
+            Process.Start(_targetFolderTextBox.Text)
         Catch ex As Exception
 
         End Try
@@ -518,12 +518,12 @@ Partial Public Class MainForm
         If e.Button = MouseButtons.Right Then
             ' The menu opens only when the right-click lands on the focused item.
             If Me.lstFiles.FocusedItem IsNot Nothing AndAlso Me.lstFiles.FocusedItem.Bounds.Contains(e.Location) Then
-                rightClick.Show(Cursor.Position)
+                _filesContextMenu.Show(Cursor.Position)
             End If
         End If
     End Sub
 
-    Private Sub RemoveSelectedItems(ByVal sender As Object, ByVal e As EventArgs) Handles cmdRemoveSelected.Click, btnDelete.Click
+    Private Sub RemoveSelectedItems(ByVal sender As Object, ByVal e As EventArgs) Handles cmdRemoveSelected.Click, _deleteMenuItem.Click
         For Each ItemX As ListViewItem In Me.lstFiles.SelectedItems
             ItemX.Remove()
         Next
@@ -547,7 +547,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub WaitForResponseClick(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem41.Click
+    Private Sub WaitForResponseClick(ByVal sender As Object, ByVal e As EventArgs) Handles _activateMenuItem.Click
 
         WaitForResponse()
     End Sub
@@ -667,7 +667,7 @@ Partial Public Class MainForm
 
     Private Sub StartConversion()
         _isBusy = True
-        btnDelete.Enabled = False
+        _deleteMenuItem.Enabled = False
         _cancelRequested = False
         _compactMode = optDocx.Checked
         SaveWorker.RunWorkerAsync()
@@ -685,30 +685,31 @@ Partial Public Class MainForm
         Next
     End Sub
 
-    Private Sub AddFiles(ByVal sender As Object, ByVal e As EventArgs) Handles Button48.Click, ToolStripMenuItem33.Click
+    Private Sub AddFiles(ByVal sender As Object, ByVal e As EventArgs) Handles _addFilesButton.Click, _addFilesMenuItem.Click
         If OpenFileDialog.ShowDialog() = DialogResult.OK Then AddRows(OpenFileDialog.FileNames)
     End Sub
 
-    Private Sub ChooseFolder(ByVal sender As Object, ByVal e As EventArgs) Handles cmdAddFolder.Click, ToolStripMenuItem34.Click, Button12.Click
+    Private Sub ChooseFolder(ByVal sender As Object, ByVal e As EventArgs) Handles cmdAddFolder.Click, _addFolderMenuItem.Click, _changeFolderButton.Click
         FolderBrowser.Description = StringTable.Text333()
         If FolderBrowser.ShowDialog() = DialogResult.OK Then
-            Label16.Text = FolderBrowser.SelectedPath
-            Panel07.BringToFront()
-            Panel07.Visible = True
+            _selectedDirLabel.Text = FolderBrowser.SelectedPath
+            _searchDirPanel.BringToFront()
+            _searchDirPanel.Visible = True
         End If
     End Sub
 
     ''' <summary>
-    ''' Adds the chosen folder's files, or its whole tree's with RadioButton14, that the checked filter
-    ''' lets through: all files, every type that ComboBox10 lists, or only the type chosen there.
+    ''' Adds the chosen folder's files, or its whole tree's with _allDirectoriesRadio, that the checked
+    ''' filter lets through: all files, every type that _loadOnlyComboBox lists, or only the type
+    ''' chosen there.
     ''' </summary>
-    Private Sub AddFolderFiles(ByVal sender As Object, ByVal e As EventArgs) Handles Button27.Click
-        Dim scope = If(RadioButton14.Checked, SearchOption.AllDirectories, SearchOption.TopDirectoryOnly)
-        AddRows(Directory.GetFiles(Label16.Text, StringTable.Text343(), scope).Where(
-                Function(file) CheckBox18.Checked OrElse
-                    (CheckBox19.Checked AndAlso ComboBox10.Items.Contains(Path.GetExtension(file).ToLower())) OrElse
-                    (CheckBox11.Checked AndAlso Path.GetExtension(file).ToLower() = ComboBox10.Text)))
-        Panel07.Visible = False
+    Private Sub AddFolderFiles(ByVal sender As Object, ByVal e As EventArgs) Handles _loadFilesButton.Click
+        Dim scope = If(_allDirectoriesRadio.Checked, SearchOption.AllDirectories, SearchOption.TopDirectoryOnly)
+        AddRows(Directory.GetFiles(_selectedDirLabel.Text, StringTable.Text343(), scope).Where(
+                Function(file) _allFilesCheckBox.Checked OrElse
+                    (_wordFilesCheckBox.Checked AndAlso _loadOnlyComboBox.Items.Contains(Path.GetExtension(file).ToLower())) OrElse
+                    (_loadOnlyCheckBox.Checked AndAlso Path.GetExtension(file).ToLower() = _loadOnlyComboBox.Text)))
+        _searchDirPanel.Visible = False
     End Sub
 
     ''' <summary>
@@ -721,9 +722,9 @@ Partial Public Class MainForm
         lblFiles.Text = StringTable.Text71() & lstFiles.Items.Count
     End Sub
 
-    Private Sub ShowExitPanel(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem36.Click
-        ThumbnailPanel.BringToFront()
-        ThumbnailPanel.Visible = True
+    Private Sub ShowExitPanel(ByVal sender As Object, ByVal e As EventArgs) Handles _exitMenuItem.Click
+        _exitPanel.BringToFront()
+        _exitPanel.Visible = True
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

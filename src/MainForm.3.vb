@@ -16,36 +16,36 @@ Partial Public Class MainForm
     Friend WithEvents OpenFileDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents FolderBrowser As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents ColorPicker As System.Windows.Forms.ColorDialog
-    Friend WithEvents TitleLabel As System.Windows.Forms.Label
+    Friend WithEvents _exitCloseLabel As System.Windows.Forms.Label
     ''' <summary>
     ''' A Windows Forms Timer ticks on the UI thread through the message loop. A slow Tick handler
     ''' freezes the form, and ticks wait until it returns.
     ''' </summary>
     Friend WithEvents RefreshTimer As System.Windows.Forms.Timer
-    Friend WithEvents ItemContextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents FileMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EditMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ViewMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TreeContextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ExportMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ImportMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SaveMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OpenMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CloseMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _replaceContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents _replacePmMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _replaceTcMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _replaceMlbMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _findContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents _findPmMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _findTcMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _findAdMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _findAlMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _findMlbMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _findAcMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InfoLabel As System.Windows.Forms.Label
     Friend WithEvents HeaderPanel As System.Windows.Forms.Panel
     Friend WithEvents FooterPanel As System.Windows.Forms.Panel
     Friend WithEvents SidebarPanel As System.Windows.Forms.Panel
     Friend WithEvents ToolbarPanel As System.Windows.Forms.Panel
-    Friend WithEvents StatusLabel As System.Windows.Forms.Label
-    Friend WithEvents ActionButton As System.Windows.Forms.Button
-    Friend WithEvents PreviewPanel As System.Windows.Forms.Panel
+    Friend WithEvents _progressStatusLabel As System.Windows.Forms.Label
+    Friend WithEvents _stopButton As System.Windows.Forms.Button
+    Friend WithEvents _processingPanel As System.Windows.Forms.Panel
     Friend WithEvents DetailPanel As System.Windows.Forms.Panel
     Friend WithEvents ListPanel As System.Windows.Forms.Panel
     Friend WithEvents GridPanel As System.Windows.Forms.Panel
     Friend WithEvents ScrollPanel As System.Windows.Forms.Panel
-    Friend WithEvents CaptionLabel As System.Windows.Forms.Label
+    Friend WithEvents _processStatusLabel As System.Windows.Forms.Label
     Friend WithEvents BodyPanel As System.Windows.Forms.Panel
     Friend WithEvents MarginPanel As System.Windows.Forms.Panel
     Friend WithEvents HintLabel As System.Windows.Forms.Label
@@ -55,24 +55,19 @@ Partial Public Class MainForm
     ''' </summary>
     Friend WithEvents LoadWorker As System.ComponentModel.BackgroundWorker
     Friend WithEvents SaveWorker As System.ComponentModel.BackgroundWorker
-    Friend WithEvents ThumbnailPanel As System.Windows.Forms.Panel
+    Friend WithEvents _exitPanel As System.Windows.Forms.Panel
     Friend WithEvents FilterPanel As System.Windows.Forms.Panel
     Friend WithEvents SearchPanel As System.Windows.Forms.Panel
     Friend WithEvents ResultsPanel As System.Windows.Forms.Panel
     Friend WithEvents NavigationPanel As System.Windows.Forms.Panel
     Friend WithEvents NoteLabel As System.Windows.Forms.Label
     Friend WithEvents ProgressPanel As System.Windows.Forms.Panel
-    ''' <summary>
-    ''' Shadows hides the inherited Form.CancelButton property, so CancelButton and Me.CancelButton
-    ''' in this class mean this Button field. Use MyBase.CancelButton to set the button that Esc
-    ''' triggers.
-    ''' </summary>
-    Friend Shadows WithEvents CancelButton As System.Windows.Forms.Button
+    Friend WithEvents _exitCancelButton As System.Windows.Forms.Button
     Friend WithEvents ConfirmButton As System.Windows.Forms.Button
     Friend WithEvents ButtonPanel As System.Windows.Forms.Panel
     Friend WithEvents CountLabel As System.Windows.Forms.Label
     Friend WithEvents ListingPanel As System.Windows.Forms.Panel
-    Friend WithEvents TreePanel As System.Windows.Forms.Panel
+    Friend WithEvents _processPanel As System.Windows.Forms.Panel
     Friend WithEvents EditorPanel As System.Windows.Forms.Panel
     Friend WithEvents InspectorPanel As System.Windows.Forms.Panel
     Friend WithEvents LogPanel As System.Windows.Forms.Panel
@@ -81,8 +76,7 @@ Partial Public Class MainForm
     Friend WithEvents CellPanel As System.Windows.Forms.Panel
     Friend WithEvents VersionLabel As System.Windows.Forms.Label
     Friend WithEvents DividerPanel As System.Windows.Forms.Panel
-    Friend WithEvents EnableCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents ShowHiddenCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents _datedFolderCheckBox As System.Windows.Forms.CheckBox
 #End Region
 
 End Class

@@ -26,8 +26,8 @@ Partial Public Class MainForm
     Friend WithEvents btnFolderOption As Button
     Friend WithEvents lblFiles As Label
     Friend WithEvents btnOpenFolder As Button
-    Friend WithEvents rightClick As ContextMenuStrip
-    Friend WithEvents btnDelete As ToolStripMenuItem
+    Friend WithEvents _filesContextMenu As ContextMenuStrip
+    Friend WithEvents _deleteMenuItem As ToolStripMenuItem
     Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
     Friend WithEvents Panel5 As Panel
     Friend WithEvents optDocx As RadioButton

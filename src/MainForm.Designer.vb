@@ -17,67 +17,67 @@ Partial Class MainForm
         Me.FolderBrowser = New System.Windows.Forms.FolderBrowserDialog()
         Me.ColorPicker = New System.Windows.Forms.ColorDialog()
         Me.RefreshTimer = New System.Windows.Forms.Timer(Me._components)
-        Me.ItemContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.FileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EditMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ViewMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TreeContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.ExportMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ImportMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SaveMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OpenMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CloseMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._replaceContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me._replacePmMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._replaceTcMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._replaceMlbMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._findContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me._findPmMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._findTcMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._findAdMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._findAlMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._findMlbMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._findAcMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InfoLabel = New System.Windows.Forms.Label()
         Me.HeaderPanel = New System.Windows.Forms.Panel()
         Me.ToolbarPanel = New System.Windows.Forms.Panel()
         Me.FooterPanel = New System.Windows.Forms.Panel()
-        Me.StatusLabel = New System.Windows.Forms.Label()
-        Me.ActionButton = New System.Windows.Forms.Button()
-        Me.PreviewPanel = New System.Windows.Forms.Panel()
+        Me._progressStatusLabel = New System.Windows.Forms.Label()
+        Me._stopButton = New System.Windows.Forms.Button()
+        Me._processingPanel = New System.Windows.Forms.Panel()
         Me.HintLabel = New System.Windows.Forms.Label()
         Me.MarginPanel = New System.Windows.Forms.Panel()
         Me.DetailPanel = New System.Windows.Forms.Panel()
         Me.ListPanel = New System.Windows.Forms.Panel()
         Me.GridPanel = New System.Windows.Forms.Panel()
         Me.ScrollPanel = New System.Windows.Forms.Panel()
-        Me.CaptionLabel = New System.Windows.Forms.Label()
+        Me._processStatusLabel = New System.Windows.Forms.Label()
         Me.BodyPanel = New System.Windows.Forms.Panel()
         Me.LoadWorker = New System.ComponentModel.BackgroundWorker()
         Me.SaveWorker = New System.ComponentModel.BackgroundWorker()
-        Me.ThumbnailPanel = New System.Windows.Forms.Panel()
+        Me._exitPanel = New System.Windows.Forms.Panel()
         Me.FilterPanel = New System.Windows.Forms.Panel()
         Me.SearchPanel = New System.Windows.Forms.Panel()
         Me.ResultsPanel = New System.Windows.Forms.Panel()
         Me.NavigationPanel = New System.Windows.Forms.Panel()
         Me.NoteLabel = New System.Windows.Forms.Label()
         Me.ProgressPanel = New System.Windows.Forms.Panel()
-        Me.CancelButton = New System.Windows.Forms.Button()
+        Me._exitCancelButton = New System.Windows.Forms.Button()
         Me.ConfirmButton = New System.Windows.Forms.Button()
         Me.ButtonPanel = New System.Windows.Forms.Panel()
-        Me.TitleLabel = New System.Windows.Forms.Label()
+        Me._exitCloseLabel = New System.Windows.Forms.Label()
         Me.CountLabel = New System.Windows.Forms.Label()
         Me.ListingPanel = New System.Windows.Forms.Panel()
-        Me.TableLayoutPanel30 = New System.Windows.Forms.TableLayoutPanel()
-        Me.MenuStrip31 = New System.Windows.Forms.MenuStrip()
-        Me.ToolStripMenuItem32 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem33 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem34 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripSeparator35 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItem36 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem37 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem38 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem39 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem40 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem41 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripSeparator42 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItem43 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TableLayoutPanel44 = New System.Windows.Forms.TableLayoutPanel()
-        Me.Panel45 = New System.Windows.Forms.Panel()
-        Me.Label46 = New System.Windows.Forms.Label()
-        Me.TableLayoutPanel47 = New System.Windows.Forms.TableLayoutPanel()
+        Me._mainTableLayout = New System.Windows.Forms.TableLayoutPanel()
+        Me._mainMenuStrip = New System.Windows.Forms.MenuStrip()
+        Me._fileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._addFilesMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._addFolderMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._fileSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me._exitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._toolsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._convertMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._helpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._helpLinkMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._activateMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._helpSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me._aboutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me._secondaryTableLayout = New System.Windows.Forms.TableLayoutPanel()
+        Me._filesPanel = New System.Windows.Forms.Panel()
+        Me._label3Caption = New System.Windows.Forms.Label()
+        Me._thirdTableLayout = New System.Windows.Forms.TableLayoutPanel()
         Me.lblFiles = New System.Windows.Forms.Label()
-        Me.Button48 = New System.Windows.Forms.Button()
+        Me._addFilesButton = New System.Windows.Forms.Button()
         Me.cmdAddFolder = New System.Windows.Forms.Button()
         Me.cmdRemoveSelected = New System.Windows.Forms.Button()
         Me.cmdClearFileList = New System.Windows.Forms.Button()
@@ -96,7 +96,7 @@ Partial Class MainForm
         Me.Panel5 = New System.Windows.Forms.Panel()
         Me.optDocx = New System.Windows.Forms.RadioButton()
         Me.optDoc = New System.Windows.Forms.RadioButton()
-        Me.TreePanel = New System.Windows.Forms.Panel()
+        Me._processPanel = New System.Windows.Forms.Panel()
         Me.EditorPanel = New System.Windows.Forms.Panel()
         Me.InspectorPanel = New System.Windows.Forms.Panel()
         Me.LogPanel = New System.Windows.Forms.Panel()
@@ -105,59 +105,59 @@ Partial Class MainForm
         Me.CellPanel = New System.Windows.Forms.Panel()
         Me.VersionLabel = New System.Windows.Forms.Label()
         Me.DividerPanel = New System.Windows.Forms.Panel()
-        Me.EnableCheckBox = New System.Windows.Forms.CheckBox()
-        Me.ShowHiddenCheckBox = New System.Windows.Forms.CheckBox()
-        Me.Button02 = New System.Windows.Forms.Button()
-        Me.Button03 = New System.Windows.Forms.Button()
-        Me.Button04 = New System.Windows.Forms.Button()
-        Me.TextBox05 = New System.Windows.Forms.TextBox()
-        Me.CheckBox06 = New System.Windows.Forms.CheckBox()
-        Me.Panel07 = New System.Windows.Forms.Panel()
-        Me.CheckBox08 = New System.Windows.Forms.CheckBox()
-        Me.GroupBox09 = New System.Windows.Forms.GroupBox()
-        Me.ComboBox10 = New System.Windows.Forms.ComboBox()
-        Me.CheckBox11 = New System.Windows.Forms.CheckBox()
-        Me.Button12 = New System.Windows.Forms.Button()
-        Me.RadioButton13 = New System.Windows.Forms.RadioButton()
-        Me.RadioButton14 = New System.Windows.Forms.RadioButton()
-        Me.Panel15 = New System.Windows.Forms.Panel()
-        Me.Label16 = New System.Windows.Forms.Label()
-        Me.Label17 = New System.Windows.Forms.Label()
-        Me.CheckBox18 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox19 = New System.Windows.Forms.CheckBox()
-        Me.Panel20 = New System.Windows.Forms.Panel()
-        Me.Panel21 = New System.Windows.Forms.Panel()
-        Me.Panel22 = New System.Windows.Forms.Panel()
-        Me.Panel23 = New System.Windows.Forms.Panel()
-        Me.Panel24 = New System.Windows.Forms.Panel()
-        Me.Panel25 = New System.Windows.Forms.Panel()
-        Me.Button26 = New System.Windows.Forms.Button()
-        Me.Button27 = New System.Windows.Forms.Button()
-        Me.Panel28 = New System.Windows.Forms.Panel()
-        Me.Label29 = New System.Windows.Forms.Label()
-        Me.rightClick = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.btnDelete = New System.Windows.Forms.ToolStripMenuItem()
+        Me._datedFolderCheckBox = New System.Windows.Forms.CheckBox()
+        Me._sameFolderCheckBox = New System.Windows.Forms.CheckBox()
+        Me._cancelButton = New System.Windows.Forms.Button()
+        Me._targetFolderButton = New System.Windows.Forms.Button()
+        Me._processButton = New System.Windows.Forms.Button()
+        Me._targetFolderTextBox = New System.Windows.Forms.TextBox()
+        Me._targetFolderCheckBox = New System.Windows.Forms.CheckBox()
+        Me._searchDirPanel = New System.Windows.Forms.Panel()
+        Me._showSerCheckBox = New System.Windows.Forms.CheckBox()
+        Me._optionsGroupBox = New System.Windows.Forms.GroupBox()
+        Me._loadOnlyComboBox = New System.Windows.Forms.ComboBox()
+        Me._loadOnlyCheckBox = New System.Windows.Forms.CheckBox()
+        Me._changeFolderButton = New System.Windows.Forms.Button()
+        Me._nativeDirectoryRadio = New System.Windows.Forms.RadioButton()
+        Me._allDirectoriesRadio = New System.Windows.Forms.RadioButton()
+        Me.Panel82Host = New System.Windows.Forms.Panel()
+        Me._selectedDirLabel = New System.Windows.Forms.Label()
+        Me._label64Caption = New System.Windows.Forms.Label()
+        Me._allFilesCheckBox = New System.Windows.Forms.CheckBox()
+        Me._wordFilesCheckBox = New System.Windows.Forms.CheckBox()
+        Me.Panel10Host = New System.Windows.Forms.Panel()
+        Me.Panel14Host = New System.Windows.Forms.Panel()
+        Me.Panel27Host = New System.Windows.Forms.Panel()
+        Me.Panel79Host = New System.Windows.Forms.Panel()
+        Me.Panel80Host = New System.Windows.Forms.Panel()
+        Me.Panel81Host = New System.Windows.Forms.Panel()
+        Me._cancelSearchButton = New System.Windows.Forms.Button()
+        Me._loadFilesButton = New System.Windows.Forms.Button()
+        Me.Panel83Host = New System.Windows.Forms.Panel()
+        Me._label63Caption = New System.Windows.Forms.Label()
+        Me._filesContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me._deleteMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.panelOtp = New System.Windows.Forms.Panel()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.label8 = New System.Windows.Forms.Label()
-        Me.ItemContextMenu.SuspendLayout()
-        Me.TreeContextMenu.SuspendLayout()
-        Me.PreviewPanel.SuspendLayout()
-        Me.ThumbnailPanel.SuspendLayout()
+        Me._replaceContextMenu.SuspendLayout()
+        Me._findContextMenu.SuspendLayout()
+        Me._processingPanel.SuspendLayout()
+        Me._exitPanel.SuspendLayout()
         Me.ListingPanel.SuspendLayout()
-        Me.TableLayoutPanel30.SuspendLayout()
-        Me.MenuStrip31.SuspendLayout()
-        Me.TableLayoutPanel44.SuspendLayout()
-        Me.Panel45.SuspendLayout()
-        Me.TableLayoutPanel47.SuspendLayout()
+        Me._mainTableLayout.SuspendLayout()
+        Me._mainMenuStrip.SuspendLayout()
+        Me._secondaryTableLayout.SuspendLayout()
+        Me._filesPanel.SuspendLayout()
+        Me._thirdTableLayout.SuspendLayout()
         Me.Panel31.SuspendLayout()
         Me.StatusStrip1.SuspendLayout()
         Me.TableLayoutPanel1.SuspendLayout()
         Me.Panel5.SuspendLayout()
-        Me.TreePanel.SuspendLayout()
-        Me.Panel07.SuspendLayout()
-        Me.GroupBox09.SuspendLayout()
-        Me.rightClick.SuspendLayout()
+        Me._processPanel.SuspendLayout()
+        Me._searchDirPanel.SuspendLayout()
+        Me._optionsGroupBox.SuspendLayout()
+        Me._filesContextMenu.SuspendLayout()
         Me.panelOtp.SuspendLayout()
         Me.SuspendLayout()
         Me.SidebarPanel.BackColor = System.Drawing.Color.White
@@ -169,43 +169,43 @@ Partial Class MainForm
         Me.OpenFileDialog.Multiselect = True
         Me.OpenFileDialog.Title = StringTable.Text164()
         Me.RefreshTimer.Interval = 3000
-        Me.ItemContextMenu.Font = New System.Drawing.Font(StringTable.Text165(), 9.0!)
-        Me.ItemContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuItem, Me.EditMenuItem, Me.ViewMenuItem})
-        Me.ItemContextMenu.Name = StringTable.Text166()
-        Me.ItemContextMenu.ShowImageMargin = False
-        Me.ItemContextMenu.Size = New System.Drawing.Size(150, 70)
-        Me.FileMenuItem.Name = StringTable.Text167()
-        Me.FileMenuItem.Size = New System.Drawing.Size(149, 22)
-        Me.FileMenuItem.Text = StringTable.Text168()
-        Me.EditMenuItem.Name = StringTable.Text169()
-        Me.EditMenuItem.Size = New System.Drawing.Size(149, 22)
-        Me.EditMenuItem.Text = StringTable.Text170()
-        Me.ViewMenuItem.Name = StringTable.Text171()
-        Me.ViewMenuItem.Size = New System.Drawing.Size(149, 22)
-        Me.ViewMenuItem.Text = StringTable.Text172()
-        Me.TreeContextMenu.Font = New System.Drawing.Font(StringTable.Text165(), 8.25!)
-        Me.TreeContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExportMenuItem, Me.ImportMenuItem, Me.SaveMenuItem, Me.OpenMenuItem, Me.CloseMenuItem, Me.ExitMenuItem})
-        Me.TreeContextMenu.Name = StringTable.Text166()
-        Me.TreeContextMenu.ShowImageMargin = False
-        Me.TreeContextMenu.Size = New System.Drawing.Size(147, 136)
-        Me.ExportMenuItem.Name = StringTable.Text173()
-        Me.ExportMenuItem.Size = New System.Drawing.Size(146, 22)
-        Me.ExportMenuItem.Text = StringTable.Text168()
-        Me.ImportMenuItem.Name = StringTable.Text174()
-        Me.ImportMenuItem.Size = New System.Drawing.Size(146, 22)
-        Me.ImportMenuItem.Text = StringTable.Text170()
-        Me.SaveMenuItem.Name = StringTable.Text175()
-        Me.SaveMenuItem.Size = New System.Drawing.Size(146, 22)
-        Me.SaveMenuItem.Text = StringTable.Text176()
-        Me.OpenMenuItem.Name = StringTable.Text177()
-        Me.OpenMenuItem.Size = New System.Drawing.Size(146, 22)
-        Me.OpenMenuItem.Text = StringTable.Text178()
-        Me.CloseMenuItem.Name = StringTable.Text179()
-        Me.CloseMenuItem.Size = New System.Drawing.Size(146, 22)
-        Me.CloseMenuItem.Text = StringTable.Text172()
-        Me.ExitMenuItem.Name = StringTable.Text180()
-        Me.ExitMenuItem.Size = New System.Drawing.Size(146, 22)
-        Me.ExitMenuItem.Text = StringTable.Text181()
+        Me._replaceContextMenu.Font = New System.Drawing.Font(StringTable.Text165(), 9.0!)
+        Me._replaceContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._replacePmMenuItem, Me._replaceTcMenuItem, Me._replaceMlbMenuItem})
+        Me._replaceContextMenu.Name = StringTable.Text166()
+        Me._replaceContextMenu.ShowImageMargin = False
+        Me._replaceContextMenu.Size = New System.Drawing.Size(150, 70)
+        Me._replacePmMenuItem.Name = StringTable.Text167()
+        Me._replacePmMenuItem.Size = New System.Drawing.Size(149, 22)
+        Me._replacePmMenuItem.Text = StringTable.Text168()
+        Me._replaceTcMenuItem.Name = StringTable.Text169()
+        Me._replaceTcMenuItem.Size = New System.Drawing.Size(149, 22)
+        Me._replaceTcMenuItem.Text = StringTable.Text170()
+        Me._replaceMlbMenuItem.Name = StringTable.Text171()
+        Me._replaceMlbMenuItem.Size = New System.Drawing.Size(149, 22)
+        Me._replaceMlbMenuItem.Text = StringTable.Text172()
+        Me._findContextMenu.Font = New System.Drawing.Font(StringTable.Text165(), 8.25!)
+        Me._findContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._findPmMenuItem, Me._findTcMenuItem, Me._findAdMenuItem, Me._findAlMenuItem, Me._findMlbMenuItem, Me._findAcMenuItem})
+        Me._findContextMenu.Name = StringTable.Text166()
+        Me._findContextMenu.ShowImageMargin = False
+        Me._findContextMenu.Size = New System.Drawing.Size(147, 136)
+        Me._findPmMenuItem.Name = StringTable.Text173()
+        Me._findPmMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me._findPmMenuItem.Text = StringTable.Text168()
+        Me._findTcMenuItem.Name = StringTable.Text174()
+        Me._findTcMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me._findTcMenuItem.Text = StringTable.Text170()
+        Me._findAdMenuItem.Name = StringTable.Text175()
+        Me._findAdMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me._findAdMenuItem.Text = StringTable.Text176()
+        Me._findAlMenuItem.Name = StringTable.Text177()
+        Me._findAlMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me._findAlMenuItem.Text = StringTable.Text178()
+        Me._findMlbMenuItem.Name = StringTable.Text179()
+        Me._findMlbMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me._findMlbMenuItem.Text = StringTable.Text172()
+        Me._findAcMenuItem.Name = StringTable.Text180()
+        Me._findAcMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me._findAcMenuItem.Text = StringTable.Text181()
         Me.InfoLabel.AutoSize = True
         Me.InfoLabel.Location = New System.Drawing.Point(1146, 7)
         Me.InfoLabel.Name = StringTable.Text182()
@@ -229,40 +229,40 @@ Partial Class MainForm
         Me.FooterPanel.Name = StringTable.Text185()
         Me.FooterPanel.Size = New System.Drawing.Size(978, 1)
         Me.FooterPanel.TabIndex = 70
-        Me.StatusLabel.Font = New System.Drawing.Font(StringTable.Text5(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.StatusLabel.ForeColor = System.Drawing.Color.Indigo
-        Me.StatusLabel.Location = New System.Drawing.Point(10, 36)
-        Me.StatusLabel.Name = StringTable.Text186()
-        Me.StatusLabel.Size = New System.Drawing.Size(232, 35)
-        Me.StatusLabel.TabIndex = 30
-        Me.StatusLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ActionButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
-        Me.ActionButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightCyan
-        Me.ActionButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.ActionButton.Font = New System.Drawing.Font(StringTable.Text5(), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ActionButton.ForeColor = System.Drawing.Color.Indigo
-        Me.ActionButton.Location = New System.Drawing.Point(4, 80)
-        Me.ActionButton.Name = StringTable.Text187()
-        Me.ActionButton.Size = New System.Drawing.Size(246, 31)
-        Me.ActionButton.TabIndex = 13
-        Me.ActionButton.Text = StringTable.Text188()
-        Me.ActionButton.UseVisualStyleBackColor = True
-        Me.PreviewPanel.BackColor = System.Drawing.Color.Azure
-        Me.PreviewPanel.Controls.Add(Me.HintLabel)
-        Me.PreviewPanel.Controls.Add(Me.MarginPanel)
-        Me.PreviewPanel.Controls.Add(Me.StatusLabel)
-        Me.PreviewPanel.Controls.Add(Me.ActionButton)
-        Me.PreviewPanel.Controls.Add(Me.DetailPanel)
-        Me.PreviewPanel.Controls.Add(Me.ListPanel)
-        Me.PreviewPanel.Controls.Add(Me.GridPanel)
-        Me.PreviewPanel.Controls.Add(Me.ScrollPanel)
-        Me.PreviewPanel.Controls.Add(Me.CaptionLabel)
-        Me.PreviewPanel.Controls.Add(Me.BodyPanel)
-        Me.PreviewPanel.Location = New System.Drawing.Point(56, 131)
-        Me.PreviewPanel.Name = StringTable.Text189()
-        Me.PreviewPanel.Size = New System.Drawing.Size(255, 116)
-        Me.PreviewPanel.TabIndex = 75
-        Me.PreviewPanel.Visible = False
+        Me._progressStatusLabel.Font = New System.Drawing.Font(StringTable.Text5(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._progressStatusLabel.ForeColor = System.Drawing.Color.Indigo
+        Me._progressStatusLabel.Location = New System.Drawing.Point(10, 36)
+        Me._progressStatusLabel.Name = StringTable.Text186()
+        Me._progressStatusLabel.Size = New System.Drawing.Size(232, 35)
+        Me._progressStatusLabel.TabIndex = 30
+        Me._progressStatusLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me._stopButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
+        Me._stopButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightCyan
+        Me._stopButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me._stopButton.Font = New System.Drawing.Font(StringTable.Text5(), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._stopButton.ForeColor = System.Drawing.Color.Indigo
+        Me._stopButton.Location = New System.Drawing.Point(4, 80)
+        Me._stopButton.Name = StringTable.Text187()
+        Me._stopButton.Size = New System.Drawing.Size(246, 31)
+        Me._stopButton.TabIndex = 13
+        Me._stopButton.Text = StringTable.Text188()
+        Me._stopButton.UseVisualStyleBackColor = True
+        Me._processingPanel.BackColor = System.Drawing.Color.Azure
+        Me._processingPanel.Controls.Add(Me.HintLabel)
+        Me._processingPanel.Controls.Add(Me.MarginPanel)
+        Me._processingPanel.Controls.Add(Me._progressStatusLabel)
+        Me._processingPanel.Controls.Add(Me._stopButton)
+        Me._processingPanel.Controls.Add(Me.DetailPanel)
+        Me._processingPanel.Controls.Add(Me.ListPanel)
+        Me._processingPanel.Controls.Add(Me.GridPanel)
+        Me._processingPanel.Controls.Add(Me.ScrollPanel)
+        Me._processingPanel.Controls.Add(Me._processStatusLabel)
+        Me._processingPanel.Controls.Add(Me.BodyPanel)
+        Me._processingPanel.Location = New System.Drawing.Point(56, 131)
+        Me._processingPanel.Name = StringTable.Text189()
+        Me._processingPanel.Size = New System.Drawing.Size(255, 116)
+        Me._processingPanel.TabIndex = 75
+        Me._processingPanel.Visible = False
         Me.HintLabel.Image = CType(UiImages.InfoImage(), System.Drawing.Image)
         Me.HintLabel.Location = New System.Drawing.Point(211, 4)
         Me.HintLabel.Name = StringTable.Text190()
@@ -292,37 +292,37 @@ Partial Class MainForm
         Me.ScrollPanel.Name = StringTable.Text194()
         Me.ScrollPanel.Size = New System.Drawing.Size(2, 116)
         Me.ScrollPanel.TabIndex = 65
-        Me.CaptionLabel.AutoSize = True
-        Me.CaptionLabel.BackColor = System.Drawing.Color.Transparent
-        Me.CaptionLabel.Font = New System.Drawing.Font(StringTable.Text195(), 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CaptionLabel.ForeColor = System.Drawing.Color.Indigo
-        Me.CaptionLabel.Location = New System.Drawing.Point(5, 7)
-        Me.CaptionLabel.Name = StringTable.Text196()
-        Me.CaptionLabel.Size = New System.Drawing.Size(96, 16)
-        Me.CaptionLabel.TabIndex = 23
-        Me.CaptionLabel.Text = StringTable.Text197()
+        Me._processStatusLabel.AutoSize = True
+        Me._processStatusLabel.BackColor = System.Drawing.Color.Transparent
+        Me._processStatusLabel.Font = New System.Drawing.Font(StringTable.Text195(), 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._processStatusLabel.ForeColor = System.Drawing.Color.Indigo
+        Me._processStatusLabel.Location = New System.Drawing.Point(5, 7)
+        Me._processStatusLabel.Name = StringTable.Text196()
+        Me._processStatusLabel.Size = New System.Drawing.Size(96, 16)
+        Me._processStatusLabel.TabIndex = 23
+        Me._processStatusLabel.Text = StringTable.Text197()
         Me.BodyPanel.Location = New System.Drawing.Point(-9, 30)
         Me.BodyPanel.Name = StringTable.Text198()
         Me.BodyPanel.Size = New System.Drawing.Size(455, 1)
         Me.BodyPanel.TabIndex = 22
-        Me.ThumbnailPanel.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.ThumbnailPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ThumbnailPanel.Controls.Add(Me.FilterPanel)
-        Me.ThumbnailPanel.Controls.Add(Me.SearchPanel)
-        Me.ThumbnailPanel.Controls.Add(Me.ResultsPanel)
-        Me.ThumbnailPanel.Controls.Add(Me.NavigationPanel)
-        Me.ThumbnailPanel.Controls.Add(Me.NoteLabel)
-        Me.ThumbnailPanel.Controls.Add(Me.ProgressPanel)
-        Me.ThumbnailPanel.Controls.Add(Me.CancelButton)
-        Me.ThumbnailPanel.Controls.Add(Me.ConfirmButton)
-        Me.ThumbnailPanel.Controls.Add(Me.ButtonPanel)
-        Me.ThumbnailPanel.Controls.Add(Me.TitleLabel)
-        Me.ThumbnailPanel.Controls.Add(Me.CountLabel)
-        Me.ThumbnailPanel.Location = New System.Drawing.Point(128, 131)
-        Me.ThumbnailPanel.Name = StringTable.Text199()
-        Me.ThumbnailPanel.Size = New System.Drawing.Size(337, 135)
-        Me.ThumbnailPanel.TabIndex = 114
-        Me.ThumbnailPanel.Visible = False
+        Me._exitPanel.BackColor = System.Drawing.Color.WhiteSmoke
+        Me._exitPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._exitPanel.Controls.Add(Me.FilterPanel)
+        Me._exitPanel.Controls.Add(Me.SearchPanel)
+        Me._exitPanel.Controls.Add(Me.ResultsPanel)
+        Me._exitPanel.Controls.Add(Me.NavigationPanel)
+        Me._exitPanel.Controls.Add(Me.NoteLabel)
+        Me._exitPanel.Controls.Add(Me.ProgressPanel)
+        Me._exitPanel.Controls.Add(Me._exitCancelButton)
+        Me._exitPanel.Controls.Add(Me.ConfirmButton)
+        Me._exitPanel.Controls.Add(Me.ButtonPanel)
+        Me._exitPanel.Controls.Add(Me._exitCloseLabel)
+        Me._exitPanel.Controls.Add(Me.CountLabel)
+        Me._exitPanel.Location = New System.Drawing.Point(128, 131)
+        Me._exitPanel.Name = StringTable.Text199()
+        Me._exitPanel.Size = New System.Drawing.Size(337, 135)
+        Me._exitPanel.TabIndex = 114
+        Me._exitPanel.Visible = False
         Me.FilterPanel.Dock = System.Windows.Forms.DockStyle.Top
         Me.FilterPanel.Location = New System.Drawing.Point(3, 0)
         Me.FilterPanel.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
@@ -361,17 +361,17 @@ Partial Class MainForm
         Me.ProgressPanel.Name = StringTable.Text207()
         Me.ProgressPanel.Size = New System.Drawing.Size(288, 1)
         Me.ProgressPanel.TabIndex = 31
-        Me.CancelButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
-        Me.CancelButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
-        Me.CancelButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.CancelButton.Font = New System.Drawing.Font(StringTable.Text195(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.ForeColor = System.Drawing.Color.Indigo
-        Me.CancelButton.Location = New System.Drawing.Point(169, 95)
-        Me.CancelButton.Name = StringTable.Text208()
-        Me.CancelButton.Size = New System.Drawing.Size(58, 22)
-        Me.CancelButton.TabIndex = 30
-        Me.CancelButton.Text = StringTable.Text209()
-        Me.CancelButton.UseVisualStyleBackColor = True
+        Me._exitCancelButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
+        Me._exitCancelButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
+        Me._exitCancelButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me._exitCancelButton.Font = New System.Drawing.Font(StringTable.Text195(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._exitCancelButton.ForeColor = System.Drawing.Color.Indigo
+        Me._exitCancelButton.Location = New System.Drawing.Point(169, 95)
+        Me._exitCancelButton.Name = StringTable.Text208()
+        Me._exitCancelButton.Size = New System.Drawing.Size(58, 22)
+        Me._exitCancelButton.TabIndex = 30
+        Me._exitCancelButton.Text = StringTable.Text209()
+        Me._exitCancelButton.UseVisualStyleBackColor = True
         Me.ConfirmButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
         Me.ConfirmButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
         Me.ConfirmButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -389,14 +389,14 @@ Partial Class MainForm
         Me.ButtonPanel.Name = StringTable.Text212()
         Me.ButtonPanel.Size = New System.Drawing.Size(288, 1)
         Me.ButtonPanel.TabIndex = 5
-        Me.TitleLabel.BackColor = System.Drawing.Color.Transparent
-        Me.TitleLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.TitleLabel.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.TitleLabel.Image = CType(resources.GetObject(StringTable.Text213()), System.Drawing.Image)
-        Me.TitleLabel.Location = New System.Drawing.Point(291, 4)
-        Me.TitleLabel.Name = StringTable.Text214()
-        Me.TitleLabel.Size = New System.Drawing.Size(38, 30)
-        Me.TitleLabel.TabIndex = 17
+        Me._exitCloseLabel.BackColor = System.Drawing.Color.Transparent
+        Me._exitCloseLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me._exitCloseLabel.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me._exitCloseLabel.Image = CType(resources.GetObject(StringTable.Text213()), System.Drawing.Image)
+        Me._exitCloseLabel.Location = New System.Drawing.Point(291, 4)
+        Me._exitCloseLabel.Name = StringTable.Text214()
+        Me._exitCloseLabel.Size = New System.Drawing.Size(38, 30)
+        Me._exitCloseLabel.TabIndex = 17
         Me.CountLabel.AutoSize = True
         Me.CountLabel.Font = New System.Drawing.Font(StringTable.Text204(), 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CountLabel.ForeColor = System.Drawing.Color.Indigo
@@ -405,136 +405,136 @@ Partial Class MainForm
         Me.CountLabel.Size = New System.Drawing.Size(50, 27)
         Me.CountLabel.TabIndex = 4
         Me.CountLabel.Text = StringTable.Text216()
-        Me.ListingPanel.Controls.Add(Me.PreviewPanel)
-        Me.ListingPanel.Controls.Add(Me.ThumbnailPanel)
-        Me.ListingPanel.Controls.Add(Me.TableLayoutPanel30)
+        Me.ListingPanel.Controls.Add(Me._processingPanel)
+        Me.ListingPanel.Controls.Add(Me._exitPanel)
+        Me.ListingPanel.Controls.Add(Me._mainTableLayout)
         Me.ListingPanel.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ListingPanel.Location = New System.Drawing.Point(1, 1)
         Me.ListingPanel.Name = StringTable.Text217()
         Me.ListingPanel.Size = New System.Drawing.Size(709, 450)
         Me.ListingPanel.TabIndex = 116
-        Me.TableLayoutPanel30.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.Single
-        Me.TableLayoutPanel30.ColumnCount = 1
-        Me.TableLayoutPanel30.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel30.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
-        Me.TableLayoutPanel30.Controls.Add(Me.MenuStrip31, 0, 0)
-        Me.TableLayoutPanel30.Controls.Add(Me.TableLayoutPanel44, 0, 1)
-        Me.TableLayoutPanel30.Controls.Add(Me.StatusStrip1, 0, 3)
-        Me.TableLayoutPanel30.Controls.Add(Me.TableLayoutPanel1, 0, 2)
-        Me.TableLayoutPanel30.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.TableLayoutPanel30.Location = New System.Drawing.Point(0, 0)
-        Me.TableLayoutPanel30.Name = StringTable.Text218()
-        Me.TableLayoutPanel30.RowCount = 4
-        Me.TableLayoutPanel30.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 22.0!))
-        Me.TableLayoutPanel30.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 85.83106!))
-        Me.TableLayoutPanel30.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 14.16894!))
-        Me.TableLayoutPanel30.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
-        Me.TableLayoutPanel30.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
-        Me.TableLayoutPanel30.Size = New System.Drawing.Size(709, 450)
-        Me.TableLayoutPanel30.TabIndex = 115
-        Me.MenuStrip31.BackColor = System.Drawing.Color.Transparent
-        Me.MenuStrip31.Font = New System.Drawing.Font(StringTable.Text165(), 9.0!)
-        Me.MenuStrip31.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem32, Me.ToolStripMenuItem37, Me.ToolStripMenuItem39})
-        Me.MenuStrip31.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
-        Me.MenuStrip31.Location = New System.Drawing.Point(1, 1)
-        Me.MenuStrip31.Name = StringTable.Text219()
-        Me.MenuStrip31.Size = New System.Drawing.Size(707, 22)
-        Me.MenuStrip31.TabIndex = 5
-        Me.MenuStrip31.Text = StringTable.Text220()
-        Me.ToolStripMenuItem32.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem33, Me.ToolStripMenuItem34, Me.ToolStripSeparator35, Me.ToolStripMenuItem36})
-        Me.ToolStripMenuItem32.Name = StringTable.Text221()
-        Me.ToolStripMenuItem32.Size = New System.Drawing.Size(37, 18)
-        Me.ToolStripMenuItem32.Text = StringTable.Text222()
-        Me.ToolStripMenuItem33.Image = CType(UiImages.AddFilesImage(), System.Drawing.Image)
-        Me.ToolStripMenuItem33.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ToolStripMenuItem33.Name = StringTable.Text223()
-        Me.ToolStripMenuItem33.Size = New System.Drawing.Size(187, 22)
-        Me.ToolStripMenuItem33.Text = StringTable.Text224()
-        Me.ToolStripMenuItem34.Name = StringTable.Text225()
-        Me.ToolStripMenuItem34.Size = New System.Drawing.Size(187, 22)
-        Me.ToolStripMenuItem34.Text = StringTable.Text226()
-        Me.ToolStripSeparator35.Name = StringTable.Text227()
-        Me.ToolStripSeparator35.Size = New System.Drawing.Size(184, 6)
-        Me.ToolStripMenuItem36.Name = StringTable.Text228()
-        Me.ToolStripMenuItem36.Size = New System.Drawing.Size(187, 22)
-        Me.ToolStripMenuItem36.Text = StringTable.Text216()
-        Me.ToolStripMenuItem37.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem38})
-        Me.ToolStripMenuItem37.Name = StringTable.Text229()
-        Me.ToolStripMenuItem37.Size = New System.Drawing.Size(46, 18)
-        Me.ToolStripMenuItem37.Text = StringTable.Text230()
-        Me.ToolStripMenuItem38.Name = StringTable.Text231()
-        Me.ToolStripMenuItem38.Size = New System.Drawing.Size(161, 22)
-        Me.ToolStripMenuItem38.Text = StringTable.Text232()
-        Me.ToolStripMenuItem39.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem40, Me.ToolStripMenuItem41, Me.ToolStripSeparator42, Me.ToolStripMenuItem43})
-        Me.ToolStripMenuItem39.Name = StringTable.Text233()
-        Me.ToolStripMenuItem39.Size = New System.Drawing.Size(44, 18)
-        Me.ToolStripMenuItem39.Text = StringTable.Text234()
-        Me.ToolStripMenuItem40.Name = StringTable.Text235()
-        Me.ToolStripMenuItem40.Size = New System.Drawing.Size(117, 22)
-        Me.ToolStripMenuItem40.Text = StringTable.Text234()
-        Me.ToolStripMenuItem41.Name = StringTable.Text236()
-        Me.ToolStripMenuItem41.Size = New System.Drawing.Size(117, 22)
-        Me.ToolStripMenuItem41.Text = StringTable.Text237()
-        Me.ToolStripSeparator42.Name = StringTable.Text238()
-        Me.ToolStripSeparator42.Size = New System.Drawing.Size(114, 6)
-        Me.ToolStripMenuItem43.Name = StringTable.Text239()
-        Me.ToolStripMenuItem43.Size = New System.Drawing.Size(117, 22)
-        Me.ToolStripMenuItem43.Text = StringTable.Text34()
-        Me.TableLayoutPanel44.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.Single
-        Me.TableLayoutPanel44.ColumnCount = 2
-        Me.TableLayoutPanel44.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel44.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 238.0!))
-        Me.TableLayoutPanel44.Controls.Add(Me.Panel45, 0, 0)
-        Me.TableLayoutPanel44.Controls.Add(Me.TableLayoutPanel47, 1, 1)
-        Me.TableLayoutPanel44.Controls.Add(Me.lstFiles, 0, 1)
-        Me.TableLayoutPanel44.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.TableLayoutPanel44.Location = New System.Drawing.Point(4, 27)
-        Me.TableLayoutPanel44.Name = StringTable.Text240()
-        Me.TableLayoutPanel44.RowCount = 2
-        Me.TableLayoutPanel44.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.461538!))
-        Me.TableLayoutPanel44.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 91.53846!))
-        Me.TableLayoutPanel44.Size = New System.Drawing.Size(701, 339)
-        Me.TableLayoutPanel44.TabIndex = 0
-        Me.Panel45.BackColor = System.Drawing.Color.Transparent
-        Me.TableLayoutPanel44.SetColumnSpan(Me.Panel45, 2)
-        Me.Panel45.Controls.Add(Me.Label46)
-        Me.Panel45.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Panel45.Location = New System.Drawing.Point(1, 1)
-        Me.Panel45.Margin = New System.Windows.Forms.Padding(0)
-        Me.Panel45.Name = StringTable.Text241()
-        Me.Panel45.Size = New System.Drawing.Size(699, 28)
-        Me.Panel45.TabIndex = 45
-        Me.Label46.BackColor = System.Drawing.Color.Azure
-        Me.Label46.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Label46.Font = New System.Drawing.Font(StringTable.Text5(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label46.ForeColor = System.Drawing.Color.Indigo
-        Me.Label46.Location = New System.Drawing.Point(0, 0)
-        Me.Label46.Name = StringTable.Text183()
-        Me.Label46.Size = New System.Drawing.Size(699, 28)
-        Me.Label46.TabIndex = 71
-        Me.Label46.Text = StringTable.Text242()
-        Me.Label46.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.TableLayoutPanel47.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.Single
-        Me.TableLayoutPanel47.ColumnCount = 1
-        Me.TableLayoutPanel47.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel47.Controls.Add(Me.lblFiles, 0, 5)
-        Me.TableLayoutPanel47.Controls.Add(Me.Button48, 0, 0)
-        Me.TableLayoutPanel47.Controls.Add(Me.cmdAddFolder, 0, 1)
-        Me.TableLayoutPanel47.Controls.Add(Me.cmdRemoveSelected, 0, 2)
-        Me.TableLayoutPanel47.Controls.Add(Me.cmdClearFileList, 0, 3)
-        Me.TableLayoutPanel47.Controls.Add(Me.Panel31, 0, 4)
-        Me.TableLayoutPanel47.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.TableLayoutPanel47.Location = New System.Drawing.Point(465, 33)
-        Me.TableLayoutPanel47.Name = StringTable.Text243()
-        Me.TableLayoutPanel47.RowCount = 6
-        Me.TableLayoutPanel47.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
-        Me.TableLayoutPanel47.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
-        Me.TableLayoutPanel47.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
-        Me.TableLayoutPanel47.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
-        Me.TableLayoutPanel47.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
-        Me.TableLayoutPanel47.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 27.0!))
-        Me.TableLayoutPanel47.Size = New System.Drawing.Size(232, 302)
-        Me.TableLayoutPanel47.TabIndex = 72
+        Me._mainTableLayout.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.Single
+        Me._mainTableLayout.ColumnCount = 1
+        Me._mainTableLayout.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me._mainTableLayout.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
+        Me._mainTableLayout.Controls.Add(Me._mainMenuStrip, 0, 0)
+        Me._mainTableLayout.Controls.Add(Me._secondaryTableLayout, 0, 1)
+        Me._mainTableLayout.Controls.Add(Me.StatusStrip1, 0, 3)
+        Me._mainTableLayout.Controls.Add(Me.TableLayoutPanel1, 0, 2)
+        Me._mainTableLayout.Dock = System.Windows.Forms.DockStyle.Fill
+        Me._mainTableLayout.Location = New System.Drawing.Point(0, 0)
+        Me._mainTableLayout.Name = StringTable.Text218()
+        Me._mainTableLayout.RowCount = 4
+        Me._mainTableLayout.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 22.0!))
+        Me._mainTableLayout.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 85.83106!))
+        Me._mainTableLayout.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 14.16894!))
+        Me._mainTableLayout.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
+        Me._mainTableLayout.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
+        Me._mainTableLayout.Size = New System.Drawing.Size(709, 450)
+        Me._mainTableLayout.TabIndex = 115
+        Me._mainMenuStrip.BackColor = System.Drawing.Color.Transparent
+        Me._mainMenuStrip.Font = New System.Drawing.Font(StringTable.Text165(), 9.0!)
+        Me._mainMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._fileMenuItem, Me._toolsMenuItem, Me._helpMenuItem})
+        Me._mainMenuStrip.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
+        Me._mainMenuStrip.Location = New System.Drawing.Point(1, 1)
+        Me._mainMenuStrip.Name = StringTable.Text219()
+        Me._mainMenuStrip.Size = New System.Drawing.Size(707, 22)
+        Me._mainMenuStrip.TabIndex = 5
+        Me._mainMenuStrip.Text = StringTable.Text220()
+        Me._fileMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me._addFilesMenuItem, Me._addFolderMenuItem, Me._fileSeparator, Me._exitMenuItem})
+        Me._fileMenuItem.Name = StringTable.Text221()
+        Me._fileMenuItem.Size = New System.Drawing.Size(37, 18)
+        Me._fileMenuItem.Text = StringTable.Text222()
+        Me._addFilesMenuItem.Image = CType(UiImages.AddFilesImage(), System.Drawing.Image)
+        Me._addFilesMenuItem.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me._addFilesMenuItem.Name = StringTable.Text223()
+        Me._addFilesMenuItem.Size = New System.Drawing.Size(187, 22)
+        Me._addFilesMenuItem.Text = StringTable.Text224()
+        Me._addFolderMenuItem.Name = StringTable.Text225()
+        Me._addFolderMenuItem.Size = New System.Drawing.Size(187, 22)
+        Me._addFolderMenuItem.Text = StringTable.Text226()
+        Me._fileSeparator.Name = StringTable.Text227()
+        Me._fileSeparator.Size = New System.Drawing.Size(184, 6)
+        Me._exitMenuItem.Name = StringTable.Text228()
+        Me._exitMenuItem.Size = New System.Drawing.Size(187, 22)
+        Me._exitMenuItem.Text = StringTable.Text216()
+        Me._toolsMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me._convertMenuItem})
+        Me._toolsMenuItem.Name = StringTable.Text229()
+        Me._toolsMenuItem.Size = New System.Drawing.Size(46, 18)
+        Me._toolsMenuItem.Text = StringTable.Text230()
+        Me._convertMenuItem.Name = StringTable.Text231()
+        Me._convertMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me._convertMenuItem.Text = StringTable.Text232()
+        Me._helpMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me._helpLinkMenuItem, Me._activateMenuItem, Me._helpSeparator, Me._aboutMenuItem})
+        Me._helpMenuItem.Name = StringTable.Text233()
+        Me._helpMenuItem.Size = New System.Drawing.Size(44, 18)
+        Me._helpMenuItem.Text = StringTable.Text234()
+        Me._helpLinkMenuItem.Name = StringTable.Text235()
+        Me._helpLinkMenuItem.Size = New System.Drawing.Size(117, 22)
+        Me._helpLinkMenuItem.Text = StringTable.Text234()
+        Me._activateMenuItem.Name = StringTable.Text236()
+        Me._activateMenuItem.Size = New System.Drawing.Size(117, 22)
+        Me._activateMenuItem.Text = StringTable.Text237()
+        Me._helpSeparator.Name = StringTable.Text238()
+        Me._helpSeparator.Size = New System.Drawing.Size(114, 6)
+        Me._aboutMenuItem.Name = StringTable.Text239()
+        Me._aboutMenuItem.Size = New System.Drawing.Size(117, 22)
+        Me._aboutMenuItem.Text = StringTable.Text34()
+        Me._secondaryTableLayout.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.Single
+        Me._secondaryTableLayout.ColumnCount = 2
+        Me._secondaryTableLayout.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me._secondaryTableLayout.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 238.0!))
+        Me._secondaryTableLayout.Controls.Add(Me._filesPanel, 0, 0)
+        Me._secondaryTableLayout.Controls.Add(Me._thirdTableLayout, 1, 1)
+        Me._secondaryTableLayout.Controls.Add(Me.lstFiles, 0, 1)
+        Me._secondaryTableLayout.Dock = System.Windows.Forms.DockStyle.Fill
+        Me._secondaryTableLayout.Location = New System.Drawing.Point(4, 27)
+        Me._secondaryTableLayout.Name = StringTable.Text240()
+        Me._secondaryTableLayout.RowCount = 2
+        Me._secondaryTableLayout.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.461538!))
+        Me._secondaryTableLayout.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 91.53846!))
+        Me._secondaryTableLayout.Size = New System.Drawing.Size(701, 339)
+        Me._secondaryTableLayout.TabIndex = 0
+        Me._filesPanel.BackColor = System.Drawing.Color.Transparent
+        Me._secondaryTableLayout.SetColumnSpan(Me._filesPanel, 2)
+        Me._filesPanel.Controls.Add(Me._label3Caption)
+        Me._filesPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me._filesPanel.Location = New System.Drawing.Point(1, 1)
+        Me._filesPanel.Margin = New System.Windows.Forms.Padding(0)
+        Me._filesPanel.Name = StringTable.Text241()
+        Me._filesPanel.Size = New System.Drawing.Size(699, 28)
+        Me._filesPanel.TabIndex = 45
+        Me._label3Caption.BackColor = System.Drawing.Color.Azure
+        Me._label3Caption.Dock = System.Windows.Forms.DockStyle.Fill
+        Me._label3Caption.Font = New System.Drawing.Font(StringTable.Text5(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._label3Caption.ForeColor = System.Drawing.Color.Indigo
+        Me._label3Caption.Location = New System.Drawing.Point(0, 0)
+        Me._label3Caption.Name = StringTable.Text183()
+        Me._label3Caption.Size = New System.Drawing.Size(699, 28)
+        Me._label3Caption.TabIndex = 71
+        Me._label3Caption.Text = StringTable.Text242()
+        Me._label3Caption.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me._thirdTableLayout.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.Single
+        Me._thirdTableLayout.ColumnCount = 1
+        Me._thirdTableLayout.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me._thirdTableLayout.Controls.Add(Me.lblFiles, 0, 5)
+        Me._thirdTableLayout.Controls.Add(Me._addFilesButton, 0, 0)
+        Me._thirdTableLayout.Controls.Add(Me.cmdAddFolder, 0, 1)
+        Me._thirdTableLayout.Controls.Add(Me.cmdRemoveSelected, 0, 2)
+        Me._thirdTableLayout.Controls.Add(Me.cmdClearFileList, 0, 3)
+        Me._thirdTableLayout.Controls.Add(Me.Panel31, 0, 4)
+        Me._thirdTableLayout.Dock = System.Windows.Forms.DockStyle.Fill
+        Me._thirdTableLayout.Location = New System.Drawing.Point(465, 33)
+        Me._thirdTableLayout.Name = StringTable.Text243()
+        Me._thirdTableLayout.RowCount = 6
+        Me._thirdTableLayout.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
+        Me._thirdTableLayout.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
+        Me._thirdTableLayout.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
+        Me._thirdTableLayout.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
+        Me._thirdTableLayout.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
+        Me._thirdTableLayout.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 27.0!))
+        Me._thirdTableLayout.Size = New System.Drawing.Size(232, 302)
+        Me._thirdTableLayout.TabIndex = 72
         Me.lblFiles.BackColor = System.Drawing.Color.Transparent
         Me.lblFiles.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lblFiles.Font = New System.Drawing.Font(StringTable.Text204(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -545,21 +545,21 @@ Partial Class MainForm
         Me.lblFiles.TabIndex = 42
         Me.lblFiles.Text = StringTable.Text71()
         Me.lblFiles.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Button48.BackColor = System.Drawing.Color.LightSeaGreen
-        Me.Button48.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Button48.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
-        Me.Button48.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
-        Me.Button48.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button48.Font = New System.Drawing.Font(StringTable.Text204(), 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button48.ForeColor = System.Drawing.Color.GhostWhite
-        Me.Button48.Image = CType(UiImages.AddFilesImage(), System.Drawing.Image)
-        Me.Button48.Location = New System.Drawing.Point(4, 4)
-        Me.Button48.Name = StringTable.Text245()
-        Me.Button48.Size = New System.Drawing.Size(224, 47)
-        Me.Button48.TabIndex = 35
-        Me.Button48.Text = StringTable.Text246()
-        Me.Button48.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.Button48.UseVisualStyleBackColor = False
+        Me._addFilesButton.BackColor = System.Drawing.Color.LightSeaGreen
+        Me._addFilesButton.Dock = System.Windows.Forms.DockStyle.Fill
+        Me._addFilesButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
+        Me._addFilesButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
+        Me._addFilesButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me._addFilesButton.Font = New System.Drawing.Font(StringTable.Text204(), 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._addFilesButton.ForeColor = System.Drawing.Color.GhostWhite
+        Me._addFilesButton.Image = CType(UiImages.AddFilesImage(), System.Drawing.Image)
+        Me._addFilesButton.Location = New System.Drawing.Point(4, 4)
+        Me._addFilesButton.Name = StringTable.Text245()
+        Me._addFilesButton.Size = New System.Drawing.Size(224, 47)
+        Me._addFilesButton.TabIndex = 35
+        Me._addFilesButton.Text = StringTable.Text246()
+        Me._addFilesButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me._addFilesButton.UseVisualStyleBackColor = False
         Me.cmdAddFolder.BackColor = System.Drawing.Color.Transparent
         Me.cmdAddFolder.Dock = System.Windows.Forms.DockStyle.Fill
         Me.cmdAddFolder.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
@@ -722,27 +722,27 @@ Partial Class MainForm
         Me.optDoc.TabIndex = 0
         Me.optDoc.Text = StringTable.Text272()
         Me.optDoc.UseVisualStyleBackColor = True
-        Me.TreePanel.BackColor = System.Drawing.Color.Azure
-        Me.TreePanel.Controls.Add(Me.EditorPanel)
-        Me.TreePanel.Controls.Add(Me.InspectorPanel)
-        Me.TreePanel.Controls.Add(Me.LogPanel)
-        Me.TreePanel.Controls.Add(Me.ColumnPanel)
-        Me.TreePanel.Controls.Add(Me.RowPanel)
-        Me.TreePanel.Controls.Add(Me.CellPanel)
-        Me.TreePanel.Controls.Add(Me.VersionLabel)
-        Me.TreePanel.Controls.Add(Me.DividerPanel)
-        Me.TreePanel.Controls.Add(Me.EnableCheckBox)
-        Me.TreePanel.Controls.Add(Me.ShowHiddenCheckBox)
-        Me.TreePanel.Controls.Add(Me.Button02)
-        Me.TreePanel.Controls.Add(Me.Button03)
-        Me.TreePanel.Controls.Add(Me.Button04)
-        Me.TreePanel.Controls.Add(Me.TextBox05)
-        Me.TreePanel.Controls.Add(Me.CheckBox06)
-        Me.TreePanel.Location = New System.Drawing.Point(89, 83)
-        Me.TreePanel.Name = StringTable.Text273()
-        Me.TreePanel.Size = New System.Drawing.Size(377, 200)
-        Me.TreePanel.TabIndex = 117
-        Me.TreePanel.Visible = False
+        Me._processPanel.BackColor = System.Drawing.Color.Azure
+        Me._processPanel.Controls.Add(Me.EditorPanel)
+        Me._processPanel.Controls.Add(Me.InspectorPanel)
+        Me._processPanel.Controls.Add(Me.LogPanel)
+        Me._processPanel.Controls.Add(Me.ColumnPanel)
+        Me._processPanel.Controls.Add(Me.RowPanel)
+        Me._processPanel.Controls.Add(Me.CellPanel)
+        Me._processPanel.Controls.Add(Me.VersionLabel)
+        Me._processPanel.Controls.Add(Me.DividerPanel)
+        Me._processPanel.Controls.Add(Me._datedFolderCheckBox)
+        Me._processPanel.Controls.Add(Me._sameFolderCheckBox)
+        Me._processPanel.Controls.Add(Me._cancelButton)
+        Me._processPanel.Controls.Add(Me._targetFolderButton)
+        Me._processPanel.Controls.Add(Me._processButton)
+        Me._processPanel.Controls.Add(Me._targetFolderTextBox)
+        Me._processPanel.Controls.Add(Me._targetFolderCheckBox)
+        Me._processPanel.Location = New System.Drawing.Point(89, 83)
+        Me._processPanel.Name = StringTable.Text273()
+        Me._processPanel.Size = New System.Drawing.Size(377, 200)
+        Me._processPanel.TabIndex = 117
+        Me._processPanel.Visible = False
         Me.EditorPanel.BackColor = System.Drawing.Color.LightSteelBlue
         Me.EditorPanel.Location = New System.Drawing.Point(-7, 141)
         Me.EditorPanel.Name = StringTable.Text274()
@@ -791,281 +791,281 @@ Partial Class MainForm
         Me.DividerPanel.Name = StringTable.Text282()
         Me.DividerPanel.Size = New System.Drawing.Size(390, 2)
         Me.DividerPanel.TabIndex = 22
-        Me.EnableCheckBox.AutoSize = True
-        Me.EnableCheckBox.Checked = True
-        Me.EnableCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.EnableCheckBox.Font = New System.Drawing.Font(StringTable.Text5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EnableCheckBox.ForeColor = System.Drawing.Color.DarkBlue
-        Me.EnableCheckBox.Location = New System.Drawing.Point(47, 86)
-        Me.EnableCheckBox.Name = StringTable.Text283()
-        Me.EnableCheckBox.Size = New System.Drawing.Size(321, 17)
-        Me.EnableCheckBox.TabIndex = 19
-        Me.EnableCheckBox.Text = StringTable.Text284()
-        Me.EnableCheckBox.UseVisualStyleBackColor = True
-        Me.ShowHiddenCheckBox.AutoSize = True
-        Me.ShowHiddenCheckBox.Font = New System.Drawing.Font(StringTable.Text5(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ShowHiddenCheckBox.ForeColor = System.Drawing.Color.DarkBlue
-        Me.ShowHiddenCheckBox.Location = New System.Drawing.Point(28, 118)
-        Me.ShowHiddenCheckBox.Name = StringTable.Text285()
-        Me.ShowHiddenCheckBox.Size = New System.Drawing.Size(225, 18)
-        Me.ShowHiddenCheckBox.TabIndex = 17
-        Me.ShowHiddenCheckBox.Text = StringTable.Text286()
-        Me.ShowHiddenCheckBox.UseVisualStyleBackColor = True
-        Me.Button02.BackColor = System.Drawing.Color.Transparent
-        Me.Button02.Font = New System.Drawing.Font(StringTable.Text204(), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button02.ForeColor = System.Drawing.Color.SlateBlue
-        Me.Button02.Location = New System.Drawing.Point(207, 148)
-        Me.Button02.Name = StringTable.Text287()
-        Me.Button02.Size = New System.Drawing.Size(146, 41)
-        Me.Button02.TabIndex = 13
-        Me.Button02.Text = StringTable.Text288()
-        Me.Button02.UseVisualStyleBackColor = False
-        Me.Button03.Font = New System.Drawing.Font(StringTable.Text5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button03.ForeColor = System.Drawing.Color.Indigo
-        Me.Button03.Location = New System.Drawing.Point(304, 57)
-        Me.Button03.Name = StringTable.Text289()
-        Me.Button03.Size = New System.Drawing.Size(58, 23)
-        Me.Button03.TabIndex = 16
-        Me.Button03.Text = StringTable.Text290()
-        Me.Button03.UseVisualStyleBackColor = True
-        Me.Button04.BackColor = System.Drawing.Color.LightSeaGreen
-        Me.Button04.Font = New System.Drawing.Font(StringTable.Text165(), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button04.ForeColor = System.Drawing.Color.White
-        Me.Button04.Location = New System.Drawing.Point(28, 148)
-        Me.Button04.Name = StringTable.Text291()
-        Me.Button04.Size = New System.Drawing.Size(175, 41)
-        Me.Button04.TabIndex = 13
-        Me.Button04.Text = StringTable.Text292()
-        Me.Button04.UseVisualStyleBackColor = False
-        Me.TextBox05.Font = New System.Drawing.Font(StringTable.Text5(), 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox05.Location = New System.Drawing.Point(47, 60)
-        Me.TextBox05.Name = StringTable.Text293()
-        Me.TextBox05.ReadOnly = True
-        Me.TextBox05.Size = New System.Drawing.Size(255, 18)
-        Me.TextBox05.TabIndex = 15
-        Me.CheckBox06.AutoSize = True
-        Me.CheckBox06.Checked = True
-        Me.CheckBox06.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox06.Font = New System.Drawing.Font(StringTable.Text5(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CheckBox06.ForeColor = System.Drawing.Color.DarkBlue
-        Me.CheckBox06.Location = New System.Drawing.Point(28, 37)
-        Me.CheckBox06.Name = StringTable.Text294()
-        Me.CheckBox06.Size = New System.Drawing.Size(257, 18)
-        Me.CheckBox06.TabIndex = 12
-        Me.CheckBox06.Text = StringTable.Text295()
-        Me.CheckBox06.UseVisualStyleBackColor = True
-        Me.Panel07.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.Panel07.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel07.Controls.Add(Me.CheckBox08)
-        Me.Panel07.Controls.Add(Me.GroupBox09)
-        Me.Panel07.Controls.Add(Me.Button12)
-        Me.Panel07.Controls.Add(Me.RadioButton13)
-        Me.Panel07.Controls.Add(Me.RadioButton14)
-        Me.Panel07.Controls.Add(Me.Panel15)
-        Me.Panel07.Controls.Add(Me.Label16)
-        Me.Panel07.Controls.Add(Me.Label17)
-        Me.Panel07.Controls.Add(Me.CheckBox18)
-        Me.Panel07.Controls.Add(Me.CheckBox19)
-        Me.Panel07.Controls.Add(Me.Panel20)
-        Me.Panel07.Controls.Add(Me.Panel21)
-        Me.Panel07.Controls.Add(Me.Panel22)
-        Me.Panel07.Controls.Add(Me.Panel23)
-        Me.Panel07.Controls.Add(Me.Panel24)
-        Me.Panel07.Controls.Add(Me.Panel25)
-        Me.Panel07.Controls.Add(Me.Button26)
-        Me.Panel07.Controls.Add(Me.Button27)
-        Me.Panel07.Controls.Add(Me.Panel28)
-        Me.Panel07.Controls.Add(Me.Label29)
-        Me.Panel07.Location = New System.Drawing.Point(103, 58)
-        Me.Panel07.Name = StringTable.Text296()
-        Me.Panel07.Size = New System.Drawing.Size(361, 289)
-        Me.Panel07.TabIndex = 118
-        Me.Panel07.Visible = False
-        Me.CheckBox08.Checked = True
-        Me.CheckBox08.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox08.ForeColor = System.Drawing.Color.Maroon
-        Me.CheckBox08.Location = New System.Drawing.Point(149, 190)
-        Me.CheckBox08.Name = StringTable.Text297()
-        Me.CheckBox08.Size = New System.Drawing.Size(195, 33)
-        Me.CheckBox08.TabIndex = 85
-        Me.CheckBox08.Text = StringTable.Text298()
-        Me.CheckBox08.UseMnemonic = False
-        Me.CheckBox08.UseVisualStyleBackColor = True
-        Me.GroupBox09.Controls.Add(Me.ComboBox10)
-        Me.GroupBox09.Controls.Add(Me.CheckBox11)
-        Me.GroupBox09.Font = New System.Drawing.Font(StringTable.Text204(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GroupBox09.ForeColor = System.Drawing.Color.Maroon
-        Me.GroupBox09.Location = New System.Drawing.Point(11, 160)
-        Me.GroupBox09.Name = StringTable.Text299()
-        Me.GroupBox09.Size = New System.Drawing.Size(110, 59)
-        Me.GroupBox09.TabIndex = 84
-        Me.GroupBox09.TabStop = False
-        Me.ComboBox10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox10.Enabled = False
-        Me.ComboBox10.FormattingEnabled = True
-        Me.ComboBox10.Items.AddRange(New Object() {StringTable.Text300(), StringTable.Text301(), StringTable.Text302(), StringTable.Text303()})
-        Me.ComboBox10.Location = New System.Drawing.Point(5, 26)
-        Me.ComboBox10.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.ComboBox10.Name = StringTable.Text304()
-        Me.ComboBox10.Size = New System.Drawing.Size(97, 24)
-        Me.ComboBox10.TabIndex = 2
-        Me.CheckBox11.Font = New System.Drawing.Font(StringTable.Text204(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CheckBox11.ForeColor = System.Drawing.Color.Indigo
-        Me.CheckBox11.Location = New System.Drawing.Point(6, -10)
-        Me.CheckBox11.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.CheckBox11.Name = StringTable.Text305()
-        Me.CheckBox11.Size = New System.Drawing.Size(100, 36)
-        Me.CheckBox11.TabIndex = 80
-        Me.CheckBox11.Text = StringTable.Text306()
-        Me.CheckBox11.UseVisualStyleBackColor = True
-        Me.Button12.Font = New System.Drawing.Font(StringTable.Text195(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button12.ForeColor = System.Drawing.Color.Maroon
-        Me.Button12.Location = New System.Drawing.Point(183, 39)
-        Me.Button12.Name = StringTable.Text307()
-        Me.Button12.Size = New System.Drawing.Size(167, 22)
-        Me.Button12.TabIndex = 83
-        Me.Button12.Text = StringTable.Text308()
-        Me.Button12.UseVisualStyleBackColor = True
-        Me.RadioButton13.AutoSize = True
-        Me.RadioButton13.Font = New System.Drawing.Font(StringTable.Text204(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RadioButton13.ForeColor = System.Drawing.Color.Indigo
-        Me.RadioButton13.Location = New System.Drawing.Point(159, 230)
-        Me.RadioButton13.Name = StringTable.Text309()
-        Me.RadioButton13.Size = New System.Drawing.Size(150, 22)
-        Me.RadioButton13.TabIndex = 82
-        Me.RadioButton13.Text = StringTable.Text310()
-        Me.RadioButton13.UseVisualStyleBackColor = True
-        Me.RadioButton14.AutoSize = True
-        Me.RadioButton14.Checked = True
-        Me.RadioButton14.Font = New System.Drawing.Font(StringTable.Text204(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RadioButton14.ForeColor = System.Drawing.Color.Indigo
-        Me.RadioButton14.Location = New System.Drawing.Point(18, 230)
-        Me.RadioButton14.Name = StringTable.Text311()
-        Me.RadioButton14.Size = New System.Drawing.Size(133, 22)
-        Me.RadioButton14.TabIndex = 82
-        Me.RadioButton14.TabStop = True
-        Me.RadioButton14.Text = StringTable.Text312()
-        Me.RadioButton14.UseVisualStyleBackColor = True
-        Me.Panel15.BackColor = System.Drawing.Color.Lavender
-        Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel15.Location = New System.Drawing.Point(15, 227)
-        Me.Panel15.Name = StringTable.Text313()
-        Me.Panel15.Size = New System.Drawing.Size(335, 1)
-        Me.Panel15.TabIndex = 81
-        Me.Label16.Font = New System.Drawing.Font(StringTable.Text5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label16.ForeColor = System.Drawing.Color.Maroon
-        Me.Label16.Location = New System.Drawing.Point(15, 64)
-        Me.Label16.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label16.Name = StringTable.Text314()
-        Me.Label16.Size = New System.Drawing.Size(335, 31)
-        Me.Label16.TabIndex = 80
-        Me.Label16.Text = StringTable.Text315()
-        Me.Label17.AutoSize = True
-        Me.Label17.Font = New System.Drawing.Font(StringTable.Text5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label17.ForeColor = System.Drawing.Color.Maroon
-        Me.Label17.Location = New System.Drawing.Point(15, 42)
-        Me.Label17.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label17.Name = StringTable.Text316()
-        Me.Label17.Size = New System.Drawing.Size(146, 13)
-        Me.Label17.TabIndex = 80
-        Me.Label17.Text = StringTable.Text317()
-        Me.CheckBox18.Checked = True
-        Me.CheckBox18.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox18.Font = New System.Drawing.Font(StringTable.Text204(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CheckBox18.ForeColor = System.Drawing.Color.Indigo
-        Me.CheckBox18.Location = New System.Drawing.Point(16, 102)
-        Me.CheckBox18.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.CheckBox18.Name = StringTable.Text318()
-        Me.CheckBox18.Size = New System.Drawing.Size(135, 22)
-        Me.CheckBox18.TabIndex = 79
-        Me.CheckBox18.Text = StringTable.Text319()
-        Me.CheckBox18.UseVisualStyleBackColor = True
-        Me.CheckBox19.Font = New System.Drawing.Font(StringTable.Text204(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CheckBox19.ForeColor = System.Drawing.Color.Indigo
-        Me.CheckBox19.Location = New System.Drawing.Point(16, 128)
-        Me.CheckBox19.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.CheckBox19.Name = StringTable.Text320()
-        Me.CheckBox19.Size = New System.Drawing.Size(332, 22)
-        Me.CheckBox19.TabIndex = 79
-        Me.CheckBox19.Text = StringTable.Text321()
-        Me.CheckBox19.UseVisualStyleBackColor = True
-        Me.Panel20.BackColor = System.Drawing.Color.Lavender
-        Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel20.Location = New System.Drawing.Point(15, 98)
-        Me.Panel20.Name = StringTable.Text322()
-        Me.Panel20.Size = New System.Drawing.Size(335, 1)
-        Me.Panel20.TabIndex = 78
-        Me.Panel21.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Panel21.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Panel21.Location = New System.Drawing.Point(3, 285)
-        Me.Panel21.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.Panel21.Name = StringTable.Text323()
-        Me.Panel21.Size = New System.Drawing.Size(353, 2)
-        Me.Panel21.TabIndex = 75
-        Me.Panel22.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Panel22.Dock = System.Windows.Forms.DockStyle.Left
-        Me.Panel22.Location = New System.Drawing.Point(0, 2)
-        Me.Panel22.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.Panel22.Name = StringTable.Text324()
-        Me.Panel22.Size = New System.Drawing.Size(3, 285)
-        Me.Panel22.TabIndex = 74
-        Me.Panel23.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Panel23.Dock = System.Windows.Forms.DockStyle.Right
-        Me.Panel23.Location = New System.Drawing.Point(356, 2)
-        Me.Panel23.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.Panel23.Name = StringTable.Text325()
-        Me.Panel23.Size = New System.Drawing.Size(3, 285)
-        Me.Panel23.TabIndex = 73
-        Me.Panel24.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Panel24.Dock = System.Windows.Forms.DockStyle.Top
-        Me.Panel24.Location = New System.Drawing.Point(0, 0)
-        Me.Panel24.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.Panel24.Name = StringTable.Text326()
-        Me.Panel24.Size = New System.Drawing.Size(359, 2)
-        Me.Panel24.TabIndex = 72
-        Me.Panel25.BackColor = System.Drawing.Color.Lavender
-        Me.Panel25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel25.Location = New System.Drawing.Point(15, 254)
-        Me.Panel25.Name = StringTable.Text327()
-        Me.Panel25.Size = New System.Drawing.Size(335, 1)
-        Me.Panel25.TabIndex = 31
-        Me.Button26.Font = New System.Drawing.Font(StringTable.Text195(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button26.ForeColor = System.Drawing.Color.Maroon
-        Me.Button26.Location = New System.Drawing.Point(176, 259)
-        Me.Button26.Name = StringTable.Text328()
-        Me.Button26.Size = New System.Drawing.Size(107, 22)
-        Me.Button26.TabIndex = 30
-        Me.Button26.Text = StringTable.Text288()
-        Me.Button26.UseVisualStyleBackColor = True
-        Me.Button27.Font = New System.Drawing.Font(StringTable.Text195(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button27.ForeColor = System.Drawing.Color.Maroon
-        Me.Button27.Location = New System.Drawing.Point(70, 259)
-        Me.Button27.Name = StringTable.Text329()
-        Me.Button27.Size = New System.Drawing.Size(100, 22)
-        Me.Button27.TabIndex = 29
-        Me.Button27.Text = StringTable.Text330()
-        Me.Button27.UseVisualStyleBackColor = True
-        Me.Panel28.BackColor = System.Drawing.Color.Lavender
-        Me.Panel28.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel28.Location = New System.Drawing.Point(15, 36)
-        Me.Panel28.Name = StringTable.Text331()
-        Me.Panel28.Size = New System.Drawing.Size(335, 1)
-        Me.Panel28.TabIndex = 5
-        Me.Label29.AutoSize = True
-        Me.Label29.Font = New System.Drawing.Font(StringTable.Text204(), 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label29.ForeColor = System.Drawing.Color.Maroon
-        Me.Label29.Location = New System.Drawing.Point(11, 7)
-        Me.Label29.Name = StringTable.Text332()
-        Me.Label29.Size = New System.Drawing.Size(203, 27)
-        Me.Label29.TabIndex = 4
-        Me.Label29.Text = StringTable.Text333()
-        Me.Label29.UseMnemonic = False
-        Me.rightClick.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnDelete})
-        Me.rightClick.Name = StringTable.Text334()
-        Me.rightClick.Size = New System.Drawing.Size(108, 26)
-        Me.btnDelete.Name = StringTable.Text335()
-        Me.btnDelete.Size = New System.Drawing.Size(107, 22)
-        Me.btnDelete.Text = StringTable.Text101()
+        Me._datedFolderCheckBox.AutoSize = True
+        Me._datedFolderCheckBox.Checked = True
+        Me._datedFolderCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me._datedFolderCheckBox.Font = New System.Drawing.Font(StringTable.Text5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._datedFolderCheckBox.ForeColor = System.Drawing.Color.DarkBlue
+        Me._datedFolderCheckBox.Location = New System.Drawing.Point(47, 86)
+        Me._datedFolderCheckBox.Name = StringTable.Text283()
+        Me._datedFolderCheckBox.Size = New System.Drawing.Size(321, 17)
+        Me._datedFolderCheckBox.TabIndex = 19
+        Me._datedFolderCheckBox.Text = StringTable.Text284()
+        Me._datedFolderCheckBox.UseVisualStyleBackColor = True
+        Me._sameFolderCheckBox.AutoSize = True
+        Me._sameFolderCheckBox.Font = New System.Drawing.Font(StringTable.Text5(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._sameFolderCheckBox.ForeColor = System.Drawing.Color.DarkBlue
+        Me._sameFolderCheckBox.Location = New System.Drawing.Point(28, 118)
+        Me._sameFolderCheckBox.Name = StringTable.Text285()
+        Me._sameFolderCheckBox.Size = New System.Drawing.Size(225, 18)
+        Me._sameFolderCheckBox.TabIndex = 17
+        Me._sameFolderCheckBox.Text = StringTable.Text286()
+        Me._sameFolderCheckBox.UseVisualStyleBackColor = True
+        Me._cancelButton.BackColor = System.Drawing.Color.Transparent
+        Me._cancelButton.Font = New System.Drawing.Font(StringTable.Text204(), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._cancelButton.ForeColor = System.Drawing.Color.SlateBlue
+        Me._cancelButton.Location = New System.Drawing.Point(207, 148)
+        Me._cancelButton.Name = StringTable.Text287()
+        Me._cancelButton.Size = New System.Drawing.Size(146, 41)
+        Me._cancelButton.TabIndex = 13
+        Me._cancelButton.Text = StringTable.Text288()
+        Me._cancelButton.UseVisualStyleBackColor = False
+        Me._targetFolderButton.Font = New System.Drawing.Font(StringTable.Text5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._targetFolderButton.ForeColor = System.Drawing.Color.Indigo
+        Me._targetFolderButton.Location = New System.Drawing.Point(304, 57)
+        Me._targetFolderButton.Name = StringTable.Text289()
+        Me._targetFolderButton.Size = New System.Drawing.Size(58, 23)
+        Me._targetFolderButton.TabIndex = 16
+        Me._targetFolderButton.Text = StringTable.Text290()
+        Me._targetFolderButton.UseVisualStyleBackColor = True
+        Me._processButton.BackColor = System.Drawing.Color.LightSeaGreen
+        Me._processButton.Font = New System.Drawing.Font(StringTable.Text165(), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._processButton.ForeColor = System.Drawing.Color.White
+        Me._processButton.Location = New System.Drawing.Point(28, 148)
+        Me._processButton.Name = StringTable.Text291()
+        Me._processButton.Size = New System.Drawing.Size(175, 41)
+        Me._processButton.TabIndex = 13
+        Me._processButton.Text = StringTable.Text292()
+        Me._processButton.UseVisualStyleBackColor = False
+        Me._targetFolderTextBox.Font = New System.Drawing.Font(StringTable.Text5(), 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._targetFolderTextBox.Location = New System.Drawing.Point(47, 60)
+        Me._targetFolderTextBox.Name = StringTable.Text293()
+        Me._targetFolderTextBox.ReadOnly = True
+        Me._targetFolderTextBox.Size = New System.Drawing.Size(255, 18)
+        Me._targetFolderTextBox.TabIndex = 15
+        Me._targetFolderCheckBox.AutoSize = True
+        Me._targetFolderCheckBox.Checked = True
+        Me._targetFolderCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me._targetFolderCheckBox.Font = New System.Drawing.Font(StringTable.Text5(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._targetFolderCheckBox.ForeColor = System.Drawing.Color.DarkBlue
+        Me._targetFolderCheckBox.Location = New System.Drawing.Point(28, 37)
+        Me._targetFolderCheckBox.Name = StringTable.Text294()
+        Me._targetFolderCheckBox.Size = New System.Drawing.Size(257, 18)
+        Me._targetFolderCheckBox.TabIndex = 12
+        Me._targetFolderCheckBox.Text = StringTable.Text295()
+        Me._targetFolderCheckBox.UseVisualStyleBackColor = True
+        Me._searchDirPanel.BackColor = System.Drawing.Color.WhiteSmoke
+        Me._searchDirPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._searchDirPanel.Controls.Add(Me._showSerCheckBox)
+        Me._searchDirPanel.Controls.Add(Me._optionsGroupBox)
+        Me._searchDirPanel.Controls.Add(Me._changeFolderButton)
+        Me._searchDirPanel.Controls.Add(Me._nativeDirectoryRadio)
+        Me._searchDirPanel.Controls.Add(Me._allDirectoriesRadio)
+        Me._searchDirPanel.Controls.Add(Me.Panel82Host)
+        Me._searchDirPanel.Controls.Add(Me._selectedDirLabel)
+        Me._searchDirPanel.Controls.Add(Me._label64Caption)
+        Me._searchDirPanel.Controls.Add(Me._allFilesCheckBox)
+        Me._searchDirPanel.Controls.Add(Me._wordFilesCheckBox)
+        Me._searchDirPanel.Controls.Add(Me.Panel10Host)
+        Me._searchDirPanel.Controls.Add(Me.Panel14Host)
+        Me._searchDirPanel.Controls.Add(Me.Panel27Host)
+        Me._searchDirPanel.Controls.Add(Me.Panel79Host)
+        Me._searchDirPanel.Controls.Add(Me.Panel80Host)
+        Me._searchDirPanel.Controls.Add(Me.Panel81Host)
+        Me._searchDirPanel.Controls.Add(Me._cancelSearchButton)
+        Me._searchDirPanel.Controls.Add(Me._loadFilesButton)
+        Me._searchDirPanel.Controls.Add(Me.Panel83Host)
+        Me._searchDirPanel.Controls.Add(Me._label63Caption)
+        Me._searchDirPanel.Location = New System.Drawing.Point(103, 58)
+        Me._searchDirPanel.Name = StringTable.Text296()
+        Me._searchDirPanel.Size = New System.Drawing.Size(361, 289)
+        Me._searchDirPanel.TabIndex = 118
+        Me._searchDirPanel.Visible = False
+        Me._showSerCheckBox.Checked = True
+        Me._showSerCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me._showSerCheckBox.ForeColor = System.Drawing.Color.Maroon
+        Me._showSerCheckBox.Location = New System.Drawing.Point(149, 190)
+        Me._showSerCheckBox.Name = StringTable.Text297()
+        Me._showSerCheckBox.Size = New System.Drawing.Size(195, 33)
+        Me._showSerCheckBox.TabIndex = 85
+        Me._showSerCheckBox.Text = StringTable.Text298()
+        Me._showSerCheckBox.UseMnemonic = False
+        Me._showSerCheckBox.UseVisualStyleBackColor = True
+        Me._optionsGroupBox.Controls.Add(Me._loadOnlyComboBox)
+        Me._optionsGroupBox.Controls.Add(Me._loadOnlyCheckBox)
+        Me._optionsGroupBox.Font = New System.Drawing.Font(StringTable.Text204(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._optionsGroupBox.ForeColor = System.Drawing.Color.Maroon
+        Me._optionsGroupBox.Location = New System.Drawing.Point(11, 160)
+        Me._optionsGroupBox.Name = StringTable.Text299()
+        Me._optionsGroupBox.Size = New System.Drawing.Size(110, 59)
+        Me._optionsGroupBox.TabIndex = 84
+        Me._optionsGroupBox.TabStop = False
+        Me._loadOnlyComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me._loadOnlyComboBox.Enabled = False
+        Me._loadOnlyComboBox.FormattingEnabled = True
+        Me._loadOnlyComboBox.Items.AddRange(New Object() {StringTable.Text300(), StringTable.Text301(), StringTable.Text302(), StringTable.Text303()})
+        Me._loadOnlyComboBox.Location = New System.Drawing.Point(5, 26)
+        Me._loadOnlyComboBox.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me._loadOnlyComboBox.Name = StringTable.Text304()
+        Me._loadOnlyComboBox.Size = New System.Drawing.Size(97, 24)
+        Me._loadOnlyComboBox.TabIndex = 2
+        Me._loadOnlyCheckBox.Font = New System.Drawing.Font(StringTable.Text204(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._loadOnlyCheckBox.ForeColor = System.Drawing.Color.Indigo
+        Me._loadOnlyCheckBox.Location = New System.Drawing.Point(6, -10)
+        Me._loadOnlyCheckBox.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me._loadOnlyCheckBox.Name = StringTable.Text305()
+        Me._loadOnlyCheckBox.Size = New System.Drawing.Size(100, 36)
+        Me._loadOnlyCheckBox.TabIndex = 80
+        Me._loadOnlyCheckBox.Text = StringTable.Text306()
+        Me._loadOnlyCheckBox.UseVisualStyleBackColor = True
+        Me._changeFolderButton.Font = New System.Drawing.Font(StringTable.Text195(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._changeFolderButton.ForeColor = System.Drawing.Color.Maroon
+        Me._changeFolderButton.Location = New System.Drawing.Point(183, 39)
+        Me._changeFolderButton.Name = StringTable.Text307()
+        Me._changeFolderButton.Size = New System.Drawing.Size(167, 22)
+        Me._changeFolderButton.TabIndex = 83
+        Me._changeFolderButton.Text = StringTable.Text308()
+        Me._changeFolderButton.UseVisualStyleBackColor = True
+        Me._nativeDirectoryRadio.AutoSize = True
+        Me._nativeDirectoryRadio.Font = New System.Drawing.Font(StringTable.Text204(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._nativeDirectoryRadio.ForeColor = System.Drawing.Color.Indigo
+        Me._nativeDirectoryRadio.Location = New System.Drawing.Point(159, 230)
+        Me._nativeDirectoryRadio.Name = StringTable.Text309()
+        Me._nativeDirectoryRadio.Size = New System.Drawing.Size(150, 22)
+        Me._nativeDirectoryRadio.TabIndex = 82
+        Me._nativeDirectoryRadio.Text = StringTable.Text310()
+        Me._nativeDirectoryRadio.UseVisualStyleBackColor = True
+        Me._allDirectoriesRadio.AutoSize = True
+        Me._allDirectoriesRadio.Checked = True
+        Me._allDirectoriesRadio.Font = New System.Drawing.Font(StringTable.Text204(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._allDirectoriesRadio.ForeColor = System.Drawing.Color.Indigo
+        Me._allDirectoriesRadio.Location = New System.Drawing.Point(18, 230)
+        Me._allDirectoriesRadio.Name = StringTable.Text311()
+        Me._allDirectoriesRadio.Size = New System.Drawing.Size(133, 22)
+        Me._allDirectoriesRadio.TabIndex = 82
+        Me._allDirectoriesRadio.TabStop = True
+        Me._allDirectoriesRadio.Text = StringTable.Text312()
+        Me._allDirectoriesRadio.UseVisualStyleBackColor = True
+        Me.Panel82Host.BackColor = System.Drawing.Color.Lavender
+        Me.Panel82Host.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel82Host.Location = New System.Drawing.Point(15, 227)
+        Me.Panel82Host.Name = StringTable.Text313()
+        Me.Panel82Host.Size = New System.Drawing.Size(335, 1)
+        Me.Panel82Host.TabIndex = 81
+        Me._selectedDirLabel.Font = New System.Drawing.Font(StringTable.Text5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._selectedDirLabel.ForeColor = System.Drawing.Color.Maroon
+        Me._selectedDirLabel.Location = New System.Drawing.Point(15, 64)
+        Me._selectedDirLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me._selectedDirLabel.Name = StringTable.Text314()
+        Me._selectedDirLabel.Size = New System.Drawing.Size(335, 31)
+        Me._selectedDirLabel.TabIndex = 80
+        Me._selectedDirLabel.Text = StringTable.Text315()
+        Me._label64Caption.AutoSize = True
+        Me._label64Caption.Font = New System.Drawing.Font(StringTable.Text5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._label64Caption.ForeColor = System.Drawing.Color.Maroon
+        Me._label64Caption.Location = New System.Drawing.Point(15, 42)
+        Me._label64Caption.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me._label64Caption.Name = StringTable.Text316()
+        Me._label64Caption.Size = New System.Drawing.Size(146, 13)
+        Me._label64Caption.TabIndex = 80
+        Me._label64Caption.Text = StringTable.Text317()
+        Me._allFilesCheckBox.Checked = True
+        Me._allFilesCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me._allFilesCheckBox.Font = New System.Drawing.Font(StringTable.Text204(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._allFilesCheckBox.ForeColor = System.Drawing.Color.Indigo
+        Me._allFilesCheckBox.Location = New System.Drawing.Point(16, 102)
+        Me._allFilesCheckBox.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me._allFilesCheckBox.Name = StringTable.Text318()
+        Me._allFilesCheckBox.Size = New System.Drawing.Size(135, 22)
+        Me._allFilesCheckBox.TabIndex = 79
+        Me._allFilesCheckBox.Text = StringTable.Text319()
+        Me._allFilesCheckBox.UseVisualStyleBackColor = True
+        Me._wordFilesCheckBox.Font = New System.Drawing.Font(StringTable.Text204(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._wordFilesCheckBox.ForeColor = System.Drawing.Color.Indigo
+        Me._wordFilesCheckBox.Location = New System.Drawing.Point(16, 128)
+        Me._wordFilesCheckBox.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me._wordFilesCheckBox.Name = StringTable.Text320()
+        Me._wordFilesCheckBox.Size = New System.Drawing.Size(332, 22)
+        Me._wordFilesCheckBox.TabIndex = 79
+        Me._wordFilesCheckBox.Text = StringTable.Text321()
+        Me._wordFilesCheckBox.UseVisualStyleBackColor = True
+        Me.Panel10Host.BackColor = System.Drawing.Color.Lavender
+        Me.Panel10Host.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel10Host.Location = New System.Drawing.Point(15, 98)
+        Me.Panel10Host.Name = StringTable.Text322()
+        Me.Panel10Host.Size = New System.Drawing.Size(335, 1)
+        Me.Panel10Host.TabIndex = 78
+        Me.Panel14Host.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Panel14Host.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Panel14Host.Location = New System.Drawing.Point(3, 285)
+        Me.Panel14Host.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.Panel14Host.Name = StringTable.Text323()
+        Me.Panel14Host.Size = New System.Drawing.Size(353, 2)
+        Me.Panel14Host.TabIndex = 75
+        Me.Panel27Host.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Panel27Host.Dock = System.Windows.Forms.DockStyle.Left
+        Me.Panel27Host.Location = New System.Drawing.Point(0, 2)
+        Me.Panel27Host.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.Panel27Host.Name = StringTable.Text324()
+        Me.Panel27Host.Size = New System.Drawing.Size(3, 285)
+        Me.Panel27Host.TabIndex = 74
+        Me.Panel79Host.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Panel79Host.Dock = System.Windows.Forms.DockStyle.Right
+        Me.Panel79Host.Location = New System.Drawing.Point(356, 2)
+        Me.Panel79Host.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.Panel79Host.Name = StringTable.Text325()
+        Me.Panel79Host.Size = New System.Drawing.Size(3, 285)
+        Me.Panel79Host.TabIndex = 73
+        Me.Panel80Host.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Panel80Host.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel80Host.Location = New System.Drawing.Point(0, 0)
+        Me.Panel80Host.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.Panel80Host.Name = StringTable.Text326()
+        Me.Panel80Host.Size = New System.Drawing.Size(359, 2)
+        Me.Panel80Host.TabIndex = 72
+        Me.Panel81Host.BackColor = System.Drawing.Color.Lavender
+        Me.Panel81Host.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel81Host.Location = New System.Drawing.Point(15, 254)
+        Me.Panel81Host.Name = StringTable.Text327()
+        Me.Panel81Host.Size = New System.Drawing.Size(335, 1)
+        Me.Panel81Host.TabIndex = 31
+        Me._cancelSearchButton.Font = New System.Drawing.Font(StringTable.Text195(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._cancelSearchButton.ForeColor = System.Drawing.Color.Maroon
+        Me._cancelSearchButton.Location = New System.Drawing.Point(176, 259)
+        Me._cancelSearchButton.Name = StringTable.Text328()
+        Me._cancelSearchButton.Size = New System.Drawing.Size(107, 22)
+        Me._cancelSearchButton.TabIndex = 30
+        Me._cancelSearchButton.Text = StringTable.Text288()
+        Me._cancelSearchButton.UseVisualStyleBackColor = True
+        Me._loadFilesButton.Font = New System.Drawing.Font(StringTable.Text195(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._loadFilesButton.ForeColor = System.Drawing.Color.Maroon
+        Me._loadFilesButton.Location = New System.Drawing.Point(70, 259)
+        Me._loadFilesButton.Name = StringTable.Text329()
+        Me._loadFilesButton.Size = New System.Drawing.Size(100, 22)
+        Me._loadFilesButton.TabIndex = 29
+        Me._loadFilesButton.Text = StringTable.Text330()
+        Me._loadFilesButton.UseVisualStyleBackColor = True
+        Me.Panel83Host.BackColor = System.Drawing.Color.Lavender
+        Me.Panel83Host.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel83Host.Location = New System.Drawing.Point(15, 36)
+        Me.Panel83Host.Name = StringTable.Text331()
+        Me.Panel83Host.Size = New System.Drawing.Size(335, 1)
+        Me.Panel83Host.TabIndex = 5
+        Me._label63Caption.AutoSize = True
+        Me._label63Caption.Font = New System.Drawing.Font(StringTable.Text204(), 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._label63Caption.ForeColor = System.Drawing.Color.Maroon
+        Me._label63Caption.Location = New System.Drawing.Point(11, 7)
+        Me._label63Caption.Name = StringTable.Text332()
+        Me._label63Caption.Size = New System.Drawing.Size(203, 27)
+        Me._label63Caption.TabIndex = 4
+        Me._label63Caption.Text = StringTable.Text333()
+        Me._label63Caption.UseMnemonic = False
+        Me._filesContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._deleteMenuItem})
+        Me._filesContextMenu.Name = StringTable.Text334()
+        Me._filesContextMenu.Size = New System.Drawing.Size(108, 26)
+        Me._deleteMenuItem.Name = StringTable.Text335()
+        Me._deleteMenuItem.Size = New System.Drawing.Size(107, 22)
+        Me._deleteMenuItem.Text = StringTable.Text101()
         Me.panelOtp.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.panelOtp.Controls.Add(Me.Label1)
         Me.panelOtp.Controls.Add(Me.label8)
@@ -1100,14 +1100,14 @@ Partial Class MainForm
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.ClientSize = New System.Drawing.Size(711, 452)
         Me.Controls.Add(Me.panelOtp)
-        Me.Controls.Add(Me.TreePanel)
+        Me.Controls.Add(Me._processPanel)
         Me.Controls.Add(Me.FooterPanel)
         Me.Controls.Add(Me.HeaderPanel)
         Me.Controls.Add(Me.InfoLabel)
         Me.Controls.Add(Me.SidebarPanel)
         Me.Controls.Add(Me.ToolbarPanel)
         Me.Controls.Add(Me.ListingPanel)
-        Me.Controls.Add(Me.Panel07)
+        Me.Controls.Add(Me._searchDirPanel)
         Me.DoubleBuffered = True
         Me.Font = New System.Drawing.Font(StringTable.Text5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Icon = CType(resources.GetObject(StringTable.Text336()), System.Drawing.Icon)
@@ -1115,32 +1115,32 @@ Partial Class MainForm
         Me.Padding = New System.Windows.Forms.Padding(1)
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = StringTable.Text338()
-        Me.ItemContextMenu.ResumeLayout(False)
-        Me.TreeContextMenu.ResumeLayout(False)
-        Me.PreviewPanel.ResumeLayout(False)
-        Me.PreviewPanel.PerformLayout()
-        Me.ThumbnailPanel.ResumeLayout(False)
-        Me.ThumbnailPanel.PerformLayout()
+        Me._replaceContextMenu.ResumeLayout(False)
+        Me._findContextMenu.ResumeLayout(False)
+        Me._processingPanel.ResumeLayout(False)
+        Me._processingPanel.PerformLayout()
+        Me._exitPanel.ResumeLayout(False)
+        Me._exitPanel.PerformLayout()
         Me.ListingPanel.ResumeLayout(False)
-        Me.TableLayoutPanel30.ResumeLayout(False)
-        Me.TableLayoutPanel30.PerformLayout()
-        Me.MenuStrip31.ResumeLayout(False)
-        Me.MenuStrip31.PerformLayout()
-        Me.TableLayoutPanel44.ResumeLayout(False)
-        Me.Panel45.ResumeLayout(False)
-        Me.TableLayoutPanel47.ResumeLayout(False)
+        Me._mainTableLayout.ResumeLayout(False)
+        Me._mainTableLayout.PerformLayout()
+        Me._mainMenuStrip.ResumeLayout(False)
+        Me._mainMenuStrip.PerformLayout()
+        Me._secondaryTableLayout.ResumeLayout(False)
+        Me._filesPanel.ResumeLayout(False)
+        Me._thirdTableLayout.ResumeLayout(False)
         Me.Panel31.ResumeLayout(False)
         Me.StatusStrip1.ResumeLayout(False)
         Me.StatusStrip1.PerformLayout()
         Me.TableLayoutPanel1.ResumeLayout(False)
         Me.Panel5.ResumeLayout(False)
         Me.Panel5.PerformLayout()
-        Me.TreePanel.ResumeLayout(False)
-        Me.TreePanel.PerformLayout()
-        Me.Panel07.ResumeLayout(False)
-        Me.Panel07.PerformLayout()
-        Me.GroupBox09.ResumeLayout(False)
-        Me.rightClick.ResumeLayout(False)
+        Me._processPanel.ResumeLayout(False)
+        Me._processPanel.PerformLayout()
+        Me._searchDirPanel.ResumeLayout(False)
+        Me._searchDirPanel.PerformLayout()
+        Me._optionsGroupBox.ResumeLayout(False)
+        Me._filesContextMenu.ResumeLayout(False)
         Me.panelOtp.ResumeLayout(False)
         Me.panelOtp.PerformLayout()
         Me.ResumeLayout(False)

@@ -82,30 +82,15 @@ Partial Public Class MainForm
     ''' </summary>
     Friend WithEvents _fileOpenDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents _helpLabel As System.Windows.Forms.Label
-    Friend WithEvents _replaceContextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents _replacePmMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _replaceTcMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _replaceMlbMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _findContextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents _findPmMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _findTcMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _findAdMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _findAlMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _findMlbMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _findAcMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _progressLabel As System.Windows.Forms.Label
     Friend WithEvents Panel7Host As System.Windows.Forms.Panel
     Friend WithEvents Panel30Host As System.Windows.Forms.Panel
     Friend WithEvents Panel2Host As System.Windows.Forms.Panel
     Friend WithEvents Panel1Host As System.Windows.Forms.Panel
-    Friend WithEvents _progressStatusLabel As System.Windows.Forms.Label
-    Friend WithEvents _stopButton As System.Windows.Forms.Button
-    Friend WithEvents _processingPanel As System.Windows.Forms.Panel
     Friend WithEvents Panel68Host As System.Windows.Forms.Panel
     Friend WithEvents Panel69Host As System.Windows.Forms.Panel
     Friend WithEvents Panel70Host As System.Windows.Forms.Panel
     Friend WithEvents Panel71Host As System.Windows.Forms.Panel
-    Friend WithEvents _processStatusLabel As System.Windows.Forms.Label
     Friend WithEvents Panel73Host As System.Windows.Forms.Panel
     Friend WithEvents Panel3Host As System.Windows.Forms.Panel
     Friend WithEvents _label11 As System.Windows.Forms.Label
@@ -120,19 +105,16 @@ Partial Public Class MainForm
     ''' still True throws InvalidOperationException.
     ''' </summary>
     Friend WithEvents _replaceWorker As System.ComponentModel.BackgroundWorker
-    Friend WithEvents _exitPanel As System.Windows.Forms.Panel
     Friend WithEvents Panel85Host As System.Windows.Forms.Panel
     Friend WithEvents Panel84Host As System.Windows.Forms.Panel
     Friend WithEvents Panel86Host As System.Windows.Forms.Panel
     Friend WithEvents Panel87Host As System.Windows.Forms.Panel
     Friend WithEvents _label46Caption As System.Windows.Forms.Label
     Friend WithEvents Panel88Host As System.Windows.Forms.Panel
-    Friend WithEvents _exitCancelButton As System.Windows.Forms.Button
     Friend WithEvents _secondaryButton As System.Windows.Forms.Button
     Friend WithEvents Panel89Host As System.Windows.Forms.Panel
     Friend WithEvents _label47Caption As System.Windows.Forms.Label
     Friend WithEvents _mainPanel As System.Windows.Forms.Panel
-    Friend WithEvents _processPanel As System.Windows.Forms.Panel
     Friend WithEvents Panel4Host As System.Windows.Forms.Panel
     Friend WithEvents Panel66Host As System.Windows.Forms.Panel
     Friend WithEvents Panel65Host As System.Windows.Forms.Panel
@@ -155,8 +137,6 @@ Partial Public Class MainForm
     Friend WithEvents _folderOptionButton As System.Windows.Forms.Button
     Friend WithEvents _filesCountLabel As System.Windows.Forms.Label
     Friend WithEvents _openFolderButton As System.Windows.Forms.Button
-    Friend WithEvents _filesContextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents _deleteMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _primaryTableLayout As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents Panel5Host As System.Windows.Forms.Panel
     ''' <summary>

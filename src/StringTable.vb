@@ -208,49 +208,49 @@ Namespace Global.App.Text
             Return "Segoe UI"
         End Function
         Public Function Text166() As String
-            Return "ItemContextMenu"
+            Return "_replaceContextMenu"
         End Function
         Public Function Text167() As String
-            Return "FileMenuItem"
+            Return "_replacePmMenuItem"
         End Function
         Public Function Text168() As String
             Return "Copy"
         End Function
         Public Function Text169() As String
-            Return "EditMenuItem"
+            Return "_replaceTcMenuItem"
         End Function
         Public Function Text170() As String
             Return "Paste"
         End Function
         Public Function Text171() As String
-            Return "ViewMenuItem"
+            Return "_replaceMlbMenuItem"
         End Function
         Public Function Text172() As String
             Return "Select all"
         End Function
         Public Function Text173() As String
-            Return "ExportMenuItem"
+            Return "_findPmMenuItem"
         End Function
         Public Function Text174() As String
-            Return "ImportMenuItem"
+            Return "_findTcMenuItem"
         End Function
         Public Function Text175() As String
-            Return "SaveMenuItem"
+            Return "_findAdMenuItem"
         End Function
         Public Function Text176() As String
             Return "Save"
         End Function
         Public Function Text177() As String
-            Return "OpenMenuItem"
+            Return "_findAlMenuItem"
         End Function
         Public Function Text178() As String
             Return "Open"
         End Function
         Public Function Text179() As String
-            Return "CloseMenuItem"
+            Return "_findMlbMenuItem"
         End Function
         Public Function Text180() As String
-            Return "ExitMenuItem"
+            Return "_findAcMenuItem"
         End Function
         Public Function Text181() As String
             Return "Exit"
@@ -259,7 +259,7 @@ Namespace Global.App.Text
             Return "InfoLabel"
         End Function
         Public Function Text183() As String
-            Return "Label46"
+            Return "_label3Caption"
         End Function
         Public Function Text184() As String
             Return "HeaderPanel"
@@ -268,16 +268,16 @@ Namespace Global.App.Text
             Return "FooterPanel"
         End Function
         Public Function Text186() As String
-            Return "StatusLabel"
+            Return "_progressStatusLabel"
         End Function
         Public Function Text187() As String
-            Return "ActionButton"
+            Return "_stopButton"
         End Function
         Public Function Text188() As String
             Return "Cancel"
         End Function
         Public Function Text189() As String
-            Return "PreviewPanel"
+            Return "_processingPanel"
         End Function
         Public Function Text190() As String
             Return "HintLabel"
@@ -298,7 +298,7 @@ Namespace Global.App.Text
             Return "Tahoma"
         End Function
         Public Function Text196() As String
-            Return "CaptionLabel"
+            Return "_processStatusLabel"
         End Function
         Public Function Text197() As String
             Return "Converting..."
@@ -307,7 +307,7 @@ Namespace Global.App.Text
             Return "BodyPanel"
         End Function
         Public Function Text199() As String
-            Return "ThumbnailPanel"
+            Return "_exitPanel"
         End Function
         Public Function Text200() As String
             Return "FilterPanel"
@@ -334,7 +334,7 @@ Namespace Global.App.Text
             Return "ProgressPanel"
         End Function
         Public Function Text208() As String
-            Return "CancelButton"
+            Return "_exitCancelButton"
         End Function
         Public Function Text209() As String
             Return "No"
@@ -349,10 +349,10 @@ Namespace Global.App.Text
             Return "ButtonPanel"
         End Function
         Public Function Text213() As String
-            Return "TitleLabel.Image"
+            Return "_exitCloseLabel.Image"
         End Function
         Public Function Text214() As String
-            Return "TitleLabel"
+            Return "_exitCloseLabel"
         End Function
         Public Function Text215() As String
             Return "CountLabel"
@@ -364,88 +364,88 @@ Namespace Global.App.Text
             Return "ListingPanel"
         End Function
         Public Function Text218() As String
-            Return "TableLayoutPanel30"
+            Return "_mainTableLayout"
         End Function
         Public Function Text219() As String
-            Return "MenuStrip31"
+            Return "_mainMenuStrip"
         End Function
         Public Function Text220() As String
             Return "Menu"
         End Function
         Public Function Text221() As String
-            Return "ToolStripMenuItem32"
+            Return "_fileMenuItem"
         End Function
         Public Function Text222() As String
             Return "File"
         End Function
         Public Function Text223() As String
-            Return "ToolStripMenuItem33"
+            Return "_addFilesMenuItem"
         End Function
         Public Function Text224() As String
             Return "Add files"
         End Function
         Public Function Text225() As String
-            Return "ToolStripMenuItem34"
+            Return "_addFolderMenuItem"
         End Function
         Public Function Text226() As String
             Return "Add folder"
         End Function
         Public Function Text227() As String
-            Return "ToolStripSeparator35"
+            Return "_fileSeparator"
         End Function
         Public Function Text228() As String
-            Return "ToolStripMenuItem36"
+            Return "_exitMenuItem"
         End Function
         Public Function Text229() As String
-            Return "ToolStripMenuItem37"
+            Return "_toolsMenuItem"
         End Function
         Public Function Text230() As String
             Return "Tools"
         End Function
         Public Function Text231() As String
-            Return "ToolStripMenuItem38"
+            Return "_convertMenuItem"
         End Function
         Public Function Text232() As String
             Return "Convert..."
         End Function
         Public Function Text233() As String
-            Return "ToolStripMenuItem39"
+            Return "_helpMenuItem"
         End Function
         Public Function Text234() As String
             Return "Help"
         End Function
         Public Function Text235() As String
-            Return "ToolStripMenuItem40"
+            Return "_helpLinkMenuItem"
         End Function
         Public Function Text236() As String
-            Return "ToolStripMenuItem41"
+            Return "_activateMenuItem"
         End Function
         Public Function Text237() As String
             Return "Activate"
         End Function
         Public Function Text238() As String
-            Return "ToolStripSeparator42"
+            Return "_helpSeparator"
         End Function
         Public Function Text239() As String
-            Return "ToolStripMenuItem43"
+            Return "_aboutMenuItem"
         End Function
         Public Function Text240() As String
-            Return "TableLayoutPanel44"
+            Return "_secondaryTableLayout"
         End Function
         Public Function Text241() As String
-            Return "Panel45"
+            Return "_filesPanel"
         End Function
         Public Function Text242() As String
             Return "Documents to convert"
         End Function
         Public Function Text243() As String
-            Return "TableLayoutPanel47"
+            Return "_thirdTableLayout"
         End Function
         Public Function Text244() As String
             Return "lblFiles"
         End Function
         Public Function Text245() As String
-            Return "Button48"
+            Return "_addFilesButton"
         End Function
         Public Function Text246() As String
             Return "Add files"
@@ -529,7 +529,7 @@ Namespace Global.App.Text
             Return "DOC"
         End Function
         Public Function Text273() As String
-            Return "TreePanel"
+            Return "_processPanel"
         End Function
         Public Function Text274() As String
             Return "EditorPanel"
@@ -559,55 +559,55 @@ Namespace Global.App.Text
             Return "DividerPanel"
         End Function
         Public Function Text283() As String
-            Return "EnableCheckBox"
+            Return "_datedFolderCheckBox"
         End Function
         Public Function Text284() As String
             Return "Create a dated subfolder"
         End Function
         Public Function Text285() As String
-            Return "ShowHiddenCheckBox"
+            Return "_sameFolderCheckBox"
         End Function
         Public Function Text286() As String
             Return "Save beside the originals"
         End Function
         Public Function Text287() As String
-            Return "Button02"
+            Return "_cancelButton"
         End Function
         Public Function Text288() As String
             Return "Cancel"
         End Function
         Public Function Text289() As String
-            Return "Button03"
+            Return "_targetFolderButton"
         End Function
         Public Function Text290() As String
             Return "Browse"
         End Function
         Public Function Text291() As String
-            Return "Button04"
+            Return "_processButton"
         End Function
         Public Function Text292() As String
             Return "Convert"
         End Function
         Public Function Text293() As String
-            Return "TextBox05"
+            Return "_targetFolderTextBox"
         End Function
         Public Function Text294() As String
-            Return "CheckBox06"
+            Return "_targetFolderCheckBox"
         End Function
         Public Function Text295() As String
             Return "Save to this folder:"
         End Function
         Public Function Text296() As String
-            Return "Panel07"
+            Return "_searchDirPanel"
         End Function
         Public Function Text297() As String
-            Return "CheckBox08"
+            Return "_showSerCheckBox"
         End Function
         Public Function Text298() As String
             Return "Skip hidden files"
         End Function
         Public Function Text299() As String
-            Return "GroupBox09"
+            Return "_optionsGroupBox"
         End Function
         Public Function Text300() As String
             Return ".doc"
@@ -622,100 +622,100 @@ Namespace Global.App.Text
             Return ".txt"
         End Function
         Public Function Text304() As String
-            Return "ComboBox10"
+            Return "_loadOnlyComboBox"
         End Function
         Public Function Text305() As String
-            Return "CheckBox11"
+            Return "_loadOnlyCheckBox"
         End Function
         Public Function Text306() As String
             Return "Only:"
         End Function
         Public Function Text307() As String
-            Return "Button12"
+            Return "_changeFolderButton"
         End Function
         Public Function Text308() As String
             Return "Change folder"
         End Function
         Public Function Text309() As String
-            Return "RadioButton13"
+            Return "_nativeDirectoryRadio"
         End Function
         Public Function Text310() As String
             Return "This folder only"
         End Function
         Public Function Text311() As String
-            Return "RadioButton14"
+            Return "_allDirectoriesRadio"
         End Function
         Public Function Text312() As String
             Return "With subfolders"
         End Function
         Public Function Text313() As String
-            Return "Panel15"
+            Return "Panel82Host"
         End Function
         Public Function Text314() As String
-            Return "Label16"
+            Return "_selectedDirLabel"
         End Function
         Public Function Text315() As String
             Return ""
         End Function
         Public Function Text316() As String
-            Return "Label17"
+            Return "_label64Caption"
         End Function
         Public Function Text317() As String
             Return "Selected folder:"
         End Function
         Public Function Text318() As String
-            Return "CheckBox18"
+            Return "_allFilesCheckBox"
         End Function
         Public Function Text319() As String
             Return "All files"
         End Function
         Public Function Text320() As String
-            Return "CheckBox19"
+            Return "_wordFilesCheckBox"
         End Function
         Public Function Text321() As String
             Return "All document types in the list"
         End Function
         Public Function Text322() As String
-            Return "Panel20"
+            Return "Panel10Host"
         End Function
         Public Function Text323() As String
-            Return "Panel21"
+            Return "Panel14Host"
         End Function
         Public Function Text324() As String
-            Return "Panel22"
+            Return "Panel27Host"
         End Function
         Public Function Text325() As String
-            Return "Panel23"
+            Return "Panel79Host"
         End Function
         Public Function Text326() As String
-            Return "Panel24"
+            Return "Panel80Host"
         End Function
         Public Function Text327() As String
-            Return "Panel25"
+            Return "Panel81Host"
         End Function
         Public Function Text328() As String
-            Return "Button26"
+            Return "_cancelSearchButton"
         End Function
         Public Function Text329() As String
-            Return "Button27"
+            Return "_loadFilesButton"
         End Function
         Public Function Text330() As String
             Return "Add"
         End Function
         Public Function Text331() As String
-            Return "Panel28"
+            Return "Panel83Host"
         End Function
         Public Function Text332() As String
-            Return "Label29"
+            Return "_label63Caption"
         End Function
         Public Function Text333() As String
             Return "Add a folder"
         End Function
         Public Function Text334() As String
-            Return "rightClick"
+            Return "_filesContextMenu"
         End Function
         Public Function Text335() As String
-            Return "btnDelete"
+            Return "_deleteMenuItem"
         End Function
         Public Function Text336() As String
             Return "$this.Icon"

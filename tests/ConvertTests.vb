@@ -11,11 +11,11 @@ Public Class ConvertTests
         Directory.CreateDirectory(_output)
         File.WriteAllText(Path.Combine(_folder, "one.rtf"), "one")
         File.WriteAllText(Path.Combine(_folder, "two.txt"), "two")
-        _form.Panel07.Visible = True
-        _form.Label16.Text = _folder
-        _form.RadioButton13.Checked = True
-        _form.Button27.PerformClick()
-        _form.TextBox05.Text = _output
+        _form._searchDirPanel.Visible = True
+        _form._selectedDirLabel.Text = _folder
+        _form._nativeDirectoryRadio.Checked = True
+        _form._loadFilesButton.PerformClick()
+        _form._targetFolderTextBox.Text = _output
         _form.btnFolderOption.PerformClick()
     End Sub
 
@@ -30,22 +30,22 @@ Public Class ConvertTests
 
     <Fact>
     Public Sub DocxGoesIntoANewDatedFolderInsideTheOutputFolder()
-        _form.Button04.PerformClick()
+        _form._processButton.PerformClick()
         Dim dated = Directory.GetDirectories(_output).Single()
         Assert.Equal({"one.docx", "two.docx"}, Directory.GetFiles(dated).Select(AddressOf Path.GetFileName).OrderBy(Function(name) name))
         Assert.Equal("one", File.ReadAllText(Path.Combine(dated, "one.docx")))
         Assert.Equal(StringTable.Text149(), Status("one.rtf"))
         Assert.Equal(StringTable.Text149(), Status("two.txt"))
-        Assert.False(_form.PreviewPanel.Visible)
-        Assert.True(_form.Button04.Enabled)
+        Assert.False(_form._processingPanel.Visible)
+        Assert.True(_form._processButton.Enabled)
     End Sub
 
     <Fact>
     Public Sub DocGoesBesideTheOriginals()
         _form.optDoc.Checked = True
-        _form.ShowHiddenCheckBox.Checked = True
-        Assert.False(_form.CheckBox06.Checked OrElse _form.EnableCheckBox.Checked OrElse _form.Button03.Enabled)
-        _form.Button04.PerformClick()
+        _form._sameFolderCheckBox.Checked = True
+        Assert.False(_form._targetFolderCheckBox.Checked OrElse _form._datedFolderCheckBox.Checked OrElse _form._targetFolderButton.Enabled)
+        _form._processButton.PerformClick()
         Assert.Equal("two", File.ReadAllText(Path.Combine(_folder, "two.doc")))
         Assert.True(File.Exists(Path.Combine(_folder, "one.doc")))
         Assert.Empty(Directory.GetFileSystemEntries(_output))
@@ -54,8 +54,8 @@ Public Class ConvertTests
     <Fact>
     Public Sub AMissingDocumentShowsItsErrorInItsRowAndTheOthersConvert()
         File.Delete(Path.Combine(_folder, "one.rtf"))
-        _form.EnableCheckBox.Checked = False
-        _form.Button04.PerformClick()
+        _form._datedFolderCheckBox.Checked = False
+        _form._processButton.PerformClick()
         Assert.NotEqual(StringTable.Text149(), Status("one.rtf"))
         Assert.NotEqual("", Status("one.rtf"))
         Assert.Equal(StringTable.Text149(), Status("two.txt"))
@@ -64,10 +64,10 @@ Public Class ConvertTests
 
     <Fact>
     Public Sub AMissingOutputFolderAndAnEmptyListEachGiveTheirMessage()
-        _form.TextBox05.Text = ""
-        Assert.Equal(StringTable.Text155(), MessageOf(AddressOf _form.Button04.PerformClick))
+        _form._targetFolderTextBox.Text = ""
+        Assert.Equal(StringTable.Text155(), MessageOf(AddressOf _form._processButton.PerformClick))
         _form.cmdClearFileList.PerformClick()
-        Assert.Equal(StringTable.Text154(), MessageOf(AddressOf _form.Button04.PerformClick))
+        Assert.Equal(StringTable.Text154(), MessageOf(AddressOf _form._processButton.PerformClick))
         Assert.Empty(Directory.GetFileSystemEntries(_output))
     End Sub
 

@@ -30,7 +30,7 @@ Public Class FileListTests
     <Fact>
     Public Sub AddFilesTakesTheFilesChosenInTheDialog()
         _form.OpenFileDialog.InitialDirectory = _folder
-        WithDialog(AddressOf _form.Button48.PerformClick,
+        WithDialog(AddressOf _form._addFilesButton.PerformClick,
                    Sub(dialog)
                        Member(_form.OpenFileDialog, "fileNameComboBox").Text = """a.doc"" ""b.rtf"" ""c.txt"""
                        Invoke(_form.OpenFileDialog, "OnClickOpenSaveButton", Nothing, EventArgs.Empty)
@@ -45,43 +45,43 @@ Public Class FileListTests
     Public Sub AddFolderOpensItsPanelAndAddsTheFolderTree()
         _form.FolderBrowser.SelectedPath = _folder
         WithDialog(AddressOf _form.cmdAddFolder.PerformClick, Sub(dialog) Invoke(_form.FolderBrowser, "OnClickOKButton", Nothing, EventArgs.Empty))
-        Assert.True(_form.Panel07.Visible)
-        Assert.Equal(_folder, _form.Label16.Text)
-        _form.Button27.PerformClick()
-        Assert.False(_form.Panel07.Visible)
+        Assert.True(_form._searchDirPanel.Visible)
+        Assert.Equal(_folder, _form._selectedDirLabel.Text)
+        _form._loadFilesButton.PerformClick()
+        Assert.False(_form._searchDirPanel.Visible)
         Assert.Equal({"a.doc", "b.rtf", "c.txt", "d.pdf", Path.Combine("sub", "e.doc"), Path.Combine("sub", "f.pdf")}, Rows())
         Assert.Equal(StringTable.Text71() & "6", _form.lblFiles.Text)
     End Sub
 
     <Theory>
-    <InlineData("CheckBox19", False, "a.doc b.rtf c.txt")>
-    <InlineData("CheckBox11", True, "a.doc sub/e.doc")>
+    <InlineData("_wordFilesCheckBox", False, "a.doc b.rtf c.txt")>
+    <InlineData("_loadOnlyCheckBox", True, "a.doc sub/e.doc")>
     Public Sub FolderFiltersKeepTheListedTypesOrTheChosenOne(ByVal filter As String, ByVal subfolders As Boolean, ByVal expected As String)
-        _form.Panel07.Visible = True
-        _form.Label16.Text = _folder
+        _form._searchDirPanel.Visible = True
+        _form._selectedDirLabel.Text = _folder
         Box(filter).Checked = True
-        _form.ComboBox10.SelectedItem = ".doc"
-        _form.RadioButton13.Checked = Not subfolders
-        _form.Button27.PerformClick()
+        _form._loadOnlyComboBox.SelectedItem = ".doc"
+        _form._nativeDirectoryRadio.Checked = Not subfolders
+        _form._loadFilesButton.PerformClick()
         Assert.Equal(expected.Replace("/", Path.DirectorySeparatorChar).Split(" "c), Rows())
     End Sub
 
     <Fact>
     Public Sub FilterCheckBoxesAreOneChoiceAndOnlyTheSingleTypeEnablesItsList()
-        Box("CheckBox11").Checked = True
-        Assert.False(Box("CheckBox18").Checked OrElse Box("CheckBox19").Checked)
-        Assert.True(_form.ComboBox10.Enabled)
-        Box("CheckBox19").Checked = True
-        Assert.False(Box("CheckBox11").Checked OrElse Box("CheckBox18").Checked OrElse _form.ComboBox10.Enabled)
-        Box("CheckBox19").Checked = False
-        Assert.False(Box("CheckBox11").Checked OrElse Box("CheckBox18").Checked)
+        Box("_loadOnlyCheckBox").Checked = True
+        Assert.False(Box("_allFilesCheckBox").Checked OrElse Box("_wordFilesCheckBox").Checked)
+        Assert.True(_form._loadOnlyComboBox.Enabled)
+        Box("_wordFilesCheckBox").Checked = True
+        Assert.False(Box("_loadOnlyCheckBox").Checked OrElse Box("_allFilesCheckBox").Checked OrElse _form._loadOnlyComboBox.Enabled)
+        Box("_wordFilesCheckBox").Checked = False
+        Assert.False(Box("_loadOnlyCheckBox").Checked OrElse Box("_allFilesCheckBox").Checked)
     End Sub
 
     Private Sub AddTheFolder()
-        _form.Panel07.Visible = True
-        _form.Label16.Text = _folder
-        _form.RadioButton13.Checked = True
-        _form.Button27.PerformClick()
+        _form._searchDirPanel.Visible = True
+        _form._selectedDirLabel.Text = _folder
+        _form._nativeDirectoryRadio.Checked = True
+        _form._loadFilesButton.PerformClick()
         _form.lstFiles.Items(1).Selected = True
     End Sub
 
@@ -96,8 +96,8 @@ Public Class FileListTests
         _form.lstFiles.FocusedItem = _form.lstFiles.Items(1)
         Dim spot = _form.lstFiles.Items(1).Bounds.Location + New Drawing.Size(2, 2)
         Invoke(_form.lstFiles, "OnMouseUp", New MouseEventArgs(MouseButtons.Right, 1, spot.X, spot.Y, 0))
-        Assert.True(_form.rightClick.Visible)
-        _form.btnDelete.PerformClick()
+        Assert.True(_form._filesContextMenu.Visible)
+        _form._deleteMenuItem.PerformClick()
         Assert.Equal({"a.doc", "d.pdf"}, Rows())
 
         _form.lstFiles.Items(0).Selected = True

@@ -20,7 +20,7 @@ Public Class LicenceTests
             Do While AppSettings.StatusText Is Nothing AndAlso DateTime.Now < deadline
                 Application.DoEvents()
             Loop
-            form.ToolStripMenuItem41.PerformClick()
+            form._activateMenuItem.PerformClick()
             Using register = Application.OpenForms.Cast(Of Form)().Last()
                 Assert.NotSame(form, register)
                 Assert.True(form.Visible)
@@ -53,13 +53,13 @@ Public Class LicenceTests
     <Fact>
     Public Sub ExitShowsItsPanelNoHidesItAndClosingAsksFirst()
         Using form = OpenMainForm()
-            form.ToolStripMenuItem36.PerformClick()
-            Assert.True(form.ThumbnailPanel.Visible)
-            form.CancelButton.PerformClick()
-            Assert.False(form.ThumbnailPanel.Visible)
-            form.ToolStripMenuItem36.PerformClick()
-            Invoke(form.TitleLabel, "OnClick", EventArgs.Empty)
-            Assert.False(form.ThumbnailPanel.Visible)
+            form._exitMenuItem.PerformClick()
+            Assert.True(form._exitPanel.Visible)
+            form._exitCancelButton.PerformClick()
+            Assert.False(form._exitPanel.Visible)
+            form._exitMenuItem.PerformClick()
+            Invoke(form._exitCloseLabel, "OnClick", EventArgs.Empty)
+            Assert.False(form._exitPanel.Visible)
             WithDialog(AddressOf form.Close, Sub(box) box.DialogResult = DialogResult.Cancel)
             Assert.True(form.Visible)
         End Using
