@@ -54,6 +54,10 @@ Partial Public Class MainForm
     ''' RunWorkerCompleted come back on the UI thread only when RunWorkerAsync is called from it.
     ''' </summary>
     Friend WithEvents LoadWorker As System.ComponentModel.BackgroundWorker
+    ''' <summary>
+    ''' Follows the same threading rules as LoadWorker. Calling RunWorkerAsync while IsBusy is
+    ''' still True throws InvalidOperationException.
+    ''' </summary>
     Friend WithEvents SaveWorker As System.ComponentModel.BackgroundWorker
     Friend WithEvents _exitPanel As System.Windows.Forms.Panel
     Friend WithEvents FilterPanel As System.Windows.Forms.Panel

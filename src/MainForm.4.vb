@@ -30,6 +30,10 @@ Partial Public Class MainForm
     Friend WithEvents _deleteMenuItem As ToolStripMenuItem
     Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
     Friend WithEvents Panel5 As Panel
+    ''' <summary>
+    ''' RadioButtons that share a parent container clear each other automatically. Buttons in
+    ''' different containers do not.
+    ''' </summary>
     Friend WithEvents optDocx As RadioButton
     Friend WithEvents optDoc As RadioButton
     ''' <summary>
