@@ -1,7 +1,6 @@
 Imports System.Drawing.Drawing2D
 Imports System.Security.Cryptography
 Imports System.Windows.Forms.VisualStyles.VisualStyleElement
-Imports GetAllFiles.GetFiles
 
 Partial Public Class MainForm
     Inherits Form
