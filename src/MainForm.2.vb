@@ -11,14 +11,12 @@ Partial Public Class MainForm
     Private Sub RunExport()
 
 
-        Dim dialogText As String
-        Dim intDoc As String
-        Dim dlgIndex As String
+        Dim outputPath As String
+        Dim fileName As String
+        Dim extension As String
 
 
-        Dim header_ As Boolean = False
-
-        Dim main_type_ As Integer = 0
+        Dim fileFormat As Integer = 0
 
         _processedCount2 = 0
 
@@ -47,7 +45,7 @@ Partial Public Class MainForm
                     ' position. Both arrays hold 12 entries and must stay the same length and
                     ' order.
                     documents.GetType().InvokeMember(StringTable.Text116(), BindingFlags.InvokeMethod, Nothing, documents, _
-                                      New Object() {_selectedDirectory, False, False, False, StringTable.Text35(), _
+                                      New Object() {_documentPath, False, False, False, StringTable.Text35(), _
                                                     StringTable.Text35(), False, StringTable.Text35(), StringTable.Text35(), 0, _
                                                     65001, False}, _
                                       Nothing, Nothing, _
@@ -60,7 +58,7 @@ Partial Public Class MainForm
 
                     Dim documents As Object = CallByName(_lateBoundTarget, StringTable.Text115(), CallType.Get)
                     documents.GetType().InvokeMember(StringTable.Text129(), BindingFlags.InvokeMethod, Nothing, documents, _
-                                      New Object() {_selectedDirectory, False, False, False, StringTable.Text35(), _
+                                      New Object() {_documentPath, False, False, False, StringTable.Text35(), _
                                                     StringTable.Text35(), False, StringTable.Text35(), StringTable.Text35(), 0, _
                                                     65001, False}, _
                                       Nothing, Nothing, _
@@ -75,7 +73,7 @@ Partial Public Class MainForm
 
                 Dim documents As Object = CallByName(_lateBoundTarget, StringTable.Text115(), CallType.Get)
                 documents.GetType().InvokeMember(StringTable.Text116(), BindingFlags.InvokeMethod, Nothing, documents, _
-                                      New Object() {_selectedDirectory, False, False, False, StringTable.Text35(), _
+                                      New Object() {_documentPath, False, False, False, StringTable.Text35(), _
                                                     StringTable.Text35(), False, StringTable.Text35(), StringTable.Text35(), 0, _
                                                     65001, False}, _
                                       Nothing, Nothing, _
@@ -95,40 +93,39 @@ Partial Public Class MainForm
 
                 ' This builds the output path without an extension. For C:\in\a.rtf the name is
                 ' "a.rtf" and the extension ".rtf", so Left keeps 5 - 4 = 1 character and gives
-                ' "a". A file with no extension keeps its whole name. _selectedDirectory no longer
+                ' "a". A file with no extension keeps its whole name. _documentPath no longer
                 ' names the source file after this.
-                dialogText = Path.GetDirectoryName(_selectedDirectory) & StringTable.Text134()
-                intDoc = Path.GetFileName(_selectedDirectory)
-                dlgIndex = Path.GetExtension(_selectedDirectory)
-                dialogText &= Microsoft.VisualBasic.Left(intDoc, Len(intDoc) - Len(dlgIndex))
-                _selectedDirectory = dialogText
+                outputPath = Path.GetDirectoryName(_documentPath) & StringTable.Text134()
+                fileName = Path.GetFileName(_documentPath)
+                extension = Path.GetExtension(_documentPath)
+                outputPath &= Microsoft.VisualBasic.Left(fileName, Len(fileName) - Len(extension))
+                _documentPath = outputPath
 
             Else
 
                 ' Same as above, but rooted at _baseFolder, which StartExport set to the chosen
                 ' folder or its dated subfolder.
-                dialogText = _baseFolder & StringTable.Text134()
-                intDoc = Path.GetFileName(_selectedDirectory)
-                dlgIndex = Path.GetExtension(_selectedDirectory)
-                dialogText &= Microsoft.VisualBasic.Left(intDoc, Len(intDoc) - Len(dlgIndex))
-                _selectedDirectory = dialogText
+                outputPath = _baseFolder & StringTable.Text134()
+                fileName = Path.GetFileName(_documentPath)
+                extension = Path.GetExtension(_documentPath)
+                outputPath &= Microsoft.VisualBasic.Left(fileName, Len(fileName) - Len(extension))
+                _documentPath = outputPath
 
             End If
 
             SetTextSafe(_processStatusLabel, _processStatusLabel, StringTable.Text135())
-            dialogText = _selectedDirectory & StringTable.Text136()
 
-            ' _compactMode selects format code 12 with suffix Text136, otherwise 0 with Text137.
+            ' _saveAsDocx selects format code 12 with suffix Text136, otherwise 0 with Text137.
             ' The code is passed as the second save argument.
-            If _compactMode Then
+            If _saveAsDocx Then
 
-                main_type_ = 12
-                dialogText = _selectedDirectory & StringTable.Text136()
+                fileFormat = 12
+                outputPath = _documentPath & StringTable.Text136()
 
             Else
 
-                main_type_ = 0
-                dialogText = _selectedDirectory & StringTable.Text137()
+                fileFormat = 0
+                outputPath = _documentPath & StringTable.Text137()
 
             End If
 
@@ -136,7 +133,7 @@ Partial Public Class MainForm
             ' The save call uses named arguments too, so the 11 values and 11 names must stay
             ' paired.
             activeDocument.GetType().InvokeMember(StringTable.Text138(), BindingFlags.InvokeMethod, Nothing, activeDocument, _
-                                      New Object() {dialogText, main_type_, header_, StringTable.Text35(), False, _
+                                      New Object() {outputPath, fileFormat, False, StringTable.Text35(), False, _
                                                     StringTable.Text35(), False, False, False, False, False}, _
                                       Nothing, Nothing, _
                                       New String() {StringTable.Text117(), StringTable.Text139(), StringTable.Text140(), StringTable.Text141(), _
@@ -272,13 +269,13 @@ Partial Public Class MainForm
 
             ' DateAndTime.Now is converted to text using the current culture. Text156 is replaced
             ' by Text157 and Text158 is removed so the text can serve as a folder name.
-            _findText = DateAndTime.Now
-            _findText = Replace(_findText, StringTable.Text156(), StringTable.Text157())
-            _findText = Replace(_findText, StringTable.Text158(), StringTable.Text35())
+            _datedFolderName = DateAndTime.Now
+            _datedFolderName = Replace(_datedFolderName, StringTable.Text156(), StringTable.Text157())
+            _datedFolderName = Replace(_datedFolderName, StringTable.Text158(), StringTable.Text35())
 
             ' CreateDirectory does nothing if the folder already exists.
-            Directory.CreateDirectory(_targetFolderTextBox.Text & StringTable.Text134() & _findText)
-            _baseFolder = _targetFolderTextBox.Text & StringTable.Text134() & _findText
+            Directory.CreateDirectory(_targetFolderTextBox.Text & StringTable.Text134() & _datedFolderName)
+            _baseFolder = _targetFolderTextBox.Text & StringTable.Text134() & _datedFolderName
 
         Else
 
@@ -669,7 +666,7 @@ Partial Public Class MainForm
         _isBusy = True
         _deleteMenuItem.Enabled = False
         _cancelRequested = False
-        _compactMode = optDocx.Checked
+        _saveAsDocx = optDocx.Checked
         SaveWorker.RunWorkerAsync()
         Do While SaveWorker.IsBusy
             Application.DoEvents()
@@ -680,7 +677,7 @@ Partial Public Class MainForm
         For Each item As ListViewItem In lstFiles.Items
             If _cancelRequested Then Exit For
             _currentItem = item
-            _selectedDirectory = item.SubItems(1).Text
+            _documentPath = item.SubItems(1).Text
             RunExport()
         Next
     End Sub

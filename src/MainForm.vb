@@ -12,7 +12,7 @@ Partial Public Class MainForm
     ''' other types. Until assigned, Booleans are False, numbers are 0 and strings are Nothing.
     ''' </summary>
     Dim _hadError As Boolean
-    Dim _findText As String
+    Dim _datedFolderName As String
     ''' <summary>
     ''' Declared without bounds, so the array is Nothing until it is ReDim'd or assigned. Indexing
     ''' it or calling GetLength before then throws NullReferenceException.
@@ -53,7 +53,7 @@ Partial Public Class MainForm
     ''' Nothing until assigned, like the table above, so check for Nothing before reading Length.
     ''' </summary>
     Dim _selectedFiles() As String
-    Dim _selectedDirectory As String
+    Dim _documentPath As String
     Dim _targetFolder As String
     ''' <summary>
     ''' A ListViewItem can belong to only one ListView at a time. Adding this instance to another
@@ -66,7 +66,7 @@ Partial Public Class MainForm
     ''' </summary>
     Dim _lateBoundTarget As Object
     Dim _replaceText As String
-    Dim _compactMode As Boolean
+    Dim _saveAsDocx As Boolean
 
     Dim _progressForm As ProgressForm
     Dim _lastSavedPath As String
