@@ -263,7 +263,7 @@ Partial Class MainForm
         Me._processingPanel.Size = New System.Drawing.Size(255, 116)
         Me._processingPanel.TabIndex = 75
         Me._processingPanel.Visible = False
-        Me.HintLabel.Image = CType(UiImages.InfoImage(), System.Drawing.Image)
+        Me.HintLabel.Image = UiImages.InfoImage()
         Me.HintLabel.Location = New System.Drawing.Point(211, 4)
         Me.HintLabel.Name = StringTable.Text190()
         Me.HintLabel.Size = New System.Drawing.Size(40, 31)
@@ -445,7 +445,7 @@ Partial Class MainForm
         Me._fileMenuItem.Name = StringTable.Text221()
         Me._fileMenuItem.Size = New System.Drawing.Size(37, 18)
         Me._fileMenuItem.Text = StringTable.Text222()
-        Me._addFilesMenuItem.Image = CType(UiImages.AddFilesImage(), System.Drawing.Image)
+        Me._addFilesMenuItem.Image = UiImages.AddFilesImage()
         Me._addFilesMenuItem.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me._addFilesMenuItem.Name = StringTable.Text223()
         Me._addFilesMenuItem.Size = New System.Drawing.Size(187, 22)
@@ -552,7 +552,7 @@ Partial Class MainForm
         Me._addFilesButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me._addFilesButton.Font = New System.Drawing.Font(StringTable.Text204(), 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._addFilesButton.ForeColor = System.Drawing.Color.GhostWhite
-        Me._addFilesButton.Image = CType(UiImages.AddFilesImage(), System.Drawing.Image)
+        Me._addFilesButton.Image = UiImages.AddFilesImage()
         Me._addFilesButton.Location = New System.Drawing.Point(4, 4)
         Me._addFilesButton.Name = StringTable.Text245()
         Me._addFilesButton.Size = New System.Drawing.Size(224, 47)
@@ -582,7 +582,7 @@ Partial Class MainForm
         Me.cmdRemoveSelected.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.cmdRemoveSelected.Font = New System.Drawing.Font(StringTable.Text204(), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdRemoveSelected.ForeColor = System.Drawing.Color.Indigo
-        Me.cmdRemoveSelected.Image = CType(UiImages.RemoveImage(), System.Drawing.Image)
+        Me.cmdRemoveSelected.Image = UiImages.RemoveImage()
         Me.cmdRemoveSelected.Location = New System.Drawing.Point(4, 112)
         Me.cmdRemoveSelected.Name = StringTable.Text250()
         Me.cmdRemoveSelected.Size = New System.Drawing.Size(224, 47)
@@ -597,7 +597,7 @@ Partial Class MainForm
         Me.cmdClearFileList.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.cmdClearFileList.Font = New System.Drawing.Font(StringTable.Text204(), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdClearFileList.ForeColor = System.Drawing.Color.Indigo
-        Me.cmdClearFileList.Image = CType(UiImages.ClearImage(), System.Drawing.Image)
+        Me.cmdClearFileList.Image = UiImages.ClearImage()
         Me.cmdClearFileList.Location = New System.Drawing.Point(4, 166)
         Me.cmdClearFileList.Name = StringTable.Text252()
         Me.cmdClearFileList.Size = New System.Drawing.Size(224, 47)
@@ -620,7 +620,7 @@ Partial Class MainForm
         Me.btnOpenFolder.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnOpenFolder.Font = New System.Drawing.Font(StringTable.Text204(), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnOpenFolder.ForeColor = System.Drawing.Color.Indigo
-        Me.btnOpenFolder.Image = CType(UiImages.FolderImage(), System.Drawing.Image)
+        Me.btnOpenFolder.Image = UiImages.FolderImage()
         Me.btnOpenFolder.Location = New System.Drawing.Point(0, 0)
         Me.btnOpenFolder.Name = StringTable.Text255()
         Me.btnOpenFolder.Size = New System.Drawing.Size(226, 49)
