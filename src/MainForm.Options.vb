@@ -49,5 +49,4 @@ Partial Class MainForm
     Friend WithEvents _label3Caption As System.Windows.Forms.Label
     Friend WithEvents _thirdTableLayout As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents _addFilesButton As System.Windows.Forms.Button
-    Friend WithEvents _addFolderButton As System.Windows.Forms.Button
 End Class

@@ -13,6 +13,10 @@ Partial Public Class MainForm
     ''' them.
     ''' </summary>
     Friend WithEvents OpenFileDialog As System.Windows.Forms.OpenFileDialog
+    ''' <summary>
+    ''' Like the other common dialogs, FolderBrowserDialog must be shown from an STA thread such as
+    ''' the UI thread. Showing it from a worker thread throws ThreadStateException.
+    ''' </summary>
     Friend WithEvents FolderBrowser As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents ColorPicker As System.Windows.Forms.ColorDialog
     Friend WithEvents _exitCloseLabel As System.Windows.Forms.Label
